@@ -1,0 +1,64 @@
+Partial Class frmMainPurchase
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents colTitle2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTitle3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTitle4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTitle6 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTitle7 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTitle8 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTitle9 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTitle10 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colField1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colField2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colField3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colField4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colField5 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colField6 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colField7 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colField8 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colField9 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colField10 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents rnManageSpecialFields As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents rbManageCurrentFields As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbSpecialLists As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnManageUserFields As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtUser1 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtUser2 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtUser3 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtUser4 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents gridImages As System.Windows.Forms.ImageList
+    Friend WithEvents RepositoryItemImageComboBox1 As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents cboStatus As DevExpress.XtraEditors.ImageComboBoxEdit
+    Friend WithEvents cboPriority As DevExpress.XtraEditors.ImageComboBoxEdit
+    Friend WithEvents RepositoryItemImageComboBoxPriority As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents RepositorycomboBoxAccounts As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents btnSaveItems As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem22 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents rbRptBuyReceive As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbVendorRpt As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbAddresses As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents txtAsset As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents lblAsset As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lgPriority As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents rbAssetHistory As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rgHistory As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rmGridOptions As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents rbGridPrint As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbGridSave As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbGridReset As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SbtnUsedOn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cboUsedOn As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents btnDepartment As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cboDepartment As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LayoutControlGroup14 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents EmptySpaceItem1 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem14 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents lblDepartment As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem23 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblUsedOn As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem26 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents tabSupplier As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LayoutControlGroup4 As DevExpress.XtraLayout.LayoutControlGroup
+
+End Class
