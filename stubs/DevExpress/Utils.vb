@@ -1,0 +1,136 @@
+' Stand-in for DevExpress.Utils (DevExpress WinForms): appearance objects, text options, key shortcuts,
+' super tool tips and the small enums the module's designers set. Built on System.Drawing / System.Windows.Forms.
+Imports System.Windows.Forms
+
+Namespace DevExpress.Utils
+
+    Public Enum DefaultBoolean
+        [True] = 0
+        [False] = 1
+        [Default] = 2
+    End Enum
+
+    Public Enum HorzAlignment
+        [Default] = 0
+        Near = 1
+        Center = 2
+        Far = 3
+    End Enum
+
+    Public Enum VertAlignment
+        [Default] = 0
+        Top = 1
+        Center = 2
+        Bottom = 3
+    End Enum
+
+    Public Enum FormatType
+        None = 0
+        Numeric = 1
+        DateTime = 2
+        Custom = 3
+    End Enum
+
+    Public Class AppearanceOptions
+        Public Property UseForeColor As Boolean
+        Public Property UseBackColor As Boolean
+        Public Property UseFont As Boolean
+        Public Property UseTextOptions As Boolean
+        Public Property UseImage As Boolean
+    End Class
+
+    Public Class TextOptions
+        Public Property HAlignment As HorzAlignment = HorzAlignment.Default
+        Public Property VAlignment As VertAlignment = VertAlignment.Default
+        ' Maps the alignment onto System.Windows.Forms for controls that show text.
+        Public Function ToHorizontalAlignment() As HorizontalAlignment
+            Select Case HAlignment
+                Case HorzAlignment.Far : Return HorizontalAlignment.Right
+                Case HorzAlignment.Center : Return HorizontalAlignment.Center
+                Case Else : Return HorizontalAlignment.Left
+            End Select
+        End Function
+    End Class
+
+    Public Class AppearanceObject
+        Private mFore As Color = Color.Empty
+        Private mBack As Color = Color.Empty
+        Private mFont As Font
+        Public ReadOnly Property Options As New AppearanceOptions
+        Public ReadOnly Property TextOptions As New TextOptions
+        Public Event Changed As EventHandler
+
+        Public Property ForeColor As Color
+            Get
+                Return mFore
+            End Get
+            Set(value As Color)
+                mFore = value : Options.UseForeColor = True : RaiseEvent Changed(Me, System.EventArgs.Empty)
+            End Set
+        End Property
+
+        Public Property BackColor As Color
+            Get
+                Return mBack
+            End Get
+            Set(value As Color)
+                mBack = value : Options.UseBackColor = True : RaiseEvent Changed(Me, System.EventArgs.Empty)
+            End Set
+        End Property
+
+        Public Property Font As Font
+            Get
+                Return mFont
+            End Get
+            Set(value As Font)
+                mFont = value : Options.UseFont = True : RaiseEvent Changed(Me, System.EventArgs.Empty)
+            End Set
+        End Property
+    End Class
+
+    Public Class SerializableAppearanceObject
+        Inherits AppearanceObject
+    End Class
+
+    Public Class KeyShortcut
+        Public Shared ReadOnly Empty As New KeyShortcut(Keys.None)
+        Public ReadOnly Property Key As Keys
+        Public Sub New()
+            Key = Keys.None
+        End Sub
+        Public Sub New(key As Keys)
+            Me.Key = key
+        End Sub
+        Public ReadOnly Property IsExist As Boolean
+            Get
+                Return Key <> Keys.None
+            End Get
+        End Property
+    End Class
+
+    Public MustInherit Class BaseToolTipItem
+        Public Property Text As String = ""
+    End Class
+
+    Public Class ToolTipItem
+        Inherits BaseToolTipItem
+        Public Property LeftIndent As Integer
+    End Class
+
+    Public Class ToolTipTitleItem
+        Inherits BaseToolTipItem
+    End Class
+
+    Public Class ToolTipItemCollection
+        Inherits System.Collections.ObjectModel.Collection(Of BaseToolTipItem)
+    End Class
+
+    Public Class SuperToolTip
+        Public ReadOnly Property Items As New ToolTipItemCollection
+        ' The tip as plain text (title line, then the other items), for a System.Windows.Forms.ToolTip.
+        Public Overrides Function ToString() As String
+            Return String.Join(Environment.NewLine, Items.Select(Function(i) i.Text).Where(Function(t) Not String.IsNullOrEmpty(t)))
+        End Function
+    End Class
+
+End Namespace
