@@ -1,0 +1,20 @@
+' Stand-in for DevExpress.XtraEditors.XtraForm (DevExpress WinForms skinnable form): a plain
+' System.Windows.Forms.Form that also runs the ItemShortcut of the ribbon items it hosts.
+Imports System.Windows.Forms
+
+Namespace DevExpress.XtraEditors
+
+    Public Class XtraForm
+        Inherits Form
+
+        Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
+            Dim rc As DevExpress.XtraBars.Ribbon.RibbonControl = Nothing
+            Dim rf As DevExpress.XtraBars.Ribbon.RibbonForm = TryCast(Me, DevExpress.XtraBars.Ribbon.RibbonForm)
+            If rf IsNot Nothing Then rc = rf.Ribbon
+            If rc Is Nothing Then rc = Controls.OfType(Of DevExpress.XtraBars.Ribbon.RibbonControl)().FirstOrDefault()
+            If rc IsNot Nothing AndAlso rc.ProcessShortcut(keyData) Then Return True
+            Return MyBase.ProcessCmdKey(msg, keyData)
+        End Function
+    End Class
+
+End Namespace
