@@ -46,6 +46,7 @@ Namespace SSTMail
                 msg.Subject = subject
                 msg.Body = body
                 For Each f In attachments
+                    If IO.Path.DirectorySeparatorChar = "/"c Then f = f.Replace("\"c, "/"c)
                     msg.Attachments.Add(New Attachment(f))
                 Next
                 smtp.Send(msg)

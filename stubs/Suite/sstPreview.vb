@@ -85,6 +85,7 @@ Namespace SSTPreview
         ''' <summary>Writes the pages as pdf, rtf, docx, htm, emf, tiff, png, jpg, gif or bmp.</summary>
         Public Shared Sub ExportDocument(ByVal doc As C1PrintDocument, ByVal fileName As String)
             Dim pages As List(Of PreviewPage) = doc.Pages
+            If Path.DirectorySeparatorChar = "/"c Then fileName = fileName.Replace("\"c, "/"c)
             Dim ext As String = LCase(Path.GetExtension(fileName)).TrimStart("."c)
             Dim dir As String = Path.GetDirectoryName(Path.GetFullPath(fileName))
             If dir <> "" AndAlso Not Directory.Exists(dir) Then Directory.CreateDirectory(dir)
