@@ -249,7 +249,7 @@ Partial Public Class frmMainPurchase
             Cursor = Cursors.WaitCursor
             Try
                 bsPurchase.Filter = strFilter
-                bsPurchase.Sort = "Date, PONum"
+                bsPurchase.Sort = SortBy
                 ' The move to the first row only happens when more than one row matches.
                 If bsPurchase.Count > 1 Then bsPurchase.MoveFirst()
             Catch ex As Exception

@@ -119,7 +119,7 @@ Partial Public Class frmMainPurchase
             End If
         End If
     End Sub
-    Private Sub rbBudgets_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbBudgets_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbBudgets.ItemClick
         frmPOBudgets.ShowDialog()
         frmPOBudgets.Dispose()
     End Sub
@@ -139,12 +139,12 @@ Partial Public Class frmMainPurchase
     End Sub
 #End Region
 #Region "Document Actions"
-    Private Sub rbPODocs_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbPODocs_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbPODocs.ItemClick
         Dim PODocs As New sstDocs.sstDocs
         PODocs.ShowDocs(POData.MainConnect, sstDocs.sstDocs.mods.PurchaseOrder, "", False, "", "")
         PODocs = Nothing
     End Sub
-    Private Sub rbDocNotes_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbDocNotes_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbDocNotes.ItemClick
         If Rt_Edit = False Then NotAllowed() : Exit Sub
         If bsPurchase.Count <= 0 Then Exit Sub
         Me.Cursor = Cursors.WaitCursor
@@ -164,7 +164,7 @@ Partial Public Class frmMainPurchase
         rteComments = Nothing
         Me.Cursor = Cursors.Default
     End Sub
-    Private Sub rbPOComments_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbPOComments_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbPOComments.ItemClick
         If Rt_Edit = False Then NotAllowed() : Exit Sub
         If bsPurchase.Count <= 0 Then Exit Sub
         Me.Cursor = Cursors.WaitCursor
@@ -179,7 +179,7 @@ Partial Public Class frmMainPurchase
         Me.Cursor = Cursors.Default
         frmComments.Dispose()
     End Sub
-    Private Sub rbReqNotes_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbReqNotes_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbReqNotes.ItemClick
         If Rt_Edit = False Then NotAllowed() : Exit Sub
         If bsPurchase.Count <= 0 Then Exit Sub
         Me.Cursor = Cursors.WaitCursor
@@ -193,45 +193,45 @@ Partial Public Class frmMainPurchase
         Me.Cursor = Cursors.Default
         frmComments.Dispose()
     End Sub
-    Private Sub rbFilterDefault_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbFilterDefault_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbFilterDefault.ItemClick
         RefreshData()
     End Sub
-    Private Sub rbInvntoryDB_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbInvntoryDB_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbInvntoryDB.ItemClick
         Dim lookClass As New sstMainLookups.clsLookups
         ' Rt_Edit is only passed on here, negated. These lookups open without the edit check used
         ' by the actions above.
         lookClass.ShowParts(POData.MainConnect, Not Rt_Edit, True, "")
         lookClass = Nothing
     End Sub
-    Private Sub rbSuppliersDB_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbSuppliersDB_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbSuppliersDB.ItemClick
         Dim lookClass As New sstMainLookups.clsLookups
         lookClass.ShowVendors(POData.MainConnect, Not Rt_Edit, True)
         lookClass = Nothing
     End Sub
-    Private Sub rbEmployeeDB_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbEmployeeDB_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbEmployeeDB.ItemClick
         Dim lookClass As New sstMainLookups.clsLookups
         lookClass.ShowEmployees(POData.MainConnect, Not Rt_Edit, True, "")
         lookClass = Nothing
     End Sub
 #End Region
 #Region "Records Filters"
-    Private Sub rbFilterOpenPOs_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbFilterOpenPOs_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbFilterOpenPOs.ItemClick
         ' DocType 0 is handled as a requisition and any other value as a purchase order, as in the
         ' print and export actions below. Both values and Status are compared as quoted text.
         Dim sFilter As String = "DocType = '1' AND Status < '2'"
         FilterRecords(sFilter, "Date, PONum")
     End Sub
-    Private Sub rbFilterOpenReqs_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbFilterOpenReqs_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbFilterOpenReqs.ItemClick
         Dim sFilter As String = "DocType = '0' AND Status < '2'"
         FilterRecords(sFilter, "Date, PONum")
     End Sub
-    Private Sub rbFilterAll_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbFilterAll_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbFilterAll.ItemClick
         ' This filter covers every DocType below 3, which includes requisitions and purchase
         ' orders.
         Dim sFilter As String = "DocType < '3'"
         FilterRecords(sFilter, "Date, PONum")
     End Sub
-    Private Sub rbFilterWizard_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbFilterWizard_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbFilterWizard.ItemClick
         FilterWizard()
     End Sub
     Sub FilterWizard()
@@ -243,7 +243,7 @@ Partial Public Class frmMainPurchase
         ' labels and settings the report wizard changes would remain in this filter wizard.
         frmPOWizard.Dispose()
     End Sub
-    Private Sub rbMailComposer_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbMailComposer_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbMailComposer.ItemClick
         Dim mailClass As New SSTMail.clsMail
         mailClass.ShowComposer(POData.MainConnect, "", "", "", "")
         mailClass = Nothing
@@ -337,15 +337,15 @@ Partial Public Class frmMainPurchase
         PrintQuotationRequest(rowView("UniqueID"), True, False, False, "")
         Me.Cursor = Cursors.Default
     End Sub
-    Private Sub rbFaxCoverSheet_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbFaxCoverSheet_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbFaxCoverSheet.ItemClick
         frmFaxCover.ShowDialog()
         frmFaxCover.Dispose()
     End Sub
-    Private Sub rbPrintEnvelope_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbPrintEnvelope_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbPrintEnvelope.ItemClick
         frmPrintEnvelope.ShowDialog()
         frmPrintEnvelope.Dispose()
     End Sub
-    Private Sub rbReporWizard_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbReporWizard_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbReporWizard.ItemClick
         ' These settings change the wizard's default instance and only last until the Dispose
         ' below.
         With frmPOWizard
@@ -394,19 +394,19 @@ Partial Public Class frmMainPurchase
         AgingPOReport(strSQL, "Back Orders Report")
         Me.Cursor = Cursors.Default
     End Sub
-    Private Sub rbRptAgingToday_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbRptAgingToday_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbRptAgingToday.ItemClick
         AgingReports(1)
     End Sub
-    Private Sub rbRptAging30_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbRptAging30_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbRptAging30.ItemClick
         AgingReports(2)
     End Sub
-    Private Sub rbRptAging60_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbRptAging60_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbRptAging60.ItemClick
         AgingReports(3)
     End Sub
-    Private Sub rbRptAging90_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbRptAging90_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbRptAging90.ItemClick
         AgingReports(4)
     End Sub
-    Private Sub rbPurchaseItemsReport_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbPurchaseItemsReport_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbPurchaseItemsReport.ItemClick
         ' Argument 1 opens the dialog for purchased items. The receiving report passes 0 to the
         ' same form.
         frmPOItemsRpt.LoadandConnect(1)
@@ -418,7 +418,7 @@ Partial Public Class frmMainPurchase
         ' The cursor is reset whether or not the dialog returned OK.
         Me.Cursor = Cursors.Default
     End Sub
-    Private Sub rbReceivingReport_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbReceivingReport_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbReceivingReport.ItemClick
         frmPOItemsRpt.LoadandConnect(0)
         If frmPOItemsRpt.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
@@ -428,7 +428,7 @@ Partial Public Class frmMainPurchase
         frmPOItemsRpt.Dispose()
         Me.Cursor = Cursors.Default
     End Sub
-    Private Sub rbMailPurchaseOrder_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbMailPurchaseOrder_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbMailPurchaseOrder.ItemClick
         Me.Cursor = Cursors.WaitCursor
         ' Every mail action writes to the same PODoc.pdf in the temp folder, so each one
         ' overwrites the file from the one before.
@@ -441,7 +441,7 @@ Partial Public Class frmMainPurchase
         mailClass = Nothing
         Me.Cursor = Cursors.Default
     End Sub
-    Private Sub rbMainRequisition_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbMainRequisition_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbMainRequisition.ItemClick
         Me.Cursor = Cursors.WaitCursor
         Dim FileName As String = TempPath() & "\PODoc.pdf"
         PrintRequisition(POGuid, False, False, False, FileName)
@@ -450,7 +450,7 @@ Partial Public Class frmMainPurchase
         mailClass = Nothing
         Me.Cursor = Cursors.Default
     End Sub
-    Private Sub rbMailOuote_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbMailOuote_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbMailOuote.ItemClick
         Me.Cursor = Cursors.WaitCursor
         Dim FileName As String = TempPath() & "\PODoc.pdf"
         PrintQuotationRequest(POGuid, False, False, False, FileName)

@@ -80,7 +80,7 @@ Partial Public Class frmMainPurchase
         End If
     End Sub
 
-    Private Sub rbSendApprovalEmail_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbSendApprovalEmail_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbSendApprovalEmail.ItemClick
         ' Both values come from the user's registry settings for this application, section
         ' "Purchasing".
         Dim sSendTo As String = GetSetting("Maintenance Coordinator", "Purchasing", "New PO Email", "False")
@@ -255,10 +255,10 @@ Partial Public Class frmMainPurchase
         Dim oControl As Control = Me.ActiveControl
         ClipEdit(oControl, 2)      '2 - copy
     End Sub
-    Private Sub rbAddNew_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbAddNew_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbAddNew.ItemClick
         dataActions("AddNew")
     End Sub
-    Private Sub rbSaveChanges_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbSaveChanges_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbSaveChanges.ItemClick
         ' Without edit rights the save is skipped with no message.
         If rt_Edit = False Then
             Exit Sub
@@ -479,7 +479,7 @@ Partial Public Class frmMainPurchase
             Me.Cursor = Cursors.Default
         End If
 
-        frmSpecialFields.Dispose()
+        frmSpecialGroups.Dispose()
     End Sub
 #End Region
 

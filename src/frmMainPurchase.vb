@@ -1,5 +1,4 @@
 Imports DevExpress
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmMainPurchase
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 

@@ -119,7 +119,7 @@ Partial Public Class frmPOBudgets
 
     End Sub
 
-    Private Sub rbGetActuals_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbGetActuals_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbGetActuals.ItemClick
         If Not bsBudgets.Count > 0 Then Exit Sub
 
         Dim dv As DataRowView = bsBudgets.Current
@@ -171,7 +171,7 @@ Partial Public Class frmPOBudgets
 
     End Sub
 
-    Private Sub rbRecalulateTotals_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbRecalulateTotals_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbRecalulateTotals.ItemClick
 
         ' Button2 (No) is the default, so pressing Enter recalculates without fetching. Cancel
         ' changes nothing.
@@ -198,7 +198,7 @@ Partial Public Class frmPOBudgets
     End Sub
 
 
-    Private Sub rbReportCurrent_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbReportCurrent_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbReportCurrent.ItemClick
         If Not bsBudgets.Count > 0 Then Exit Sub
 
         Me.Cursor = Cursors.WaitCursor
@@ -215,7 +215,7 @@ Partial Public Class frmPOBudgets
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub rbReportAll_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbReportAll_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbReportAll.ItemClick
         If Not bsBudgets.Count > 0 Then Exit Sub
 
         Me.Cursor = Cursors.WaitCursor

@@ -1,5 +1,18 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmPOBudgets
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1322,4 +1335,37 @@ Partial Class frmPOBudgets
 
     End Sub
 
+    Friend WithEvents RibbonControl1 As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents ApplicationMenu1 As DevExpress.XtraBars.Ribbon.ApplicationMenu
+    Friend WithEvents rbRemoveCategory As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbClose As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SmallImages As System.Windows.Forms.ImageList
+    Friend WithEvents rbGetActuals As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbRefreshBudget As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbAddCategory As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbReportCurrent As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbReportAll As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbRecalulateTotals As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents LargeImages As System.Windows.Forms.ImageList
+    Friend WithEvents rgExit As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents rgCategories As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rgCurrentBudget As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rgReports As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rpExit As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonStatusBar1 As DevExpress.XtraBars.Ribbon.RibbonStatusBar
+    Friend WithEvents EvvaRixDataSet As ElleRia.EvvaRixDataSet
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents taBudgets As ElleRia.EvvaRixDataSetTableAdapters.BudgetsTableAdapter
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents gcBudget As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
 End Class

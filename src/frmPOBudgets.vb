@@ -52,7 +52,7 @@ Partial Public Class frmPOBudgets
     Friend WithEvents rbSaveChanges As DevExpress.XtraBars.BarButtonItem
 
     '===========================================================================================================================================
-    Private Sub frmPOBudgets_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmPOBudgets_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim SelYear As Integer
 
@@ -72,7 +72,7 @@ Partial Public Class frmPOBudgets
 
     End Sub
     '===========================================================================================================================================
-    Private Sub rbAddCategory_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbAddCategory_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbAddCategory.ItemClick
 
         Dim dRow As DataRowView
         '-----------------------------------------------------------------------------------------------------------------------------------
@@ -104,7 +104,7 @@ Partial Public Class frmPOBudgets
 
     End Sub
     '===========================================================================================================================================
-    Private Sub rbClose_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbClose_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbClose.ItemClick
         Dim Msg1 As DialogResult
         '-----------------------------------------------------------------------------------------------------------------------------------
         Msg1 = MessageBox.Show("Do you want to save any recent changes before exiting?", "Exit Budgets", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
@@ -142,7 +142,7 @@ Partial Public Class frmPOBudgets
 
     End Function
     '===========================================================================================================================================
-    Private Sub rbRemoveCategory_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbRemoveCategory_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbRemoveCategory.ItemClick
 
         Dim BName As String
         Dim dBudgets As DataRowView
@@ -176,14 +176,14 @@ Partial Public Class frmPOBudgets
 
     End Sub
     '===========================================================================================================================================
-    Private Sub bsBudgets_CurrentChanged(sender As Object, e As System.EventArgs)
+    Private Sub bsBudgets_CurrentChanged(sender As Object, e As System.EventArgs) Handles bsBudgets.CurrentChanged
 
         ' The figures are recalculated each time a different budget row becomes current.
         Call CalculateBudget()
 
     End Sub
     '===========================================================================================================================================
-    Private Sub bsBudgets_PositionChanged(sender As Object, e As System.EventArgs)
+    Private Sub bsBudgets_PositionChanged(sender As Object, e As System.EventArgs) Handles bsBudgets.PositionChanged
         Dim dBudgets As DataRowView
 
         ' An empty list has no current row to read, so the label is left as it is.

@@ -141,6 +141,10 @@ Public Class frmPrintEnvelope
         PrintEnvelope()
     End Sub
 
+    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+        PrintEnvelope(False)
+    End Sub
+
     Private Sub frmPrintEnvelope_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Set the default return address
         Dim myReturnAddress As String = CompanyInformation(False, False, True)

@@ -8,7 +8,7 @@ Module modPurchasing
 
 
     '-This EXE must be launched with a command line argument
-    Public ModuleNo As Object  '- Changed from sstModules.clsModules.ModuleNo to preset the module. This var sets for each mod.
+    Public ModuleNo As Object = sstModules.clsModules.ModuleNo.mod_Purchase '- Changed from sstModules.clsModules.ModuleNo to preset the module. This var sets for each mod.
     Public strUserGuid As String
     Public UserModRights As String 'Holds extended rights from SQL server
 
@@ -85,22 +85,26 @@ Module modPurchasing
     Private Sub AssignModuleRights()
 
         Dim bl As String = UserModRights
-        If Mid(bl, 1, 1) = "0" Then Rt_Admin = False
+        Rt_Admin = (Mid(bl, 1, 1) = "1")
         If Rt_Admin = False Then
-            If Mid(bl, 4, 1) = "0" Then Rt_Edit = False
-            If Mid(bl, 5, 1) = "0" Then Rt_New = False
-            If Mid(bl, 6, 1) = "0" Then Rt_Delete = False
-            If Mid(bl, 7, 1) = "0" Then Rt_Print = False
-            If Mid(bl, 8, 1) = "0" Then Rt_Reports = False
-            If Mid(bl, 9, 1) = "0" Then Rt_Grid = False
-            If Mid(bl, 10, 1) = "0" Then Rt_Setup = False
-            If Mid(bl, 11, 1) = "0" Then Rt_Status = False
-            If Mid(bl, 12, 1) = "0" Then Rt_User = False
-            If Mid(bl, 13, 1) = "0" Then Rt_Budget = False
-            If Mid(bl, 14, 1) = "0" Then Rt_Approve = False
-            If Mid(bl, 15, 1) = "0" Then Rt_Receive = False
-            If Mid(bl, 16, 1) = "0" Then Rt_Docs = False
-            If Mid(bl, 17, 1) = "0" Then Rt_Mail = False
+            Rt_Edit = (Mid(bl, 4, 1) = "1")
+            Rt_New = (Mid(bl, 5, 1) = "1")
+            Rt_Delete = (Mid(bl, 6, 1) = "1")
+            Rt_Print = (Mid(bl, 7, 1) = "1")
+            Rt_Reports = (Mid(bl, 8, 1) = "1")
+            Rt_Grid = (Mid(bl, 9, 1) = "1")
+            Rt_Setup = (Mid(bl, 10, 1) = "1")
+            Rt_Status = (Mid(bl, 11, 1) = "1")
+            Rt_User = (Mid(bl, 12, 1) = "1")
+            Rt_Budget = (Mid(bl, 13, 1) = "1")
+            Rt_Approve = (Mid(bl, 14, 1) = "1")
+            Rt_Receive = (Mid(bl, 15, 1) = "1")
+            Rt_Docs = (Mid(bl, 16, 1) = "1")
+            Rt_Mail = (Mid(bl, 17, 1) = "1")
+        Else
+            Rt_Edit = True : Rt_New = True : Rt_Delete = True : Rt_Print = True : Rt_Reports = True
+            Rt_Grid = True : Rt_Setup = True : Rt_Status = True : Rt_User = True : Rt_Budget = True
+            Rt_Approve = True : Rt_Receive = True : Rt_Docs = True : Rt_Mail = True
         End If
         If Rt_Edit = False Then
             Rt_New = False
