@@ -1,0 +1,876 @@
+' Stand-in for DevExpress.XtraEditors (DevExpress WinForms) data editors: TextEdit, ButtonEdit, MemoEdit,
+' ComboBoxEdit, ImageComboBoxEdit, DateEdit, CalcEdit, SpinEdit, CheckEdit, RadioGroup. Each is a UserControl
+' around a System.Windows.Forms control; EditValue/Text/SelectedIndex/Checked raise their Changed events and
+' accept DBNull. Mono's BindingSource.EndEdit does not pull control values (as .NET does), so an editor writes
+' its bound values to the data source whenever its value differs from the source's.
+Imports System.ComponentModel
+Imports System.Windows.Forms
+Imports DevExpress.XtraEditors.Controls
+Imports DevExpress.XtraEditors.Repository
+
+Namespace DevExpress.XtraEditors
+
+    ' Member order (and so the numeric values) as in DevExpress.
+    Public Enum ImageLocation
+        [Default] = 0
+        TopCenter = 1
+        TopLeft = 2
+        TopRight = 3
+        MiddleCenter = 4
+        MiddleLeft = 5
+        MiddleRight = 6
+        BottomCenter = 7
+        BottomLeft = 8
+        BottomRight = 9
+    End Enum
+
+    ' Value helpers shared by the editors and the grid.
+    Friend NotInheritable Class EditValues
+        Public Shared Function IsEmpty(v As Object) As Boolean
+            Return v Is Nothing OrElse IsDBNull(v) OrElse (TypeOf v Is String AndAlso CStr(v) = "")
+        End Function
+
+        Public Shared Function SameValue(a As Object, b As Object) As Boolean
+            If IsEmpty(a) OrElse IsEmpty(b) Then Return IsEmpty(a) AndAlso IsEmpty(b)
+            If a.Equals(b) Then Return True
+            If Not TypeOf a Is String AndAlso Not TypeOf b Is String AndAlso IsNumeric(a) AndAlso IsNumeric(b) Then Return CDbl(a) = CDbl(b)
+            If TypeOf a Is Date OrElse TypeOf b Is Date Then
+                Dim da, db As Date
+                If Date.TryParse(a.ToString, da) AndAlso Date.TryParse(b.ToString, db) Then Return da = db
+            End If
+            Return String.Equals(DisplayText(a), DisplayText(b))
+        End Function
+
+        Public Shared Function DisplayText(v As Object) As String
+            If v Is Nothing OrElse IsDBNull(v) Then Return ""
+            If TypeOf v Is Date Then
+                Dim d As Date = CDate(v)
+                Return If(d.TimeOfDay = TimeSpan.Zero, d.ToShortDateString, d.ToString("g"))
+            End If
+            Return v.ToString
+        End Function
+
+        ' Writes the control's bound value to the current row when it differs from the row's value.
+        Public Shared Sub PushBindings(ctrl As Control)
+            For Each b As Binding In ctrl.DataBindings
+                Select Case b.PropertyName
+                    Case "Text", "EditValue", "SelectedIndex", "Checked"
+                    Case Else : Continue For
+                End Select
+                If b.DataSourceUpdateMode = DataSourceUpdateMode.Never Then Continue For
+                Try
+                    Dim bm As BindingManagerBase = b.BindingManagerBase
+                    If bm Is Nothing OrElse bm.Count = 0 OrElse bm.Position < 0 Then Continue For
+                    Dim cur As Object = bm.Current
+                    Dim pd As PropertyDescriptor = bm.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True)
+                    If pd Is Nothing OrElse pd.IsReadOnly Then Continue For
+                    Dim cv As Object = TypeDescriptor.GetProperties(ctrl)(b.PropertyName).GetValue(ctrl)
+                    If b.PropertyName = "SelectedIndex" AndAlso CInt(cv) < 0 Then cv = Nothing
+                    If SameValue(cv, pd.GetValue(cur)) Then Continue For
+                    If IsEmpty(cv) Then
+                        pd.SetValue(cur, If(pd.PropertyType Is GetType(String) AndAlso Not TypeOf cv Is DBNull AndAlso cv IsNot Nothing, CObj(""), DBNull.Value))
+                    Else
+                        b.WriteValue()
+                    End If
+                Catch ex As Exception
+                End Try
+            Next
+        End Sub
+    End Class
+
+    <DefaultBindingProperty("EditValue")>
+    Public MustInherit Class BaseEdit
+        Inherits UserControl
+
+        Protected mProps As RepositoryItem
+        Protected mValue As Object
+        Protected mShowing As Boolean
+        Private mTip As DevExpress.Utils.SuperToolTip
+        Private mToolTip As ToolTip
+        Public Event EditValueChanged As EventHandler
+        Public Property MenuManager As Object
+        Public Property StyleController As Object
+
+        Public Sub New()
+            mProps = CreateProperties()
+            AddHandler mProps.Changed, Sub(s, e) ApplyProperties()
+            MyBase.Size = New Size(100, 20)
+        End Sub
+
+        Protected MustOverride Function CreateProperties() As RepositoryItem
+        Protected Overridable Sub ApplyProperties()
+        End Sub
+        ' Shows mValue in the inner control.
+        Protected Overridable Sub ShowValue()
+        End Sub
+
+        <Bindable(True), Browsable(True)>
+        Public Overridable Property EditValue As Object
+            Get
+                Return mValue
+            End Get
+            Set(value As Object)
+                Dim changed As Boolean = Not EditValues.SameValue(mValue, value) OrElse (mValue Is Nothing) <> (value Is Nothing)
+                mValue = value
+                mShowing = True
+                Try
+                    ShowValue()
+                Finally
+                    mShowing = False
+                End Try
+                If changed Then OnEditValueChanged()
+            End Set
+        End Property
+
+        ' Called after the value changed, from code, a binding or the user.
+        Protected Overridable Sub OnEditValueChanged()
+            RaiseEvent EditValueChanged(Me, System.EventArgs.Empty)
+            EditValues.PushBindings(Me)
+        End Sub
+
+        ' The user changed the value in the inner control.
+        Protected Sub SetValueFromUser(v As Object)
+            If mShowing Then Return
+            Dim changed As Boolean = Not EditValues.SameValue(mValue, v)
+            mValue = v
+            If changed Then OnEditValueChanged()
+        End Sub
+
+        Public Property SuperTip As DevExpress.Utils.SuperToolTip
+            Get
+                Return mTip
+            End Get
+            Set(value As DevExpress.Utils.SuperToolTip)
+                mTip = value
+                If mToolTip Is Nothing Then mToolTip = New ToolTip
+                Dim s As String = If(value Is Nothing, "", value.ToString)
+                mToolTip.SetToolTip(Me, s)
+                For Each c As Control In Controls
+                    mToolTip.SetToolTip(c, s)
+                Next
+            End Set
+        End Property
+
+        ' Forwards the user's mouse/keyboard actions on the inner control to this editor.
+        Protected Sub Forward(c As Control)
+            AddHandler c.Click, Sub(s, e) OnClick(e)
+            AddHandler c.DoubleClick, Sub(s, e) OnDoubleClick(e)
+            AddHandler c.MouseClick, Sub(s, e) OnMouseClick(e)
+            AddHandler c.MouseDown, Sub(s, e) OnMouseDown(e)
+            AddHandler c.MouseUp, Sub(s, e) OnMouseUp(e)
+            AddHandler c.KeyDown, Sub(s, e) OnKeyDown(e)
+            AddHandler c.KeyPress, Sub(s, e) OnKeyPress(e)
+            AddHandler c.KeyUp, Sub(s, e) OnKeyUp(e)
+        End Sub
+
+        Protected Overridable ReadOnly Property FocusTarget As Control
+            Get
+                Return If(Controls.Count > 0, Controls(0), Nothing)
+            End Get
+        End Property
+
+        Protected Overrides Sub OnGotFocus(e As System.EventArgs)
+            MyBase.OnGotFocus(e)
+            Dim t As Control = FocusTarget
+            If t IsNot Nothing AndAlso t.CanFocus Then t.Focus()
+        End Sub
+
+        Protected Overrides Sub OnValidated(e As System.EventArgs)
+            MyBase.OnValidated(e)
+            EditValues.PushBindings(Me)
+        End Sub
+    End Class
+
+    Public Class TextEdit
+        Inherits BaseEdit
+        Protected WithEvents mBox As TextBox
+
+        Public Sub New()
+            mBox = New TextBox With {.Dock = DockStyle.Fill, .BorderStyle = BorderStyle.FixedSingle}
+            Controls.Add(mBox)
+            Forward(mBox)
+            ApplyProperties()
+        End Sub
+
+        Protected Overrides Function CreateProperties() As RepositoryItem
+            Return New RepositoryItemTextEdit
+        End Function
+
+        Public ReadOnly Property Properties As RepositoryItemTextEdit
+            Get
+                Return CType(mProps, RepositoryItemTextEdit)
+            End Get
+        End Property
+
+        Public Property UseOptimizedRendering As Boolean
+
+        <Bindable(True), Browsable(True)>
+        Public Overrides Property Text As String
+            Get
+                Return If(mBox Is Nothing, "", mBox.Text)
+            End Get
+            Set(value As String)
+                If mBox Is Nothing Then Return
+                EditValue = value
+            End Set
+        End Property
+
+        ' The text shown for a value.
+        Protected Overridable Function FormatValue(v As Object) As String
+            Dim p As RepositoryItemTextEdit = Properties
+            If p.DisplayFormat.FormatString <> "" Then Return p.DisplayFormat.Format(v)
+            Return EditValues.DisplayText(v)
+        End Function
+
+        ' The value for the text the user typed.
+        Protected Overridable Function ParseText(s As String) As Object
+            Return s
+        End Function
+
+        Protected Overrides Sub ShowValue()
+            If mBox IsNot Nothing Then mBox.Text = FormatValue(mValue)
+        End Sub
+
+        Protected Overridable ReadOnly Property TextEditable As Boolean
+            Get
+                Return Not mProps.ReadOnly
+            End Get
+        End Property
+
+        Protected Overrides Sub ApplyProperties()
+            If mBox Is Nothing Then Return
+            Dim p As RepositoryItemTextEdit = Properties
+            mBox.MaxLength = If(p.MaxLength > 0, p.MaxLength, 32767)
+            mBox.ReadOnly = Not TextEditable
+            If p.Appearance.TextOptions.HAlignment <> DevExpress.Utils.HorzAlignment.Default Then mBox.TextAlign = p.Appearance.TextOptions.ToHorizontalAlignment
+        End Sub
+
+        Private Sub mBox_TextChanged(sender As Object, e As System.EventArgs) Handles mBox.TextChanged
+            OnTextChanged(e)
+            If Not mShowing Then SetValueFromUser(ParseText(mBox.Text))
+        End Sub
+
+        Public Sub SelectAll()
+            mBox.SelectAll()
+        End Sub
+    End Class
+
+    Public Class MemoEdit
+        Inherits TextEdit
+        Public Sub New()
+            mBox.Multiline = True
+            mBox.AcceptsReturn = True
+            mBox.ScrollBars = ScrollBars.Vertical
+            mBox.WordWrap = True
+        End Sub
+        Protected Overrides Function CreateProperties() As RepositoryItem
+            Return New RepositoryItemMemoEdit
+        End Function
+        Public Shadows ReadOnly Property Properties As RepositoryItemMemoEdit
+            Get
+                Return CType(mProps, RepositoryItemMemoEdit)
+            End Get
+        End Property
+    End Class
+
+    Public Class ButtonEdit
+        Inherits TextEdit
+        Private mButtonCtls As New List(Of Button)
+        Private mShownButtons As New List(Of EditorButton)
+        Public Event ButtonClick As ButtonPressedEventHandler
+        Public Event ButtonPressed As ButtonPressedEventHandler
+
+        Protected Overrides Function CreateProperties() As RepositoryItem
+            Return New RepositoryItemButtonEdit
+        End Function
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemButtonEdit
+            Get
+                Return CType(mProps, RepositoryItemButtonEdit)
+            End Get
+        End Property
+
+        Protected Overrides ReadOnly Property TextEditable As Boolean
+            Get
+                Return MyBase.TextEditable AndAlso Properties.TextEditStyle = TextEditStyles.Standard
+            End Get
+        End Property
+
+        ' The buttons to show (SpinEdit shows its own pair).
+        Protected Overridable Function ButtonsToShow() As List(Of EditorButton)
+            Return Properties.Buttons.Where(Function(b) b.Visible).ToList
+        End Function
+
+        Public Sub New()
+            ApplyProperties()
+        End Sub
+
+        Protected Overrides Sub ApplyProperties()
+            MyBase.ApplyProperties()
+            If mBox Is Nothing OrElse mButtonCtls Is Nothing Then Return
+            Dim want As List(Of EditorButton) = ButtonsToShow()
+            If want.SequenceEqual(mShownButtons) Then
+                For i As Integer = 0 To want.Count - 1
+                    mButtonCtls(i).Enabled = want(i).Enabled
+                Next
+                Return
+            End If
+            For Each c As Button In mButtonCtls
+                Controls.Remove(c) : c.Dispose()
+            Next
+            mButtonCtls.Clear()
+            mShownButtons = want
+            For Each eb As EditorButton In want
+                Dim b As New Button With {.Text = eb.FaceText, .Dock = If(eb.IsLeft, DockStyle.Left, DockStyle.Right), .Width = If(eb.Width > 0, eb.Width, 20),
+                    .FlatStyle = FlatStyle.Flat, .TabStop = False, .Enabled = eb.Enabled, .Tag = eb, .Font = New Font("Arial", 7.0F), .Image = eb.Image}
+                b.FlatAppearance.BorderSize = 1
+                AddHandler b.Click, Sub(s, e) PerformClick(CType(CType(s, Button).Tag, EditorButton))
+                mButtonCtls.Add(b)
+                Controls.Add(b)
+            Next
+            mBox.BringToFront()
+        End Sub
+
+        ' Clicks an editor button as the user would.
+        Public Sub PerformClick(button As EditorButton)
+            If button Is Nothing OrElse Not button.Enabled Then Return
+            OnButtonClick(button)
+        End Sub
+
+        Protected Overridable Sub OnButtonClick(button As EditorButton)
+            Dim e As New ButtonPressedEventArgs(button)
+            RaiseEvent ButtonPressed(Me, e)
+            RaiseEvent ButtonClick(Me, e)
+        End Sub
+    End Class
+
+    ' Editors with a drop-down.
+    Public Class PopupBaseEdit
+        Inherits ButtonEdit
+        Protected mPopup As ToolStripDropDown
+        Public Event CloseUp As CloseUpEventHandler
+        Public Event QueryPopUp As CancelEventHandler
+
+        Protected Overrides Function CreateProperties() As RepositoryItem
+            Return New RepositoryItemPopupBase
+        End Function
+
+        Protected Overrides Sub OnButtonClick(button As EditorButton)
+            MyBase.OnButtonClick(button)
+            If button.Kind = ButtonPredefines.Combo OrElse button.Kind = ButtonPredefines.DropDown Then ShowPopup()
+        End Sub
+
+        Private Sub mBox_Click(sender As Object, e As System.EventArgs) Handles mBox.Click
+            If Not mProps.ReadOnly AndAlso Properties.TextEditStyle <> TextEditStyles.Standard Then ShowPopup()
+        End Sub
+
+        ' Builds the drop-down; Nothing if there is none.
+        Protected Overridable Function CreatePopup() As ToolStripDropDown
+            Return Nothing
+        End Function
+
+        Public ReadOnly Property IsPopupOpen As Boolean
+            Get
+                Return mPopup IsNot Nothing AndAlso mPopup.Visible
+            End Get
+        End Property
+
+        Public Sub ShowPopup()
+            If mProps.ReadOnly OrElse Not Enabled Then Return
+            Dim ce As New CancelEventArgs
+            RaiseEvent QueryPopUp(Me, ce)
+            If ce.Cancel Then Return
+            mPopup = CreatePopup()
+            If mPopup Is Nothing Then Return
+            AddHandler mPopup.Closed, Sub(s, e) RaiseCloseUp()
+            mPopup.Show(Me, New Point(0, Height))
+        End Sub
+
+        Public Sub ClosePopup()
+            If mPopup IsNot Nothing Then mPopup.Close()
+        End Sub
+
+        Protected Sub RaiseCloseUp()
+            RaiseEvent CloseUp(Me, New CloseUpEventArgs(EditValue))
+        End Sub
+    End Class
+
+    Public Class ComboBoxEdit
+        Inherits PopupBaseEdit
+        Private mLastIndex As Integer = -1
+        Public Event SelectedIndexChanged As EventHandler
+        Public Event SelectedValueChanged As EventHandler
+
+        Protected Overrides Function CreateProperties() As RepositoryItem
+            Return New RepositoryItemComboBox
+        End Function
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemComboBox
+            Get
+                Return CType(mProps, RepositoryItemComboBox)
+            End Get
+        End Property
+
+        Protected Overridable Function ItemCount() As Integer
+            Return Properties.Items.Count
+        End Function
+        Protected Overridable Function ItemValue(i As Integer) As Object
+            Return Properties.Items(i)
+        End Function
+        Protected Overridable Function ItemText(i As Integer) As String
+            Return EditValues.DisplayText(Properties.Items(i))
+        End Function
+        Protected Overridable Function ItemImage(i As Integer) As Image
+            Return Nothing
+        End Function
+
+        <Bindable(True), Browsable(True)>
+        Public Property SelectedIndex As Integer
+            Get
+                For i As Integer = 0 To ItemCount() - 1
+                    If EditValues.SameValue(ItemValue(i), mValue) Then Return i
+                Next
+                Return -1
+            End Get
+            Set(value As Integer)
+                If value < 0 OrElse value >= ItemCount() Then
+                    EditValue = Nothing
+                Else
+                    EditValue = ItemValue(value)
+                End If
+            End Set
+        End Property
+
+        Public Property SelectedItem As Object
+            Get
+                Dim i As Integer = SelectedIndex
+                Return If(i < 0, Nothing, ItemValue(i))
+            End Get
+            Set(value As Object)
+                EditValue = value
+            End Set
+        End Property
+
+        Protected Overrides Sub OnEditValueChanged()
+            Dim i As Integer = SelectedIndex
+            Dim changed As Boolean = i <> mLastIndex
+            mLastIndex = i
+            MyBase.OnEditValueChanged()
+            If changed Then
+                RaiseEvent SelectedIndexChanged(Me, System.EventArgs.Empty)
+                RaiseEvent SelectedValueChanged(Me, System.EventArgs.Empty)
+            End If
+        End Sub
+
+        Protected Overrides Function CreatePopup() As ToolStripDropDown
+            Dim m As New ContextMenuStrip
+            Dim cur As Integer = SelectedIndex
+            For i As Integer = 0 To ItemCount() - 1
+                Dim idx As Integer = i
+                Dim mi As New ToolStripMenuItem(ItemText(i), ItemImage(i), Sub(s, e) SelectedIndex = idx)
+                mi.Checked = (i = cur)
+                m.Items.Add(mi)
+            Next
+            If m.Items.Count = 0 Then m.Items.Add(New ToolStripMenuItem("") With {.Enabled = False})
+            m.MinimumSize = New Size(Width, 0)
+            Return m
+        End Function
+
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            MyBase.OnKeyDown(e)
+            If e.Alt AndAlso e.KeyCode = Keys.Down OrElse e.KeyCode = Keys.F4 Then ShowPopup() : e.Handled = True
+        End Sub
+    End Class
+
+    Public Class ImageComboBoxEdit
+        Inherits ComboBoxEdit
+
+        Protected Overrides Function CreateProperties() As RepositoryItem
+            Return New RepositoryItemImageComboBox
+        End Function
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemImageComboBox
+            Get
+                Return CType(mProps, RepositoryItemImageComboBox)
+            End Get
+        End Property
+
+        Protected Overrides ReadOnly Property TextEditable As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+        Protected Overrides Function ItemCount() As Integer
+            Return Properties.Items.Count
+        End Function
+        Protected Overrides Function ItemValue(i As Integer) As Object
+            Return Properties.Items(i).Value
+        End Function
+        Protected Overrides Function ItemText(i As Integer) As String
+            Return Properties.Items(i).ToString
+        End Function
+        Protected Overrides Function ItemImage(i As Integer) As Image
+            Return Properties.GetImage(Properties.Items(i).Value)
+        End Function
+        Protected Overrides Function FormatValue(v As Object) As String
+            Dim it As ImageComboBoxItem = Properties.Items.GetItem(v)
+            Return If(it Is Nothing, EditValues.DisplayText(v), it.ToString)
+        End Function
+        Protected Overrides Sub ApplyProperties()
+            MyBase.ApplyProperties()
+            If mBox IsNot Nothing Then mShowing = True : ShowValue() : mShowing = False
+        End Sub
+        Private Sub mBox_Click2(sender As Object, e As System.EventArgs) Handles mBox.Click
+            If Properties.TextEditStyle = TextEditStyles.Standard Then ShowPopup()
+        End Sub
+    End Class
+
+    Public Class DateEdit
+        Inherits PopupBaseEdit
+
+        Protected Overrides Function CreateProperties() As RepositoryItem
+            Return New RepositoryItemDateEdit
+        End Function
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemDateEdit
+            Get
+                Return CType(mProps, RepositoryItemDateEdit)
+            End Get
+        End Property
+
+        ' EditValue keeps what code or a binding put in (a String stays a String); a date the user picks or types is a Date.
+        Public Property DateTime As Date
+            Get
+                Dim d As Date
+                If TypeOf mValue Is Date Then Return CDate(mValue)
+                If Not EditValues.IsEmpty(mValue) AndAlso Date.TryParse(mValue.ToString, d) Then Return d
+                Return Date.MinValue
+            End Get
+            Set(value As Date)
+                EditValue = value
+            End Set
+        End Property
+
+        Protected Overrides Function FormatValue(v As Object) As String
+            Dim d As Date
+            If TypeOf v Is Date Then Return CDate(v).ToShortDateString
+            If Not EditValues.IsEmpty(v) AndAlso Date.TryParse(v.ToString, d) Then Return d.ToShortDateString
+            Return EditValues.DisplayText(v)
+        End Function
+
+        Protected Overrides Function ParseText(s As String) As Object
+            Return mValue   ' typed text is taken on leaving the box
+        End Function
+
+        Private Sub mBox_Leave(sender As Object, e As System.EventArgs) Handles mBox.Leave
+            If mBox.ReadOnly Then Return
+            Dim s As String = mBox.Text.Trim
+            Dim d As Date
+            If s = "" Then
+                If Not EditValues.IsEmpty(mValue) Then EditValue = Nothing
+            ElseIf Date.TryParse(s, d) Then
+                If Not EditValues.SameValue(d, mValue) Then EditValue = d
+            Else
+                mShowing = True : ShowValue() : mShowing = False
+            End If
+        End Sub
+
+        Protected Overrides Function CreatePopup() As ToolStripDropDown
+            Dim cal As New MonthCalendar With {.MaxSelectionCount = 1}
+            If DateTime <> Date.MinValue Then cal.SetDate(DateTime)
+            Dim dd As New ToolStripDropDown With {.Padding = Padding.Empty}
+            Dim host As New ToolStripControlHost(cal) With {.Margin = Padding.Empty, .Padding = Padding.Empty}
+            dd.Items.Add(host)
+            AddHandler cal.DateSelected, Sub(s, e)
+                                             EditValue = e.Start.Date
+                                             dd.Close()
+                                         End Sub
+            Return dd
+        End Function
+    End Class
+
+    ' Numeric editors: EditValue is a number (Decimal when typed), Value reads it as Decimal.
+    Public Class CalcEdit
+        Inherits PopupBaseEdit
+
+        Protected Overrides Function CreateProperties() As RepositoryItem
+            Return New RepositoryItemCalcEdit
+        End Function
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemCalcEdit
+            Get
+                Return CType(mProps, RepositoryItemCalcEdit)
+            End Get
+        End Property
+
+        Public Property Value As Decimal
+            Get
+                Return NumericValue(mValue)
+            End Get
+            Set(value As Decimal)
+                EditValue = value
+            End Set
+        End Property
+
+        Friend Shared Function NumericValue(v As Object) As Decimal
+            Dim d As Decimal
+            If EditValues.IsEmpty(v) Then Return 0D
+            If IsNumeric(v) AndAlso Decimal.TryParse(v.ToString, d) Then Return d
+            Try
+                Return Convert.ToDecimal(v)
+            Catch ex As Exception
+                Return 0D
+            End Try
+        End Function
+
+        Protected Overrides Function ParseText(s As String) As Object
+            Dim d As Decimal
+            If s.Trim = "" Then Return Nothing
+            If Decimal.TryParse(s, d) Then Return d
+            Return mValue
+        End Function
+
+        Protected Overrides Function CreatePopup() As ToolStripDropDown
+            ' A small calculator: the typed expression of + - * / is evaluated into the value.
+            Dim tb As New TextBox With {.Width = Math.Max(Width, 120), .Text = EditValues.DisplayText(mValue)}
+            Dim dd As New ToolStripDropDown With {.Padding = Padding.Empty}
+            dd.Items.Add(New ToolStripControlHost(tb))
+            AddHandler tb.KeyDown, Sub(s, e)
+                                       If e.KeyCode = Keys.Enter Then
+                                           Try
+                                               Dim r As Object = New DataTable().Compute(tb.Text, "")
+                                               EditValue = Convert.ToDecimal(r)
+                                           Catch ex As Exception
+                                           End Try
+                                           dd.Close() : e.Handled = True
+                                       ElseIf e.KeyCode = Keys.Escape Then
+                                           dd.Close()
+                                       End If
+                                   End Sub
+            AddHandler dd.Opened, Sub(s, e) tb.Focus()
+            Return dd
+        End Function
+    End Class
+
+    Public Class SpinEdit
+        Inherits ButtonEdit
+        Private ReadOnly mUp As New EditorButton(ButtonPredefines.SpinUp)
+        Private ReadOnly mDown As New EditorButton(ButtonPredefines.SpinDown)
+
+        Public Sub New()
+            mValue = 0D
+            ApplyProperties()
+            mShowing = True : ShowValue() : mShowing = False
+        End Sub
+
+        Protected Overrides Function CreateProperties() As RepositoryItem
+            Return New RepositoryItemSpinEdit
+        End Function
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemSpinEdit
+            Get
+                Return CType(mProps, RepositoryItemSpinEdit)
+            End Get
+        End Property
+
+        Public Property Value As Decimal
+            Get
+                Return CalcEdit.NumericValue(mValue)
+            End Get
+            Set(value As Decimal)
+                EditValue = value
+            End Set
+        End Property
+
+        Public Overrides Property EditValue As Object
+            Get
+                Return MyBase.EditValue
+            End Get
+            Set(value As Object)
+                If Not EditValues.IsEmpty(value) AndAlso IsNumeric(value) Then value = Limit(CalcEdit.NumericValue(value))
+                MyBase.EditValue = value
+            End Set
+        End Property
+
+        Private Function Limit(d As Decimal) As Decimal
+            Dim p As RepositoryItemSpinEdit = Properties
+            If Not p.IsFloatValue Then d = Math.Round(d)
+            If p.MaxValue > p.MinValue Then d = Math.Min(p.MaxValue, Math.Max(p.MinValue, d))
+            Return d
+        End Function
+
+        Protected Overrides Function ButtonsToShow() As List(Of EditorButton)
+            If mUp Is Nothing Then Return New List(Of EditorButton)
+            Return New List(Of EditorButton) From {mDown, mUp}
+        End Function
+
+        Protected Overrides Function ParseText(s As String) As Object
+            Dim d As Decimal
+            If Decimal.TryParse(s, d) Then Return Limit(d)
+            Return mValue
+        End Function
+
+        Protected Overrides Sub OnButtonClick(button As EditorButton)
+            MyBase.OnButtonClick(button)
+            If mProps.ReadOnly Then Return
+            If button Is mUp Then Value = Value + Properties.Increment
+            If button Is mDown Then Value = Value - Properties.Increment
+        End Sub
+
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            MyBase.OnKeyDown(e)
+            If e.KeyCode = Keys.Up Then OnButtonClick(mUp) : e.Handled = True
+            If e.KeyCode = Keys.Down Then OnButtonClick(mDown) : e.Handled = True
+        End Sub
+
+        Private Sub mBox_Leave(sender As Object, e As System.EventArgs) Handles mBox.Leave
+            mShowing = True : ShowValue() : mShowing = False
+        End Sub
+    End Class
+
+    Public Class CheckEdit
+        Inherits BaseEdit
+        Private WithEvents mCheck As CheckBox
+        Public Event CheckedChanged As EventHandler
+        Public Event CheckStateChanged As EventHandler
+
+        Public Sub New()
+            mCheck = New CheckBox With {.Dock = DockStyle.Fill, .AutoSize = False}
+            Controls.Add(mCheck)
+            Forward(mCheck)
+            mValue = False
+        End Sub
+
+        Protected Overrides Function CreateProperties() As RepositoryItem
+            Return New RepositoryItemCheckEdit
+        End Function
+
+        Public ReadOnly Property Properties As RepositoryItemCheckEdit
+            Get
+                Return CType(mProps, RepositoryItemCheckEdit)
+            End Get
+        End Property
+
+        <Bindable(True), Browsable(True)>
+        Public Property Checked As Boolean
+            Get
+                Return mCheck.Checked
+            End Get
+            Set(value As Boolean)
+                EditValue = value
+            End Set
+        End Property
+
+        Protected Overrides Sub ShowValue()
+            Dim b As Boolean = False
+            If TypeOf mValue Is Boolean Then
+                b = CBool(mValue)
+            ElseIf Not EditValues.IsEmpty(mValue) AndAlso IsNumeric(mValue) Then
+                b = CDbl(mValue) <> 0
+            End If
+            mCheck.Checked = b
+        End Sub
+
+        Protected Overrides Sub ApplyProperties()
+            If mCheck Is Nothing Then Return
+            mCheck.Text = Properties.Caption
+            mCheck.AutoCheck = Not mProps.ReadOnly
+        End Sub
+
+        Private Sub mCheck_CheckedChanged(sender As Object, e As System.EventArgs) Handles mCheck.CheckedChanged
+            If Not mShowing Then SetValueFromUser(mCheck.Checked)
+            RaiseEvent CheckedChanged(Me, e)
+            RaiseEvent CheckStateChanged(Me, e)
+        End Sub
+    End Class
+
+    Public Class RadioGroup
+        Inherits BaseEdit
+        Private mIndex As Integer = -1
+        Private mRadios As New List(Of RadioButton)
+        Public Event SelectedIndexChanged As EventHandler
+
+        Public Sub New()
+            BorderStyle = BorderStyle.FixedSingle
+        End Sub
+
+        Protected Overrides Function CreateProperties() As RepositoryItem
+            Return New RepositoryItemRadioGroup
+        End Function
+
+        Public ReadOnly Property Properties As RepositoryItemRadioGroup
+            Get
+                Return CType(mProps, RepositoryItemRadioGroup)
+            End Get
+        End Property
+
+        <Bindable(True), Browsable(True)>
+        Public Property SelectedIndex As Integer
+            Get
+                Return mIndex
+            End Get
+            Set(value As Integer)
+                If value < -1 OrElse value >= Properties.Items.Count Then value = -1
+                If value = mIndex Then Return
+                mIndex = value
+                mShowing = True
+                Try
+                    ShowValue()
+                Finally
+                    mShowing = False
+                End Try
+                mValue = If(value < 0, Nothing, Properties.Items(value).Value)
+                RaiseEvent SelectedIndexChanged(Me, System.EventArgs.Empty)
+                OnEditValueChanged()
+            End Set
+        End Property
+
+        Public Overrides Property EditValue As Object
+            Get
+                Return mValue
+            End Get
+            Set(value As Object)
+                For i As Integer = 0 To Properties.Items.Count - 1
+                    If Properties.Items(i).Value IsNot Nothing AndAlso EditValues.SameValue(Properties.Items(i).Value, value) Then SelectedIndex = i : Return
+                Next
+                If EditValues.IsEmpty(value) AndAlso Properties.Items.Any(Function(it) it.Value IsNot Nothing) Then SelectedIndex = -1
+            End Set
+        End Property
+
+        Protected Overrides Sub ApplyProperties()
+            For Each r As RadioButton In mRadios
+                Controls.Remove(r) : r.Dispose()
+            Next
+            mRadios.Clear()
+            For i As Integer = 0 To Properties.Items.Count - 1
+                Dim idx As Integer = i
+                Dim r As New RadioButton With {.Text = Properties.Items(i).Description, .AutoSize = False, .AutoCheck = Not mProps.ReadOnly}
+                AddHandler r.CheckedChanged, Sub(s, e)
+                                                 If Not mShowing AndAlso CType(s, RadioButton).Checked Then SelectedIndex = idx
+                                             End Sub
+                Forward(r)
+                mRadios.Add(r)
+                Controls.Add(r)
+            Next
+            If mIndex >= mRadios.Count Then mIndex = -1
+            mShowing = True : ShowValue() : mShowing = False
+            PerformLayout()
+        End Sub
+
+        Protected Overrides Sub ShowValue()
+            For i As Integer = 0 To mRadios.Count - 1
+                mRadios(i).Checked = (i = mIndex)
+            Next
+        End Sub
+
+        Protected Overrides Sub OnLayout(e As LayoutEventArgs)
+            MyBase.OnLayout(e)
+            If mRadios.Count = 0 Then Return
+            Dim w As Integer = Math.Max(1, (ClientSize.Width - 4) \ mRadios.Count)
+            For i As Integer = 0 To mRadios.Count - 1
+                mRadios(i).SetBounds(2 + i * w, 0, w, ClientSize.Height)
+            Next
+        End Sub
+    End Class
+
+End Namespace
