@@ -87,9 +87,11 @@ Module modReports
         Dim iRow As Integer = 1
         Dim Totals(nCols - 1) As Double, GroupTotals(nCols - 1) As Double
         Dim sGroup As String = Nothing, iGroupCount As Integer = 0
+        Dim iFirstSum As Integer = Math.Max(1, Cols.FindIndex(Function(x) x.Kind = "n" Or x.Kind = "c"))
         Dim AddTotals = Sub(sCaption As String, Sums As Double(), cBack As Color)
                             SetCell(t, iRow, 0, sCaption, True, cBack)
-                            For c As Integer = 1 To nCols - 1
+                            t.Cells(iRow, 0).SpanCols = iFirstSum
+                            For c As Integer = iFirstSum To nCols - 1
                                 Dim sVal As String = ""
                                 If Cols(c).Kind = "c" Then sVal = FormatCurrency(Sums(c), 2)
                                 If Cols(c).Kind = "n" Then sVal = FormatNumber(Sums(c), If(Sums(c) = Int(Sums(c)), 0, 2))
@@ -145,7 +147,7 @@ Module modReports
     Private Function PurchaseCols() As List(Of RptCol)
         Return New List(Of RptCol) From {
             New RptCol("PO No.", "0.95in", "t", Function(r) Txt(r, "PONum")),
-            New RptCol("Date", "0.8in", "d", Function(r) r("Date")),
+            New RptCol("Date", "0.9in", "d", Function(r) r("Date")),
             New RptCol("Type", "0.9in", "t", Function(r) If(Num(r, "DocType") = 0, "Requisition", "Purchase Order")),
             New RptCol("Vendor", "", "t", Function(r) VendorText(r)),
             New RptCol("Status", "1.05in", "t", Function(r) StatusText(r)),
@@ -194,11 +196,11 @@ Module modReports
             Dim Cols As New List(Of RptCol) From {
                 New RptCol("PO No.", "0.95in", "t", Function(r) Txt(ParentPO(r), "PONum")),
                 New RptCol("Vendor", "1.6in", "t", Function(r) VendorText(ParentPO(r))),
-                New RptCol("Ordered", "0.8in", "d", Function(r) ParentPO(r)("DateOrdered")),
+                New RptCol("Ordered", "0.9in", "d", Function(r) ParentPO(r)("DateOrdered")),
                 New RptCol("Description", "", "t", Function(r) If(Txt(r, "Description") <> "", Txt(r, "Description"), "(no items)")),
                 New RptCol("Qty Ordered", "0.8in", "n", Function(r) Num(r, "Qty")),
                 New RptCol("Qty Received", "0.8in", "n", Function(r) Num(r, "QtyReceived")),
-                New RptCol("Received", "0.8in", "d", Function(r) r("DateReceived")),
+                New RptCol("Received", "0.9in", "d", Function(r) r("DateReceived")),
                 New RptCol("Amount", "0.95in", "c", Function(r) Num(r, "Qty") * Num(r, "UnitPrice"))}
             Dim GroupOf As Func(Of DataRow, String) = Nothing
             Select Case GroupIndex
@@ -226,7 +228,7 @@ Module modReports
         Try
             Dim dt As DataTable = ReportTable(strSQL)
             Dim Cols As New List(Of RptCol) From {
-                New RptCol(If(DateCol = "Date", "Date", "Received"), "0.8in", "d", Function(r) r(DateCol)),
+                New RptCol(If(DateCol = "Date", "Date", "Received"), "0.9in", "d", Function(r) r(DateCol)),
                 New RptCol("PO No.", "0.95in", "t", Function(r) CachedName("P", r, "PO_ID")),
                 New RptCol("Part No.", "1.1in", "t", Function(r) Txt(r, "PartNo")),
                 New RptCol("Description", "", "t", Function(r) Txt(r, "Description")),
@@ -249,9 +251,9 @@ Module modReports
             Dim dt As DataTable = ReportTable(strSQL)
             Dim Cols As New List(Of RptCol) From {
                 New RptCol("PO No.", "0.95in", "t", Function(r) Txt(r, "PONum")),
-                New RptCol("Ordered", "0.8in", "d", Function(r) r("DateOrdered")),
-                New RptCol("Required", "0.8in", "d", Function(r) r("DateRequired")),
-                New RptCol("Days Open", "0.75in", "n", Function(r) If(DateText(r, "DateOrdered") = "", 0, DateDiff(DateInterval.Day, CDate(r("DateOrdered")), Today))),
+                New RptCol("Ordered", "0.9in", "d", Function(r) r("DateOrdered")),
+                New RptCol("Required", "0.9in", "d", Function(r) r("DateRequired")),
+                New RptCol("Days Open", "0.75in", "t", Function(r) If(DateText(r, "DateOrdered") = "", "", CStr(DateDiff(DateInterval.Day, CDate(r("DateOrdered")), Today)))),
                 New RptCol("Status", "1.05in", "t", Function(r) StatusText(r)),
                 New RptCol("Requested By", "", "t", Function(r) CachedName("E", r, "RequesterID")),
                 New RptCol("Total", "0.95in", "c", Function(r) Num(r, "CostTotal"))}
