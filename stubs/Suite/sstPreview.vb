@@ -58,10 +58,11 @@ Namespace SSTPreview
                     End Using
                 End If
                 AddHandler pd.PrintPage, Sub(s As Object, e As PrintPageEventArgs)
-                                             e.Graphics.PageUnit = GraphicsUnit.Pixel
-                                             e.Graphics.ScaleTransform(e.Graphics.DpiX / 72, e.Graphics.DpiY / 72)
-                                             e.Graphics.TranslateTransform(-e.PageSettings.HardMarginX * 0.72F, -e.PageSettings.HardMarginY * 0.72F)
-                                             pages(idx).Draw(e.Graphics)
+                                             ' The page goes to the printer as a 300 dpi picture, placed in hundredths of an inch.
+                                             Using bmp As Bitmap = PageBitmap(pages(idx), 300)
+                                             e.Graphics.PageUnit = GraphicsUnit.Display
+                                             e.Graphics.DrawImage(bmp, -e.PageSettings.HardMarginX, -e.PageSettings.HardMarginY, pages(idx).Width / 0.72F, pages(idx).Height / 0.72F)
+                                             End Using
                                              idx += 1
                                              e.HasMorePages = idx <= last
                                          End Sub
