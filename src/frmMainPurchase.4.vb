@@ -269,6 +269,7 @@ Partial Public Class frmMainPurchase
         ' Runs on every change of row, including the row added by AddNewRecord.
         RefreshInfo()
         ShowPurchaseRecord()
+        SendNewNotices(POGuid)
     End Sub
 
     Private Sub FilterAssoicated(ByVal RecUID As Guid)
