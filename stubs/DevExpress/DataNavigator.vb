@@ -132,7 +132,6 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             Buttons = New DataNavigatorButtons(Me)
-            Size = New Size(300, 24)
             For Each nb As NavigatorButton In Buttons.All
                 Dim b As New Button With {.Text = Faces(nb.ButtonType), .FlatStyle = FlatStyle.Flat, .Tag = nb, .Font = New Font("Arial", 7.5F, FontStyle.Bold), .TabStop = False}
                 AddHandler b.Click, Sub(s, e) ClickButton(CType(CType(s, Button).Tag, NavigatorButton))
@@ -141,6 +140,7 @@ Namespace DevExpress.XtraEditors
                 Controls.Add(b)
             Next
             Controls.Add(mText)
+            Size = New Size(300, 24)
         End Sub
 
         Public Property DataSource As Object
@@ -225,7 +225,14 @@ Namespace DevExpress.XtraEditors
                     Case NavigatorButtonType.NextPage : mManager.Position = Math.Min(Count - 1, Position + page)
                     Case NavigatorButtonType.Last : mManager.Position = Count - 1
                     Case NavigatorButtonType.Append
-                        If Source IsNot Nothing Then Source.AddNew() Else mManager.AddNew()
+                        ' Mono's BindingSource.AddNew leaves Position where it was; .NET moves to the new row.
+                        If Source IsNot Nothing Then
+                            Dim o As Object = Source.AddNew()
+                            Dim i As Integer = Source.IndexOf(o)
+                            If i >= 0 AndAlso Source.Position <> i Then Source.Position = i
+                        Else
+                            mManager.AddNew()
+                        End If
                     Case NavigatorButtonType.Remove
                         If Count > 0 Then
                             If Source IsNot Nothing Then Source.RemoveCurrent() Else mManager.RemoveAt(Position)
@@ -262,7 +269,7 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnLayout(e As LayoutEventArgs)
             MyBase.OnLayout(e)
-            If mCtls Is Nothing OrElse mText Is Nothing Then Return
+            If mCtls Is Nothing OrElse mText Is Nothing OrElse Buttons Is Nothing OrElse mCtls.Count < Buttons.All.Count Then Return
             Dim h As Integer = ClientSize.Height, w As Integer = Math.Max(20, h)
             Dim textW As Integer = If(TextLocation = NavigatorButtonsTextLocation.None, 0, Math.Min(140, Math.Max(0, ClientSize.Width - w * mCtls.Values.Where(Function(b) b.Visible).Count)))
             Dim x As Integer = If(TextLocation = NavigatorButtonsTextLocation.Begin, textW, 0)

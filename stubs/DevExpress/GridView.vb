@@ -402,7 +402,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             mFindVisible = False
             If mGrid IsNot Nothing Then
                 mGrid.FindPanel.Visible = False
-                If mGrid.FindBox.Text <> "" Then mGrid.FindBox.Text = "" Else RowsChanged()
+                mGrid.FindBox.Text = ""
+                RowsChanged()
             End If
         End Sub
 
@@ -709,6 +710,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler g.DataError, AddressOf Grid_DataError
             AddHandler g.CellPainting, AddressOf Grid_CellPainting
             AddHandler mGrid.FindBox.TextChanged, AddressOf FindTextChanged
+            AddHandler g.VisibleChanged, AddressOf Grid_Shown
+            AddHandler g.HandleCreated, AddressOf Grid_Shown
             AddHandler g.DragEnter, AddressOf Grid_DragEnter
             AddHandler mGrid.GroupPanel.DragEnter, AddressOf Grid_DragEnter
             AddHandler mGrid.GroupPanel.DragDrop, AddressOf GroupPanel_DragDrop
@@ -756,6 +759,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     If se IsNot Nothing AndAlso se.Handle >= 0 Then mSelected.Add(RowKey(List(se.Handle)))
                 Next
             End If
+        End Sub
+
+        ' The DataGridView makes its first line current when shown; focus the data source's row instead.
+        Private Sub Grid_Shown(sender As Object, e As System.EventArgs)
+            If Grid.IsHandleCreated Then Grid.BeginInvoke(New MethodInvoker(Sub() If mManager IsNot Nothing AndAlso mManager.Count > 0 Then FocusGridRow(mManager.Position)))
         End Sub
 
         Private Sub Grid_DirtyStateChanged(sender As Object, e As System.EventArgs)

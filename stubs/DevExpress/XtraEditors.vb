@@ -67,6 +67,9 @@ Namespace DevExpress.XtraEditors
                     Dim cv As Object = TypeDescriptor.GetProperties(ctrl)(b.PropertyName).GetValue(ctrl)
                     If b.PropertyName = "SelectedIndex" AndAlso CInt(cv) < 0 Then cv = Nothing
                     If SameValue(cv, pd.GetValue(cur)) Then Continue For
+                    ' Begin an edit as .NET's CurrencyManager does, so CancelEdit undoes it and EndEdit commits it.
+                    Dim drv As DataRowView = TryCast(cur, DataRowView)
+                    If drv IsNot Nothing AndAlso Not drv.IsEdit AndAlso Not drv.IsNew Then drv.BeginEdit()
                     If IsEmpty(cv) Then
                         pd.SetValue(cur, If(pd.PropertyType Is GetType(String) AndAlso Not TypeOf cv Is DBNull AndAlso cv IsNot Nothing, CObj(""), DBNull.Value))
                     Else
@@ -76,6 +79,72 @@ Namespace DevExpress.XtraEditors
                 End Try
             Next
         End Sub
+    End Class
+
+    ' Mono's Binding ignores formattingEnabled and cannot turn DBNull into an Integer, so "SelectedIndex"
+    ' is described to bindings as an Object property that takes DBNull as -1 (the CLR property stays Integer).
+    Friend Class NullableIndexProvider
+        Inherits TypeDescriptionProvider
+        Public Sub New()
+            MyBase.New(TypeDescriptor.GetProvider(GetType(Object)))
+        End Sub
+        Public Overrides Function GetTypeDescriptor(objectType As Type, instance As Object) As ICustomTypeDescriptor
+            Return New IndexDescriptor(MyBase.GetTypeDescriptor(objectType, instance))
+        End Function
+
+        Private Class IndexDescriptor
+            Inherits CustomTypeDescriptor
+            Public Sub New(parent As ICustomTypeDescriptor)
+                MyBase.New(parent)
+            End Sub
+            Public Overrides Function GetProperties() As PropertyDescriptorCollection
+                Return Wrap(MyBase.GetProperties())
+            End Function
+            Public Overrides Function GetProperties(attributes As Attribute()) As PropertyDescriptorCollection
+                Return Wrap(MyBase.GetProperties(attributes))
+            End Function
+            Private Shared Function Wrap(pds As PropertyDescriptorCollection) As PropertyDescriptorCollection
+                Return New PropertyDescriptorCollection(pds.Cast(Of PropertyDescriptor).Select(Function(p) If(p.Name = "SelectedIndex" AndAlso p.PropertyType Is GetType(Integer), New IndexProperty(p), p)).ToArray)
+            End Function
+        End Class
+
+        Private Class IndexProperty
+            Inherits PropertyDescriptor
+            Private ReadOnly mInner As PropertyDescriptor
+            Public Sub New(inner As PropertyDescriptor)
+                MyBase.New(inner)
+                mInner = inner
+            End Sub
+            Public Overrides ReadOnly Property ComponentType As Type
+                Get
+                    Return mInner.ComponentType
+                End Get
+            End Property
+            Public Overrides ReadOnly Property IsReadOnly As Boolean
+                Get
+                    Return False
+                End Get
+            End Property
+            Public Overrides ReadOnly Property PropertyType As Type
+                Get
+                    Return GetType(Object)
+                End Get
+            End Property
+            Public Overrides Function GetValue(component As Object) As Object
+                Return mInner.GetValue(component)
+            End Function
+            Public Overrides Sub SetValue(component As Object, value As Object)
+                mInner.SetValue(component, If(EditValues.IsEmpty(value), -1, CInt(value)))
+            End Sub
+            Public Overrides Function CanResetValue(component As Object) As Boolean
+                Return False
+            End Function
+            Public Overrides Sub ResetValue(component As Object)
+            End Sub
+            Public Overrides Function ShouldSerializeValue(component As Object) As Boolean
+                Return False
+            End Function
+        End Class
     End Class
 
     <DefaultBindingProperty("EditValue")>
@@ -395,6 +464,7 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
+    <TypeDescriptionProvider(GetType(NullableIndexProvider))>
     Public Class ComboBoxEdit
         Inherits PopupBaseEdit
         Private mLastIndex As Integer = -1
@@ -784,6 +854,7 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
+    <TypeDescriptionProvider(GetType(NullableIndexProvider))>
     Public Class RadioGroup
         Inherits BaseEdit
         Private mIndex As Integer = -1
@@ -865,7 +936,7 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnLayout(e As LayoutEventArgs)
             MyBase.OnLayout(e)
-            If mRadios.Count = 0 Then Return
+            If mRadios Is Nothing OrElse mRadios.Count = 0 Then Return
             Dim w As Integer = Math.Max(1, (ClientSize.Width - 4) \ mRadios.Count)
             For i As Integer = 0 To mRadios.Count - 1
                 mRadios(i).SetBounds(2 + i * w, 0, w, ClientSize.Height)

@@ -12,7 +12,24 @@ Namespace DevExpress.XtraEditors
         Private mLoc As ImageLocation = ImageLocation.Default
         Private mTip As DevExpress.Utils.SuperToolTip
         Private mToolTip As ToolTip
+        Private mImageIndex As Integer = -1
         Public Property StyleController As Object
+
+        ' Keeps the index even without an ImageList (Mono's Button then answers -1).
+        Public Shadows Property ImageIndex As Integer
+            Get
+                Return mImageIndex
+            End Get
+            Set(value As Integer)
+                mImageIndex = value
+                MyBase.ImageIndex = value
+            End Set
+        End Property
+
+        ' Clicks the button (Click, then the owner form's DialogResult) also when its form is not shown.
+        Public Shadows Sub PerformClick()
+            If Enabled Then OnClick(System.EventArgs.Empty)
+        End Sub
 
         Public Property ImageLocation As ImageLocation
             Get
