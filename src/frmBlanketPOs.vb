@@ -30,15 +30,16 @@ Public Class frmBlanketPOs
 
     Private Sub AddNewBlanket()
         Try
-            bsBlanket.AddNew()
-            Dim row As DataRowView = bsBlanket.Current
-            row("BlanketID") = Guid.NewGuid()
+            Dim NewID As Guid = Guid.NewGuid()
+            Dim row As DataRowView = bsBlanket.AddNew()
+            row("BlanketID") = NewID
             row("PONum") = ""
             row("DateOpen") = Today
             row("Status") = 0
             row("Amount") = 0
             row("Balance") = 0
-            bsBlanket.EndEdit()
+            row.EndEdit()
+            bsBlanket.Position = bsBlanket.Find("BlanketID", NewID)
             ' The new row is saved by the navigator's EndEdit button or by ordering against it.
             txtPONum.Focus()
         Catch ex As Exception

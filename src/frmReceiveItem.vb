@@ -11,8 +11,6 @@ Public Class frmReceiveItem
             Dim lLeft As Integer = CInt(Val(txtOrdered.Text) - Val(txtPreviouslyReceived.Text))
             If lLeft > 0 Then spinReceiving.EditValue = lLeft
         End If
-        ' The opener sets ImageIndex 2 on every line but the last of a receive-all run.
-        If btnAccept.ImageIndex = 2 Then btnAccept.Text = "Receive, Next"
         ckAverageCosts.Enabled = ckUpdateCosts.Enabled And ckUpdateCosts.Checked
         calNewCosts.Enabled = ckUpdateCosts.Enabled
     End Sub
