@@ -70,18 +70,10 @@ Namespace DevExpress.XtraBars.Docking
 
     Public Class DockPanelCollection
         Inherits Collection(Of DockPanel)
-        Private ReadOnly mOwner As DockManager
-        Friend Sub New(owner As DockManager)
-            mOwner = owner
-        End Sub
         Public Sub AddRange(panels As DockPanel())
             For Each p As DockPanel In panels
                 Add(p)
             Next
-        End Sub
-        Protected Overrides Sub InsertItem(index As Integer, item As DockPanel)
-            MyBase.InsertItem(index, item)
-            If mOwner.Form IsNot Nothing AndAlso item.Parent Is Nothing Then mOwner.Form.Controls.Add(item)
         End Sub
     End Class
 
@@ -91,12 +83,13 @@ Namespace DevExpress.XtraBars.Docking
         Implements ISupportInitialize
 
         Public Property Form As ContainerControl
+        ' The panels themselves are added to the form by its designer code.
         Public ReadOnly Property RootPanels As DockPanelCollection
         ' Type names DevExpress keeps above the panels; the panels here dock in the form's own order.
         Public ReadOnly Property TopZIndexControls As New System.Collections.Specialized.StringCollection
 
         Public Sub New()
-            RootPanels = New DockPanelCollection(Me)
+            RootPanels = New DockPanelCollection()
         End Sub
         Public Sub New(container As IContainer)
             Me.New()

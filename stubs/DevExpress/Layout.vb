@@ -164,8 +164,9 @@ Namespace DevExpress.XtraLayout
         Friend Sub ContextChanged()
             Dim ctx As BindingContext = BindingContext
             If mBindings IsNot Nothing AndAlso ctx IsNot Nothing Then
+                ' Re-adding a binding makes it attach to the context (Mono has no other way for a component).
                 For Each b As Binding In mBindings.Cast(Of Binding)().ToArray()
-                    If b.BindingManagerBase Is Nothing Then BindingContext.UpdateBinding(ctx, b)
+                    If b.BindingManagerBase Is Nothing Then mBindings.Remove(b) : mBindings.Add(b)
                 Next
             End If
         End Sub
@@ -430,6 +431,11 @@ Namespace DevExpress.XtraLayout
             MyBase.OnMouseDoubleClick(e)
             Dim hit As LayoutControlItem = mItems.OfType(Of LayoutControlItem)().LastOrDefault(Function(i) i.Shown AndAlso i.Bounds.Contains(e.Location))
             If hit IsNot Nothing Then hit.RaiseDoubleClick()
+        End Sub
+
+        Protected Overrides Sub OnHandleCreated(e As System.EventArgs)
+            MyBase.OnHandleCreated(e)
+            BindItems(mRoot)
         End Sub
 
         Protected Overrides Sub OnBindingContextChanged(e As System.EventArgs)
