@@ -134,6 +134,7 @@ Namespace SSTPreview
             Size = New Size(900, 760)
             StartPosition = FormStartPosition.CenterScreen
             Dim panel As New Panel With {.Dock = DockStyle.Fill, .AutoScroll = True, .BackColor = Color.DimGray}
+            AddHandler panel.Resize, Sub() If cboZoom.SelectedIndex = 0 Then ShowPage(pageNo)
             panel.Controls.Add(pic)
             Dim bar As New ToolStrip
             bar.Items.Add("Print...", Nothing, Sub() sstPreview.PrintPages(doc, True))
@@ -143,8 +144,8 @@ Namespace SSTPreview
             bar.Items.Add(lblPage)
             bar.Items.Add("Next >", Nothing, Sub() ShowPage(pageNo + 1))
             bar.Items.Add(New ToolStripSeparator)
-            cboZoom.Items.AddRange(New Object() {"50%", "75%", "100%", "150%", "200%"})
-            cboZoom.SelectedIndex = 2
+            cboZoom.Items.AddRange(New Object() {"Page width", "50%", "75%", "100%", "150%", "200%"})
+            cboZoom.SelectedIndex = 0
             AddHandler cboZoom.SelectedIndexChanged, Sub() ShowPage(pageNo)
             bar.Items.Add(cboZoom)
             bar.Items.Add(New ToolStripSeparator)
@@ -158,6 +159,7 @@ Namespace SSTPreview
             Dim pages As List(Of PreviewPage) = doc.Pages
             pageNo = Math.Max(0, Math.Min(pages.Count - 1, n))
             Dim zoom As Single = Val(cboZoom.Text) / 100
+            If zoom <= 0 Then zoom = Math.Max(0.25F, Math.Min(2.0F, (pic.Parent.ClientSize.Width - 40) / (pages(pageNo).Width * 96 / 72)))
             If pic.Image IsNot Nothing Then pic.Image.Dispose()
             pic.Image = sstPreview.PageBitmap(pages(pageNo), 96 * zoom)
             lblPage.Text = "Page " & (pageNo + 1) & " of " & pages.Count
