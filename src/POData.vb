@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.Configuration
 Imports System.Net.Configuration
 
-Module POData
+Public Module POData
     Public connMain As String = My.Settings.EvvaRixConnectionString '- Main (EvvaRix) database, set again by GetMCSet
 
     '- Loads the connection strings and the mail sender from the settings
