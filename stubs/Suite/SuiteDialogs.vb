@@ -24,7 +24,7 @@ Namespace SuiteDialogs
             Controls.Add(pnlButtons)
             AcceptButton = btnOK
             CancelButton = btnCancel
-            AddHandler btnOK.Click, Sub() If CanAccept() Then DialogResult = DialogResult.OK
+            AddHandler btnOK.Click, Sub() PressOK()
         End Sub
 
         Protected Overridable Function CanAccept() As Boolean
@@ -36,12 +36,13 @@ Namespace SuiteDialogs
             RaiseEvent DialogShown(Me)
         End Sub
 
+        ''' <summary>What the OK button does: closes with OK when the dialog can accept (a lookup needs a current row).</summary>
         Public Sub PressOK()
-            btnOK.PerformClick()
+            If CanAccept() Then DialogResult = DialogResult.OK
         End Sub
 
         Public Sub PressCancel()
-            btnCancel.PerformClick()
+            DialogResult = DialogResult.Cancel
         End Sub
 
         Public Function AddButton(ByVal caption As String, ByVal onClick As Action) As Button
@@ -64,10 +65,11 @@ Namespace SuiteDialogs
 
         Public Sub New(ByVal title As String, ByVal names() As String, ByVal values() As String)
             Text = title
-            Dim tbl As New TableLayoutPanel With {.Dock = DockStyle.Fill, .ColumnCount = 2, .AutoScroll = True}
+            Dim tbl As New TableLayoutPanel With {.Dock = DockStyle.Fill, .ColumnCount = 2, .RowCount = names.Length + 1, .AutoScroll = True}
             tbl.ColumnStyles.Add(New ColumnStyle(SizeType.Absolute, 120))
             tbl.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100))
             For i As Integer = 0 To names.Length - 1
+                tbl.RowStyles.Add(New RowStyle(SizeType.Absolute, 28))
                 tbl.Controls.Add(New Label With {.Text = names(i), .AutoSize = True, .Anchor = AnchorStyles.Left}, 0, i)
                 Dim t As New TextBox With {.Text = values(i), .Dock = DockStyle.Fill}
                 tbl.Controls.Add(t, 1, i)
@@ -114,7 +116,10 @@ Namespace SuiteDialogs
             AddHandler btnAdd.Click, Sub() EditRecord(True)
             AddHandler btnEdit.Click, Sub() EditRecord(False)
             AddHandler Grid.CellDoubleClick, Sub(s, e) If e.RowIndex >= 0 Then RowActivated()
-            AddHandler Grid.DataBindingComplete, Sub() If Grid.Columns.Contains(mKey) Then Grid.Columns(mKey).Visible = False
+            AddHandler Grid.DataBindingComplete, Sub()
+                                                     If Grid.Columns.Contains(mKey) Then Grid.Columns(mKey).Visible = False
+                                                     Grid.AutoResizeColumns()
+                                                 End Sub
             Controls.Add(Grid)
             Grid.BringToFront()
         End Sub
@@ -189,7 +194,7 @@ Namespace SuiteDialogs
             If Not isNew AndAlso row Is Nothing Then Exit Sub
             Dim vals(mCols.Length - 1) As String
             For i As Integer = 0 To mCols.Length - 1
-                vals(i) = If(row Is Nothing, "", row(mCols(i)).ToString)
+                vals(i) = If(row Is Nothing, "", Txt(row(mCols(i))))
             Next
             Using f As New RecordForm(If(isNew, "Add - ", "Edit - ") & Text, mCols, vals)
                 PrepareRecordForm(f)
@@ -227,7 +232,7 @@ Namespace SuiteDialogs
         Private Shared Function ToValue(ByVal t As Type, ByVal s As String) As Object
             If Trim(s) = "" Then Return DBNull.Value
             If t Is GetType(String) Then Return s
-            If t Is GetType(Boolean) OrElse t Is GetType(Date) Then Return Convert.ChangeType(s, t)
+            If t Is GetType(Boolean) OrElse t Is GetType(Date) Then Return Convert.ChangeType(s, t, Globalization.CultureInfo.InvariantCulture)
             Return Convert.ChangeType(Val(s), t)
         End Function
     End Class
@@ -249,7 +254,7 @@ Namespace SuiteDialogs
 
         Friend Function Txt(ByVal v As Object) As String
             If v Is Nothing OrElse IsDBNull(v) Then Return ""
-            Return Trim(v.ToString)
+            Return Convert.ToString(v, Globalization.CultureInfo.InvariantCulture)
         End Function
     End Module
 
