@@ -270,8 +270,10 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnLayout(e As LayoutEventArgs)
             MyBase.OnLayout(e)
             If mCtls Is Nothing OrElse mText Is Nothing OrElse Buttons Is Nothing OrElse mCtls.Count < Buttons.All.Count Then Return
-            Dim h As Integer = ClientSize.Height, w As Integer = Math.Max(20, h)
-            Dim textW As Integer = If(TextLocation = NavigatorButtonsTextLocation.None, 0, Math.Min(140, Math.Max(0, ClientSize.Width - w * mCtls.Values.Where(Function(b) b.Visible).Count)))
+            Dim n As Integer = Math.Max(1, mCtls.Values.Where(Function(b) b.Visible).Count)
+            Dim h As Integer = ClientSize.Height
+            Dim textW As Integer = If(TextLocation = NavigatorButtonsTextLocation.None, 0, Math.Min(110, ClientSize.Width \ 3))
+            Dim w As Integer = Math.Max(12, Math.Min(Math.Max(20, h), (ClientSize.Width - textW) \ n))
             Dim x As Integer = If(TextLocation = NavigatorButtonsTextLocation.Begin, textW, 0)
             For Each nb As NavigatorButton In Buttons.All
                 Dim b As Button = mCtls(nb)

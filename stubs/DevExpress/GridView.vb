@@ -583,6 +583,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     Next
                     fr.Tag = FilterRowTag
                     fr.DefaultCellStyle.BackColor = Color.LightYellow
+                    fr.DefaultCellStyle.SelectionBackColor = Color.LightYellow
+                    fr.DefaultCellStyle.SelectionForeColor = SystemColors.ControlText
                     fr.HeaderCell.Value = "?"
                     g.Rows.Add(fr)
                     fr.Frozen = True
