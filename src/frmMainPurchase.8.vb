@@ -463,6 +463,7 @@ L0:
         frmBatchReceive.LoadandConnect(cvMaster("UniqueID").ToString, cvMaster("PONum"))
         frmBatchReceive.ShowDialog()
         frmBatchReceive.Dispose()
+        RefreshPOItems()
 
     End Sub
 

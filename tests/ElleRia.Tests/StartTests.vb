@@ -1,4 +1,4 @@
-Imports ElleRia.My
+
 
 ''' <summary>J1: the module starts the way the suite starts it and shows the open purchase documents.</summary>
 Public Class StartTests
@@ -10,7 +10,7 @@ Public Class StartTests
 
         MainStartup()
         Assert.True(Rt_Admin And Rt_Edit And Rt_Mail)
-        Dim frm = MyProject.Forms.frmMainPurchase
+        Dim frm = ElleRia.My.MyProject.Forms.frmMainPurchase
         frm.Show()
         Application.DoEvents()
         Try

@@ -49,7 +49,7 @@ Public Class Ui
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.Visible AndAlso f.Modal AndAlso pending.Peek().Key(f) Then
                 Seen.Add(f.GetType().Name & ": " & f.Text)
-                pending.Dequeue().Value(f)
+                pending.Dequeue().Value.Invoke(f)
                 Exit For
             End If
         Next
