@@ -364,14 +364,15 @@ Namespace DevExpress.XtraLayout
             Return TextRenderer.MeasureText(ci.Text, Font).Width
         End Function
 
+        ' (While this control is hidden or disabled, a child's Visible/Enabled can't tell its own state; it is taken as set.)
         Private Sub SetState(c As Control, visible As Boolean, enabled As Boolean)
             If Not visible Then
-                If c.Visible Then c.Visible = False : mHidden.Add(c)
+                If Not mHidden.Contains(c) AndAlso (c.Visible OrElse Not Me.Visible) Then c.Visible = False : mHidden.Add(c)
             ElseIf mHidden.Remove(c) Then
                 c.Visible = True
             End If
             If Not enabled Then
-                If c.Enabled Then c.Enabled = False : mDisabled.Add(c)
+                If Not mDisabled.Contains(c) AndAlso (c.Enabled OrElse Not Me.Enabled) Then c.Enabled = False : mDisabled.Add(c)
             ElseIf mDisabled.Remove(c) Then
                 c.Enabled = True
             End If
