@@ -202,8 +202,7 @@ Namespace DevExpress.XtraGrid
         Public Sub ShowPrintPreview()
             Dim gv As GridView = TryCast(mView, GridView)
             If gv Is Nothing Then Return
-            Dim dlg As New PrintPreviewDialog With {.Document = New DevExpress.XtraPrinting.GridPrintDocument(gv), .Width = 900, .Height = 700, .Text = "Print Preview"}
-            dlg.StartPosition = FormStartPosition.CenterScreen
+            Dim dlg As New DevExpress.XtraPrinting.GridPrintPreviewForm(New DevExpress.XtraPrinting.GridPrintDocument(gv))
             dlg.Show(FindForm())
         End Sub
 

@@ -191,6 +191,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Function
 
         Private Sub ListChanged(sender As Object, e As ListChangedEventArgs)
+            ' A row added by AddNew gets the focus, which (as in .NET, unlike Mono's BindingSource) makes it current.
+            If e.ListChangedType = ListChangedType.ItemAdded AndAlso mManager IsNot Nothing AndAlso e.NewIndex >= 0 AndAlso e.NewIndex < mManager.Count Then
+                Dim drv As DataRowView = TryCast(mManager.List(e.NewIndex), DataRowView)
+                If drv IsNot Nothing AndAlso drv.IsNew AndAlso mManager.Position <> e.NewIndex Then mManager.Position = e.NewIndex
+            End If
             If e.ListChangedType = ListChangedType.ItemChanged AndAlso e.NewIndex >= 0 Then
                 RefreshRow(e.NewIndex)
             ElseIf e.ListChangedType = ListChangedType.PropertyDescriptorAdded OrElse e.ListChangedType = ListChangedType.PropertyDescriptorDeleted OrElse e.ListChangedType = ListChangedType.PropertyDescriptorChanged Then
@@ -1034,10 +1039,15 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
 End Namespace
 
+Namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
+    Public Class GridViewInfoPlaceholder
+    End Class
+End Namespace
+
 Namespace DevExpress.XtraPrinting
 
     ' Prints a grid view as it shows it: the visible columns' captions, then its lines (group lines included),
-    ' columns scaled to the page width, as many pages as needed.
+    ' columns scaled to the page width (landscape when wide), as many pages as needed.
     Public Class GridPrintDocument
         Inherits PrintDocument
         Private ReadOnly mView As DevExpress.XtraGrid.Views.Grid.GridView
@@ -1048,18 +1058,55 @@ Namespace DevExpress.XtraPrinting
         Public Sub New(view As DevExpress.XtraGrid.Views.Grid.GridView)
             mView = view
             DocumentName = If(view.Name <> "", view.Name, "Grid")
+            Reset()
         End Sub
 
-        Protected Overrides Sub OnBeginPrint(e As PrintEventArgs)
-            MyBase.OnBeginPrint(e)
+        Public ReadOnly Property Landscape As Boolean
+            Get
+                Return mCols.Sum(Function(c) c.Width) > 700
+            End Get
+        End Property
+
+        Friend Sub Reset()
             mCols = mView.VisibleColumns
             mNext = 0 : mPage = 0
         End Sub
 
+        Protected Overrides Sub OnBeginPrint(e As PrintEventArgs)
+            MyBase.OnBeginPrint(e)
+            Reset()
+        End Sub
+
+        Protected Overrides Sub OnQueryPageSettings(e As QueryPageSettingsEventArgs)
+            MyBase.OnQueryPageSettings(e)
+            e.PageSettings.Landscape = Landscape
+        End Sub
+
         Protected Overrides Sub OnPrintPage(e As PrintPageEventArgs)
             MyBase.OnPrintPage(e)
-            Dim g As Graphics = e.Graphics
-            Dim b As Rectangle = e.MarginBounds
+            e.HasMorePages = RenderPage(e.Graphics, e.MarginBounds)
+        End Sub
+
+        ' Pages drawn on bitmaps (letter size, 100 dpi, 1 inch margins), for the preview without a printer.
+        Public Function RenderPages() As List(Of Bitmap)
+            Reset()
+            Dim pages As New List(Of Bitmap)
+            Dim w As Integer = If(Landscape, 1100, 850), h As Integer = If(Landscape, 850, 1100)
+            Do
+                Dim bmp As New Bitmap(w, h)
+                Dim more As Boolean
+                Using g As Graphics = Graphics.FromImage(bmp)
+                    g.Clear(Color.White)
+                    more = RenderPage(g, New Rectangle(100, 100, w - 200, h - 200))
+                End Using
+                pages.Add(bmp)
+                If Not more Then Exit Do
+            Loop
+            Return pages
+        End Function
+
+        ' Draws the next page; True when more lines remain.
+        Friend Function RenderPage(g As Graphics, b As Rectangle) As Boolean
             Dim total As Integer = Math.Max(1, mCols.Sum(Function(c) c.Width))
             Dim scale As Single = Math.Min(1.0F, CSng(b.Width) / total)
             Using f As New Font("Arial", 8.0F * Math.Max(0.6F, scale)), fb As New Font("Arial", 8.0F * Math.Max(0.6F, scale), FontStyle.Bold)
@@ -1093,7 +1140,55 @@ Namespace DevExpress.XtraPrinting
                 End While
                 g.DrawString("Page " & mPage, f, Brushes.Black, b.Left, b.Bottom + 4)
             End Using
-            e.HasMorePages = mNext < mView.Entries.Count
+            Return mNext < mView.Entries.Count
+        End Function
+    End Class
+
+    ' The print preview window of a grid: its pages, page buttons, and Print (to the chosen printer).
+    Public Class GridPrintPreviewForm
+        Inherits Form
+        Private ReadOnly mDoc As GridPrintDocument
+        Private ReadOnly mBox As New PictureBox With {.SizeMode = PictureBoxSizeMode.AutoSize}
+        Private ReadOnly mLabel As New ToolStripLabel
+        Private mIndex As Integer
+        Public ReadOnly Property Pages As List(Of Bitmap)
+
+        Public Sub New(doc As GridPrintDocument)
+            mDoc = doc
+            Pages = doc.RenderPages()
+            Text = "Print Preview - " & doc.DocumentName
+            Size = New Size(1000, 760)
+            StartPosition = FormStartPosition.CenterScreen
+            Dim scroll As New Panel With {.Dock = DockStyle.Fill, .AutoScroll = True, .BackColor = SystemColors.AppWorkspace}
+            mBox.Location = New Point(10, 10)
+            scroll.Controls.Add(mBox)
+            Dim bar As New ToolStrip
+            bar.Items.Add("Print...", Nothing, Sub(s, e) PrintIt())
+            bar.Items.Add(New ToolStripSeparator)
+            bar.Items.Add("< Previous", Nothing, Sub(s, e) ShowPage(mIndex - 1))
+            bar.Items.Add(mLabel)
+            bar.Items.Add("Next >", Nothing, Sub(s, e) ShowPage(mIndex + 1))
+            bar.Items.Add(New ToolStripSeparator)
+            bar.Items.Add("Close", Nothing, Sub(s, e) Close())
+            Controls.Add(scroll)
+            Controls.Add(bar)
+            ShowPage(0)
+        End Sub
+
+        Public Sub ShowPage(index As Integer)
+            mIndex = Math.Max(0, Math.Min(Pages.Count - 1, index))
+            mBox.Image = Pages(mIndex)
+            mLabel.Text = "Page " & (mIndex + 1) & " of " & Pages.Count
+        End Sub
+
+        Public Sub PrintIt()
+            Try
+                Using dlg As New PrintDialog With {.Document = mDoc, .UseEXDialog = True}
+                    If dlg.ShowDialog(Me) = DialogResult.OK Then mDoc.Print()
+                End Using
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "Print", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
         End Sub
     End Class
 
