@@ -116,6 +116,7 @@ Namespace DevExpress.XtraEditors
         Private mSource As Object
         Private mMember As String = ""
         Private mManager As BindingManagerBase
+        Private mList As IBindingList
         Private ReadOnly mCtls As New Dictionary(Of NavigatorButton, Button)
         Private ReadOnly mText As New Label With {.AutoSize = False, .TextAlign = ContentAlignment.MiddleCenter}
         Private mTip As New ToolTip
@@ -173,7 +174,9 @@ Namespace DevExpress.XtraEditors
                 RemoveHandler mManager.CurrentChanged, AddressOf ManagerChanged
                 RemoveHandler mManager.CurrentItemChanged, AddressOf ManagerChanged
             End If
+            If mList IsNot Nothing Then RemoveHandler mList.ListChanged, AddressOf ListChanged
             mManager = Nothing
+            mList = Nothing
             If mSource IsNot Nothing Then
                 If Source IsNot Nothing AndAlso mMember = "" Then
                     mManager = Source.CurrencyManager
@@ -183,7 +186,14 @@ Namespace DevExpress.XtraEditors
                 AddHandler mManager.PositionChanged, AddressOf ManagerChanged
                 AddHandler mManager.CurrentChanged, AddressOf ManagerChanged
                 AddHandler mManager.CurrentItemChanged, AddressOf ManagerChanged
+                mList = TryCast(TryCast(mManager, CurrencyManager)?.List, IBindingList)
+                If mList IsNot Nothing Then AddHandler mList.ListChanged, AddressOf ListChanged
             End If
+            UpdateButtons()
+        End Sub
+
+        Private Sub ListChanged(sender As Object, e As ListChangedEventArgs)
+            EditValues.FollowNewRow(mManager, e)
             UpdateButtons()
         End Sub
 

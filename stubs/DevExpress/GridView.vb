@@ -191,11 +191,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Function
 
         Private Sub ListChanged(sender As Object, e As ListChangedEventArgs)
-            ' A row added by AddNew gets the focus, which (as in .NET, unlike Mono's BindingSource) makes it current.
-            If e.ListChangedType = ListChangedType.ItemAdded AndAlso mManager IsNot Nothing AndAlso e.NewIndex >= 0 AndAlso e.NewIndex < mManager.Count Then
-                Dim drv As DataRowView = TryCast(mManager.List(e.NewIndex), DataRowView)
-                If drv IsNot Nothing AndAlso drv.IsNew AndAlso mManager.Position <> e.NewIndex Then mManager.Position = e.NewIndex
-            End If
+            ' A row added by AddNew gets the focus, which makes it current.
+            EditValues.FollowNewRow(mManager, e)
             If e.ListChangedType = ListChangedType.ItemChanged AndAlso e.NewIndex >= 0 Then
                 RefreshRow(e.NewIndex)
             ElseIf e.ListChangedType = ListChangedType.PropertyDescriptorAdded OrElse e.ListChangedType = ListChangedType.PropertyDescriptorDeleted OrElse e.ListChangedType = ListChangedType.PropertyDescriptorChanged Then

@@ -50,6 +50,14 @@ Namespace DevExpress.XtraEditors
             Return v.ToString
         End Function
 
+        ' A row added by AddNew becomes current, as .NET's BindingSource does (Mono's leaves Position where it was).
+        Public Shared Sub FollowNewRow(m As BindingManagerBase, e As ListChangedEventArgs)
+            If m Is Nothing OrElse e.ListChangedType <> ListChangedType.ItemAdded OrElse e.NewIndex < 0 OrElse e.NewIndex >= m.Count Then Return
+            Dim cm As CurrencyManager = TryCast(m, CurrencyManager)
+            Dim drv As DataRowView = If(cm Is Nothing, Nothing, TryCast(cm.List(e.NewIndex), DataRowView))
+            If drv IsNot Nothing AndAlso drv.IsNew AndAlso m.Position <> e.NewIndex Then m.Position = e.NewIndex
+        End Sub
+
         ' Writes the control's bound value to the current row when it differs from the row's value.
         Public Shared Sub PushBindings(ctrl As Control)
             For Each b As Binding In ctrl.DataBindings
