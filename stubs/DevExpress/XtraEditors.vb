@@ -78,11 +78,18 @@ Namespace DevExpress.XtraEditors
                     ' Begin an edit as .NET's CurrencyManager does, so CancelEdit undoes it and EndEdit commits it.
                     Dim drv As DataRowView = TryCast(cur, DataRowView)
                     If drv IsNot Nothing AndAlso Not drv.IsEdit AndAlso Not drv.IsNew Then drv.BeginEdit()
+                    ' Written here rather than by Binding.WriteValue, which Mono skips for controls without a handle.
+                    Dim t As Type = If(Nullable.GetUnderlyingType(pd.PropertyType), pd.PropertyType)
                     If IsEmpty(cv) Then
-                        pd.SetValue(cur, If(pd.PropertyType Is GetType(String) AndAlso Not TypeOf cv Is DBNull AndAlso cv IsNot Nothing, CObj(""), DBNull.Value))
-                    Else
-                        b.WriteValue()
+                        cv = If(t Is GetType(String) AndAlso TypeOf cv Is String, CObj(""), DBNull.Value)
+                    ElseIf Not t.IsInstanceOfType(cv) Then
+                        If TypeOf cv Is String Then
+                            cv = TypeDescriptor.GetConverter(t).ConvertFromString(Nothing, Globalization.CultureInfo.CurrentCulture, CStr(cv))
+                        Else
+                            cv = Convert.ChangeType(cv, t, Globalization.CultureInfo.CurrentCulture)
+                        End If
                     End If
+                    pd.SetValue(cur, cv)
                 Catch ex As Exception
                 End Try
             Next
