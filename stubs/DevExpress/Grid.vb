@@ -91,7 +91,6 @@ Namespace DevExpress.XtraGrid
         Public ReadOnly Property RepositoryItems As New RepositoryItemCollection
         Public Property MenuManager As Object
         Public Event EditorKeyPress As KeyPressEventHandler
-        Public Event DataSourceChanged As EventHandler
 
         Public Sub New()
             Grid.Dock = DockStyle.Fill
@@ -136,7 +135,6 @@ Namespace DevExpress.XtraGrid
             Set(value As Object)
                 mSource = value
                 DataChanged()
-                RaiseEvent DataSourceChanged(Me, System.EventArgs.Empty)
             End Set
         End Property
 
@@ -159,12 +157,6 @@ Namespace DevExpress.XtraGrid
                 If value IsNot Nothing Then value.GridControl = Me
                 DataChanged()
             End Set
-        End Property
-
-        Public ReadOnly Property DefaultView As BaseView
-            Get
-                Return mView
-            End Get
         End Property
 
         Private Sub DataChanged()
@@ -366,14 +358,6 @@ Namespace DevExpress.XtraGrid.Columns
         End Property
         Public Function ColumnByFieldName(fieldName As String) As GridColumn
             Return Me.FirstOrDefault(Function(c) String.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase))
-        End Function
-        Public Function ColumnByName(name As String) As GridColumn
-            Return Me.FirstOrDefault(Function(c) c.Name = name)
-        End Function
-        Public Function AddField(fieldName As String) As GridColumn
-            Dim c As New GridColumn With {.FieldName = fieldName}
-            Add(c)
-            Return c
         End Function
     End Class
 

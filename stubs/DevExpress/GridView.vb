@@ -430,14 +430,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             RowsChanged()
         End Sub
 
-        Public Sub ClearGrouping()
-            GroupedColumns.Clear() : RowsChanged()
-        End Sub
-
-        Public Sub ClearSorting()
-            SortInfo.Clear()
-        End Sub
-
         Public Sub SetAutoFilterValue(col As GridColumn, text As String)
             If String.IsNullOrEmpty(text) Then mFilters.Remove(col) Else mFilters(col) = text
             RowsChanged()
@@ -687,7 +679,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             p.SuspendLayout()
             p.Controls.Clear()
             If GroupedColumns.Count = 0 Then
-                p.Controls.Add(New Label With {.Text = "Drag a column header here to group by that column (or right-click a header)", .AutoSize = True, .ForeColor = Color.White, .Margin = New Padding(3, 5, 3, 3)})
+                p.Controls.Add(New Label With {.Text = "Right-click a column header to group by that column", .AutoSize = True, .ForeColor = Color.White, .Margin = New Padding(3, 5, 3, 3)})
             End If
             For Each c As GridColumn In GroupedColumns
                 Dim col As GridColumn = c
@@ -716,10 +708,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler mGrid.FindBox.TextChanged, AddressOf FindTextChanged
             AddHandler g.VisibleChanged, AddressOf Grid_Shown
             AddHandler g.HandleCreated, AddressOf Grid_Shown
-            AddHandler g.DragEnter, AddressOf Grid_DragEnter
-            AddHandler mGrid.GroupPanel.DragEnter, AddressOf Grid_DragEnter
-            AddHandler mGrid.GroupPanel.DragDrop, AddressOf GroupPanel_DragDrop
-            mGrid.GroupPanel.AllowDrop = True
         End Sub
 
         Private Sub Unhook()
@@ -964,15 +952,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 If si.Column IsNot col AndAlso Not GroupedColumns.Contains(si.Column) Then SortInfo.Remove(si)
             Next
             col.SortOrder = order
-        End Sub
-
-        Private Sub Grid_DragEnter(sender As Object, e As DragEventArgs)
-            e.Effect = If(e.Data.GetDataPresent(GetType(GridColumn)), DragDropEffects.Move, DragDropEffects.None)
-        End Sub
-
-        Private Sub GroupPanel_DragDrop(sender As Object, e As DragEventArgs)
-            Dim col As GridColumn = TryCast(e.Data.GetData(GetType(GridColumn)), GridColumn)
-            If col IsNot Nothing AndAlso OptionsCustomization.AllowGroup Then SetGroup(col, GroupedColumns.Count)
         End Sub
 
         Private Sub FindTextChanged(sender As Object, e As System.EventArgs)

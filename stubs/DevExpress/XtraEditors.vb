@@ -460,13 +460,14 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Public Sub ShowPopup()
-            If mProps.ReadOnly OrElse Not Enabled Then Return
+            If mProps.ReadOnly OrElse Not Enabled OrElse IsPopupOpen Then Return
             Dim ce As New CancelEventArgs
             RaiseEvent QueryPopUp(Me, ce)
             If ce.Cancel Then Return
             mPopup = CreatePopup()
             If mPopup Is Nothing Then Return
-            AddHandler mPopup.Closed, Sub(s, e) RaiseCloseUp()
+            ' CloseUp comes after the pick is applied, whatever order the menu raises Click and Closed in.
+            AddHandler mPopup.Closed, Sub(s, e) If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf RaiseCloseUp)) Else RaiseCloseUp()
             mPopup.Show(Me, New Point(0, Height))
         End Sub
 
