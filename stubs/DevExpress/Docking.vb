@@ -266,6 +266,7 @@ Namespace DevExpress.XtraNavBar
         Implements ISupportInitialize
 
         Private mInit As Integer
+        Private mPosted As Boolean
         Public ReadOnly Property Groups As NavBarGroupCollection
         Public ReadOnly Property Items As NavItemCollection
         Public ReadOnly Property OptionsNavPane As New NavPaneOptions
@@ -279,8 +280,19 @@ Namespace DevExpress.XtraNavBar
             AutoScroll = True
         End Sub
 
+        ' Rebuilt after the current event when shown (a click on a link may be what changed it).
         Friend Sub Rebuild()
-            If mInit > 0 Then Return
+            If mInit > 0 OrElse mPosted Then Return
+            If IsHandleCreated Then
+                mPosted = True
+                BeginInvoke(New MethodInvoker(AddressOf RebuildNow))
+            Else
+                RebuildNow()
+            End If
+        End Sub
+
+        Private Sub RebuildNow()
+            mPosted = False
             SuspendLayout()
             For Each c As Control In Controls.Cast(Of Control)().ToArray()
                 c.Dispose()

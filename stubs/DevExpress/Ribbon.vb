@@ -165,6 +165,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Private mSelected As RibbonPage
         Private mInit As Integer
         Private mAppMenu As ApplicationMenu
+        Private mPosted As Boolean
 
         Public ReadOnly Property Items As RibbonBarItems
         Public ReadOnly Property Pages As RibbonPageCollection
@@ -218,8 +219,11 @@ Namespace DevExpress.XtraBars.Ribbon
             End Set
         End Property
 
+        ' Rebuilt after the current event (a click on a strip item may be what hid or switched the page).
         Friend Sub StructureChanged()
-            If mInit = 0 AndAlso IsHandleCreated Then Rebuild()
+            If mInit > 0 OrElse Not IsHandleCreated OrElse mPosted Then Return
+            mPosted = True
+            BeginInvoke(New MethodInvoker(AddressOf Rebuild))
         End Sub
 
         Protected Overrides Sub OnHandleCreated(e As System.EventArgs)
@@ -228,6 +232,7 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
 
         Private Sub Rebuild()
+            mPosted = False
             BarItem.ReleaseViews(mTop.Items)
             mTop.SuspendLayout()
             If mAppMenu IsNot Nothing Then
