@@ -8,11 +8,8 @@ Public Class StartTests
         Db.Exec(Db.Buy, "INSERT INTO Purchase (UniqueID, PONum, Status, DocType, Date) VALUES (@p0, 'START-1', 0, 1, @p1)", Guid.NewGuid(), Date.Today)
         Db.Exec(Db.Buy, "INSERT INTO Purchase (UniqueID, PONum, Status, DocType, Date) VALUES (@p0, 'START-2', 3, 1, @p1)", Guid.NewGuid(), Date.Today)
 
-        MainStartup()
+        Dim frm = OpenMain()
         Assert.True(Rt_Admin And Rt_Edit And Rt_Mail)
-        Dim frm = ElleRia.My.MyProject.Forms.frmMainPurchase
-        frm.Show()
-        Application.DoEvents()
         Try
             Assert.Equal(1, CInt(Db.Scalar(Db.Buy, "SELECT COUNT(*) FROM POSetup")))
             Dim open = CInt(Db.Scalar(Db.Buy, "SELECT COUNT(*) FROM Purchase WHERE Status < 3 OR Status IS NULL"))
