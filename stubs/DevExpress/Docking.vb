@@ -249,6 +249,12 @@ Namespace DevExpress.XtraNavBar
                 Add(i)
             Next
         End Sub
+        ''' <summary>The item with this Name (Nothing if none).</summary>
+        Default Public Overloads ReadOnly Property Item(name As String) As NavBarItem
+            Get
+                Return Me.FirstOrDefault(Function(i) String.Equals(i.Name, name, StringComparison.OrdinalIgnoreCase))
+            End Get
+        End Property
         Protected Overrides Sub InsertItem(index As Integer, item As NavBarItem)
             MyBase.InsertItem(index, item)
             item.NavBar = mOwner
