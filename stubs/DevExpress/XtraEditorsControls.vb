@@ -112,7 +112,9 @@ Namespace DevExpress.XtraEditors
             Using b As New SolidBrush(SystemColors.ControlLight)
                 e.Graphics.FillRectangle(b, r)
             End Using
-            TextRenderer.DrawText(e.Graphics, Text, New Font(Font, FontStyle.Bold), New Rectangle(4, 0, r.Width - 4, r.Height), ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left)
+            Using f As New Font(Font, FontStyle.Bold)
+                TextRenderer.DrawText(e.Graphics, Text, f, New Rectangle(4, 0, r.Width - 4, r.Height), ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left)
+            End Using
         End Sub
     End Class
 
