@@ -390,7 +390,11 @@ Namespace DevExpress.XtraLayout
                     If w > 0 Then
                         Dim tr As New Rectangle(r.X + 2, r.Y + 2, w, r.Height - 4)
                         If ci.Control IsNot Nothing Then tr.Height = Math.Min(tr.Height, Math.Max(ci.Control.Height, 20))
-                        TextRenderer.DrawText(e.Graphics, ci.Text, Font, tr, ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
+                        ' A caption wider than its designer width (other font metrics) is drawn smaller rather than cut.
+                        Dim tw As Integer = TextRenderer.MeasureText(ci.Text, Font).Width
+                        Using f As New Font(Font.FontFamily, If(tw > w, Math.Max(Font.Size * 0.7F, Font.Size * w / tw), Font.Size), Font.Style)
+                            TextRenderer.DrawText(e.Graphics, ci.Text, f, tr, ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
+                        End Using
                     End If
                 ElseIf tg IsNot Nothing Then
                     tg.HeaderRects.Clear()
