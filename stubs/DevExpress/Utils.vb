@@ -40,8 +40,19 @@ Namespace DevExpress.Utils
     End Class
 
     Public Class TextOptions
-        Public Property HAlignment As HorzAlignment = HorzAlignment.Default
+        Private mH As HorzAlignment = HorzAlignment.Default
+        Friend Event Changed As EventHandler
         Public Property VAlignment As VertAlignment = VertAlignment.Default
+
+        Public Property HAlignment As HorzAlignment
+            Get
+                Return mH
+            End Get
+            Set(value As HorzAlignment)
+                mH = value : RaiseEvent Changed(Me, System.EventArgs.Empty)
+            End Set
+        End Property
+
         ' Maps the alignment onto System.Windows.Forms for controls that show text.
         Public Function ToHorizontalAlignment() As HorizontalAlignment
             Select Case HAlignment
@@ -58,7 +69,12 @@ Namespace DevExpress.Utils
         Private mFont As Font
         Public ReadOnly Property Options As New AppearanceOptions
         Public ReadOnly Property TextOptions As New TextOptions
+        ''' <summary>Raised when a color, the font or the text alignment is set.</summary>
         Public Event Changed As EventHandler
+
+        Public Sub New()
+            AddHandler TextOptions.Changed, Sub(s, e) RaiseEvent Changed(Me, System.EventArgs.Empty)
+        End Sub
 
         Public Property ForeColor As Color
             Get
