@@ -295,6 +295,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     value = Convert.ChangeType(value, t)
                 End If
             End If
+            Dim drv As DataRowView = TryCast(item, DataRowView)
+            If drv IsNot Nothing AndAlso Not drv.IsEdit AndAlso Not drv.IsNew AndAlso mManager.Position = rowHandle Then drv.BeginEdit()
             pd.SetValue(item, value)
             RefreshRow(rowHandle)
         End Sub
