@@ -13,21 +13,23 @@ Public Class SmtpSink
     Private ReadOnly listener As TcpListener
 
     Public Sub New()
-        Dim smtp = CType(Configuration.ConfigurationManager.GetSection("system.net/mailSettings/smtp"), SmtpSection)
+        Dim smtp = CType(System.Configuration.ConfigurationManager.GetSection("system.net/mailSettings/smtp"), SmtpSection)
         listener = New TcpListener(IPAddress.Parse(smtp.Network.Host), smtp.Network.Port)
         listener.Start()
         listener.BeginAcceptTcpClient(AddressOf Accept, Nothing)
     End Sub
 
     Private Sub Accept(ar As IAsyncResult)
-        Dim client As TcpClient
+        Dim tcp As TcpClient
         Try
-            client = listener.EndAcceptTcpClient(ar)
+            tcp = listener.EndAcceptTcpClient(ar)
         Catch ex As ObjectDisposedException
             Return
         End Try
         listener.BeginAcceptTcpClient(AddressOf Accept, Nothing)
-        Using client, stream = client.GetStream(), reader As New IO.StreamReader(stream), writer As New IO.StreamWriter(stream)
+        Using tcp
+            Dim stream = tcp.GetStream()
+            Dim reader As New IO.StreamReader(stream), writer As New IO.StreamWriter(stream)
             writer.NewLine = vbCrLf : writer.AutoFlush = True
             writer.WriteLine("220 sink")
             Do
