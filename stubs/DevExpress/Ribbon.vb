@@ -272,7 +272,8 @@ Namespace DevExpress.XtraBars.Ribbon
             If sel IsNot Nothing Then
                 For Each g As RibbonPageGroup In sel.Groups
                     If Not g.Visible Then Continue For
-                    Dim ts As New ToolStrip With {.Dock = DockStyle.Fill, .GripStyle = ToolStripGripStyle.Hidden, .CanOverflow = False}
+                    Dim ts As New ToolStrip With {.LayoutStyle = ToolStripLayoutStyle.HorizontalStackWithOverflow, .AutoSize = False,
+                        .Dock = DockStyle.Fill, .GripStyle = ToolStripGripStyle.Hidden, .CanOverflow = False}
                     For Each l As BarItemLink In g.ItemLinks
                         If l.BeginGroup AndAlso ts.Items.Count > 0 Then ts.Items.Add(New ToolStripSeparator())
                         ts.Items.Add(l.Item.CreateView(l, False, True))
@@ -284,6 +285,7 @@ Namespace DevExpress.XtraBars.Ribbon
                     Dim w As Integer = Math.Max(ts.GetPreferredSize(Size.Empty).Width, TextRenderer.MeasureText(g.Text, cap.Font).Width) + 8
                     pnl.Size = New Size(w, Math.Max(40, mBody.ClientSize.Height - 4))
                     mBody.Controls.Add(pnl)
+                    ts.PerformLayout()
                 Next
             End If
             mBody.ResumeLayout()
