@@ -183,12 +183,12 @@ Partial Class frmFaxCover
         '
         Me.txtSubject.Location = New System.Drawing.Point(90, 28)
         Me.txtSubject.Name = "txtSubject"
-        Me.txtSubject.Size = New System.Drawing.Size(250, 20)
+        Me.txtSubject.Size = New System.Drawing.Size(220, 20)
         Me.txtSubject.TabIndex = 1
         '
         'LabelControl5
         '
-        Me.LabelControl5.Location = New System.Drawing.Point(352, 31)
+        Me.LabelControl5.Location = New System.Drawing.Point(322, 31)
         Me.LabelControl5.Name = "LabelControl5"
         Me.LabelControl5.Size = New System.Drawing.Size(40, 13)
         Me.LabelControl5.TabIndex = 2
@@ -197,13 +197,13 @@ Partial Class frmFaxCover
         'spinPages
         '
         Me.spinPages.EditValue = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.spinPages.Location = New System.Drawing.Point(396, 28)
+        Me.spinPages.Location = New System.Drawing.Point(362, 28)
         Me.spinPages.Name = "spinPages"
         Me.spinPages.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
         Me.spinPages.Properties.IsFloatValue = False
         Me.spinPages.Properties.MaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.spinPages.Properties.MinValue = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.spinPages.Size = New System.Drawing.Size(50, 20)
+        Me.spinPages.Size = New System.Drawing.Size(84, 20)
         Me.spinPages.TabIndex = 3
         '
         'memoMessage

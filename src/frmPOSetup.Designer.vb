@@ -221,11 +221,11 @@ Partial Class frmPOSetup
         '
         'LabelControl2
         '
-        Me.LabelControl2.Location = New System.Drawing.Point(290, 107)
+        Me.LabelControl2.Location = New System.Drawing.Point(240, 107)
         Me.LabelControl2.Name = "LabelControl2"
-        Me.LabelControl2.Size = New System.Drawing.Size(80, 13)
+        Me.LabelControl2.Size = New System.Drawing.Size(140, 13)
         Me.LabelControl2.TabIndex = 5
-        Me.LabelControl2.Text = "Tax rate (%)"
+        Me.LabelControl2.Text = "Tax rate (0.075 = 7.5%)"
         '
         'txtTaxRate
         '
