@@ -43,9 +43,8 @@ Module modPrint
             End If
 
             Dim pDoc As C1PrintDocument = BuildPurchaseDocument(DocKind, drPO, dtItems, dtSpecial, drSetup)
-            ShowPrintDocument(pDoc, Preview, QuickPrint, FileName)
-
-            If bPrinting And DocKind <> DOC_RFQ Then
+            ' Marked printed only when it went to the printer (not cancelled, not failed)
+            If ShowPrintDocument(pDoc, Preview, QuickPrint, FileName) And bPrinting And DocKind <> DOC_RFQ Then
                 Using conn As New SqlConnection(POConnect)
                     Dim cmd As New SqlCommand("UPDATE Purchase SET " & sFlag & " = @Printed WHERE UniqueID = @ID", conn)
                     cmd.Parameters.Add("@Printed", SqlDbType.Bit).Value = True
@@ -315,21 +314,20 @@ Module modPrint
         Return pDoc
     End Function
 
-    '- Hands the document to the suite's preview: view, print, quick print or export
-    Public Sub ShowPrintDocument(ByVal pDoc As C1PrintDocument, ByVal Preview As Boolean, ByVal QuickPrint As Boolean, ByVal FileName As String)
+    '- Hands the document to the suite's preview: view, print, quick print or export; False when cancelled or failed
+    Public Function ShowPrintDocument(ByVal pDoc As C1PrintDocument, ByVal Preview As Boolean, ByVal QuickPrint As Boolean, ByVal FileName As String) As Boolean
         pDoc.Reflow()
         Dim gPreview As New SSTPreview.sstPreview
         If Trim(FileName) <> "" Then
-            gPreview.ShowDocument(pDoc, SSTPreview.sstPreview.pntAction.View, FileName)
+            Return gPreview.ShowDocument(pDoc, SSTPreview.sstPreview.pntAction.View, FileName)
         ElseIf Preview Then
-            gPreview.ShowDocument(pDoc, SSTPreview.sstPreview.pntAction.View, "")
+            Return gPreview.ShowDocument(pDoc, SSTPreview.sstPreview.pntAction.View, "")
         ElseIf QuickPrint Then
-            gPreview.ShowDocument(pDoc, SSTPreview.sstPreview.pntAction.QuickPrint, "")
+            Return gPreview.ShowDocument(pDoc, SSTPreview.sstPreview.pntAction.QuickPrint, "")
         Else
-            gPreview.ShowDocument(pDoc, SSTPreview.sstPreview.pntAction.Print, "")
+            Return gPreview.ShowDocument(pDoc, SSTPreview.sstPreview.pntAction.Print, "")
         End If
-        gPreview = Nothing
-    End Sub
+    End Function
 
     '- Fills a DataTable from the SQL; @ID takes RecGuid when one is given
     Public Function GetTable(ByVal ConnStr As String, ByVal strSQL As String, ByVal RecGuid As Object) As DataTable

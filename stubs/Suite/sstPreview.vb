@@ -13,30 +13,33 @@ Namespace SSTPreview
             Print
         End Enum
 
-        ''' <summary>With a file name, exports to the format its extension names; otherwise views or prints.</summary>
-        Public Sub ShowDocument(ByVal doc As C1PrintDocument, ByVal action As pntAction, ByVal fileName As String)
+        ''' <summary>With a file name, exports to the format its extension names; otherwise views or prints.
+        ''' True when the document was shown, printed or written; False when cancelled or failed.</summary>
+        Public Function ShowDocument(ByVal doc As C1PrintDocument, ByVal action As pntAction, ByVal fileName As String) As Boolean
             Try
                 If Trim(fileName) <> "" Then
                     ExportDocument(doc, fileName)
-                    Exit Sub
+                    Return True
                 End If
                 Select Case action
                     Case pntAction.View
                         Using f As New frmPreview(doc)
                             f.ShowDialog()
                         End Using
+                        Return True
                     Case pntAction.Print
-                        PrintPages(doc, True)
+                        Return PrintPages(doc, True)
                     Case pntAction.QuickPrint
-                        PrintPages(doc, False)
+                        Return PrintPages(doc, False)
                 End Select
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Print Document", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
-        End Sub
+            Return False
+        End Function
 
-        ''' <summary>Prints every page; with askUser the print dialog chooses printer and pages first.</summary>
-        Friend Shared Sub PrintPages(ByVal doc As C1PrintDocument, ByVal askUser As Boolean)
+        ''' <summary>Prints every page; with askUser the print dialog chooses printer and pages first. False when cancelled.</summary>
+        Friend Shared Function PrintPages(ByVal doc As C1PrintDocument, ByVal askUser As Boolean) As Boolean
             Dim pages As List(Of PreviewPage) = doc.Pages
             Using pd As New PrintDocument
                 Dim idx As Integer = 0, last As Integer = pages.Count - 1
@@ -50,7 +53,7 @@ Namespace SSTPreview
                         dlg.AllowSomePages = True
                         pd.PrinterSettings.FromPage = 1
                         pd.PrinterSettings.ToPage = pages.Count
-                        If dlg.ShowDialog() <> DialogResult.OK Then Exit Sub
+                        If dlg.ShowDialog() <> DialogResult.OK Then Return False
                         If pd.PrinterSettings.PrintRange = PrintRange.SomePages Then
                             idx = Math.Max(0, pd.PrinterSettings.FromPage - 1)
                             last = Math.Min(pages.Count - 1, pd.PrinterSettings.ToPage - 1)
@@ -68,7 +71,8 @@ Namespace SSTPreview
                                          End Sub
                 pd.Print()
             End Using
-        End Sub
+            Return True
+        End Function
 
         ''' <summary>Draws one page on a white bitmap at the given resolution.</summary>
         Friend Shared Function PageBitmap(ByVal page As PreviewPage, ByVal dpi As Single) As Bitmap
@@ -120,7 +124,7 @@ Namespace SSTPreview
     End Class
 
     ''' <summary>The preview window: pages, zoom, print and export.</summary>
-    Friend Class frmPreview
+    Public Class frmPreview
         Inherits Form
         Private ReadOnly doc As C1PrintDocument
         Private ReadOnly pic As New PictureBox With {.SizeMode = PictureBoxSizeMode.AutoSize, .Location = New Point(10, 10)}
@@ -137,7 +141,7 @@ Namespace SSTPreview
             AddHandler panel.Resize, Sub() If cboZoom.SelectedIndex = 0 Then ShowPage(pageNo)
             panel.Controls.Add(pic)
             Dim bar As New ToolStrip
-            bar.Items.Add("Print...", Nothing, Sub() sstPreview.PrintPages(doc, True))
+            bar.Items.Add("Print...", Nothing, Sub() Call New sstPreview().ShowDocument(doc, sstPreview.pntAction.Print, ""))
             bar.Items.Add("Export...", Nothing, AddressOf ExportClick)
             bar.Items.Add(New ToolStripSeparator)
             bar.Items.Add("< Previous", Nothing, Sub() ShowPage(pageNo - 1))
@@ -154,6 +158,13 @@ Namespace SSTPreview
             Controls.Add(bar)
             ShowPage(0)
         End Sub
+
+        ''' <summary>The document shown.</summary>
+        Public ReadOnly Property Document As C1PrintDocument
+            Get
+                Return doc
+            End Get
+        End Property
 
         Private Sub ShowPage(ByVal n As Integer)
             Dim pages As List(Of PreviewPage) = doc.Pages
