@@ -1,0 +1,376 @@
+Imports System.Reflection
+Imports SuiteDialogs
+
+''' <summary>The main form's wiring, the user's rights, the suite lookups and the support forms (J8-J17, J39, J47, J49, J51).</summary>
+Public Class MainFormTests
+    Private Shared failure As Exception
+
+    Private Shared Function NewPO(poNum As String, Optional docType As Integer = 1, Optional status As Integer = 0, Optional dated As Date = Nothing) As Guid
+        Dim id = Guid.NewGuid()
+        Db.Exec(Db.Buy, "INSERT INTO Purchase (UniqueID, PONum, Status, DocType, Date) VALUES (@p0, @p1, @p2, @p3, @p4)",
+                id, poNum, status, docType, If(dated = Nothing, Date.Today, dated))
+        Return id
+    End Function
+
+    Private Shared Function NewRow(table As String, keyCol As String, cols As String, ParamArray values() As Object) As Guid
+        Dim id = Guid.NewGuid()
+        Dim marks = String.Join(", ", Enumerable.Range(1, values.Length).Select(Function(i) "@p" & i))
+        Db.Exec(Db.Evva, "INSERT INTO " & table & " (" & keyCol & ", " & cols & ") VALUES (@p0, " & marks & ")", {CObj(id)}.Concat(values).ToArray())
+        Return id
+    End Function
+
+    Private Shared Function Shown(frm As frmMainPurchase) As List(Of String)
+        Return frm.bsPurchase.Cast(Of DataRowView)().Select(Function(r) r("PONum").ToString()).ToList()
+    End Function
+
+    ''' <summary>Runs act once the dialog's own modal loop runs (so act may open further dialogs), then ends the dialog.</summary>
+    Private Shared Sub InDialog(f As Form, act As Action)
+        f.BeginInvoke(New MethodInvoker(Sub()
+                                            Try
+                                                act()
+                                            Catch ex As Exception
+                                                failure = ex
+                                            End Try
+                                            If f.Visible AndAlso f.DialogResult = DialogResult.None Then f.DialogResult = DialogResult.Cancel
+                                        End Sub))
+    End Sub
+
+    Private Shared Sub Check(ui As Ui)
+        Dim ex = failure
+        failure = Nothing
+        If ex IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex).Throw()
+        Assert.True(ui.Done, String.Join(";", ui.Seen))
+    End Sub
+
+    Private Shared Sub Pick(ui As Ui, id As Guid)
+        ui.Expect(Of LookupForm)(Sub(f)
+                                     f.SelectKey(id.ToString())
+                                     f.PressOK()
+                                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FiltersPageAndOverdueItemsFilterTheList()
+        NewPO("F9-PO", 1, 0)
+        NewPO("F9-REQ", 0, 1)
+        NewPO("F9-CLOSED", 1, 3)
+        NewPO("F9-LATE40", 1, 2, Date.Today.AddDays(-40))
+        NewPO("F9-LATE100", 1, 2, Date.Today.AddDays(-100))
+        Dim frm = OpenMain()
+        Try
+            frm.rbFilterOpenPOs.PerformClick()
+            Dim s = Shown(frm)
+            Assert.Contains("F9-PO", s) : Assert.DoesNotContain("F9-REQ", s) : Assert.DoesNotContain("F9-LATE40", s)
+            frm.rbFilterOpenReqs.PerformClick()
+            s = Shown(frm)
+            Assert.Contains("F9-REQ", s) : Assert.DoesNotContain("F9-PO", s)
+            frm.rbFilterAll.PerformClick()
+            s = Shown(frm)
+            Assert.Contains("F9-CLOSED", s) : Assert.Contains("F9-REQ", s)
+            frm.rbOverDue30.PerformClick()
+            s = Shown(frm)
+            Assert.DoesNotContain("F9-PO", s)
+            Assert.True(s.IndexOf("F9-LATE100") >= 0 AndAlso s.IndexOf("F9-LATE100") < s.IndexOf("F9-LATE40"), String.Join(",", s))
+            frm.rbOverdue90.PerformClick()
+            s = Shown(frm)
+            Assert.Contains("F9-LATE100", s) : Assert.DoesNotContain("F9-LATE40", s)
+            frm.rbFilterDefault.PerformClick()
+            s = Shown(frm)
+            Assert.Contains("F9-PO", s) : Assert.Contains("F9-LATE40", s) : Assert.DoesNotContain("F9-CLOSED", s)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub BarcodeTextFiltersAndBlankRestoresDefaultList()
+        NewPO("BC8-1001")
+        NewPO("BC8-2002")
+        Dim frm = OpenMain()
+        Try
+            Dim all = frm.bsPurchase.Count
+            frm.txtBarcodeFind.Text = "BC8-1"
+            Assert.Equal({"BC8-1001"}, Shown(frm))
+            frm.txtBarcodeFind.Text = ""
+            Assert.Equal(all, frm.bsPurchase.Count)
+            Assert.Contains("BC8-2002", Shown(frm))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub BudgetsOpenWithRowsGetActualsAndAddCategory()
+        Dim yr = Date.Today.Year
+        NewRow("Budgets", "BudgetID", "BudCat, BudType, BudGroup, BudYear, bud_JAN", "ACC-J49", 0, 1, yr, 100.0)
+        Db.Exec(Db.Buy, "INSERT INTO POItems (ItemID, PO_ID, Date, ItemNo, Account, Qty, UnitPrice) VALUES (@p0, @p1, @p2, 1, 'ACC-J49', 4, 12.5)",
+                Guid.NewGuid(), Guid.NewGuid(), New Date(yr, 1, 15))
+        Dim actJan = "", difJan = "", found = -1
+        Dim frm = OpenMain()
+        Try
+            Using ui As New Ui()
+                ui.Expect(Of frmPOBudgets)(Sub(f) InDialog(f, Sub()
+                                                                   found = f.bsBudgets.Find("BudCat", "ACC-J49")
+                                                                   f.bsBudgets.Position = found
+                                                                   f.rbGetActuals.PerformClick()
+                                                                   actJan = f.txtAct_JAN.Text : difJan = f.txtDif_JAN.Text
+                                                                   f.rbAddCategory.PerformClick()
+                                                               End Sub))
+                ui.Answer(DialogResult.OK)
+                ui.Expect(Of frmNewBudget)(Sub(f)
+                                               f.txtCategory.Text = "ACC-N49"
+                                               f.btnAccept.PerformClick()
+                                           End Sub)
+                frm.rbBudgets.PerformClick()
+                Check(ui)
+            End Using
+            Assert.True(found >= 0)
+            Assert.Equal("50.00", actJan)
+            Assert.Equal("50.00", difJan)
+            Assert.Equal(yr, CInt(Db.Scalar(Db.Evva, "SELECT BudYear FROM Budgets WHERE BudCat = 'ACC-N49' AND BudType = 0")))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UnderstockListCreatesRequisitionForSelectedParts()
+        Dim vendor = NewRow("Contacts", "ContactID", "Reference, Company", "V-J47", "Vendor J47")
+        Dim low = NewRow("Inventory", "UniqueID", "Description, InStockQty, MinLevel, ReorderQty, OnOrder, UnitPrice, VendorID", "Part J47 low", 1, 5, 10, False, 3.0, vendor)
+        Dim full = NewRow("Inventory", "UniqueID", "Description, InStockQty, MinLevel, ReorderQty, OnOrder", "Part J47 full", 9, 5, 10, False)
+        Dim fullIdx = 0
+        Dim frm = OpenMain()
+        Try
+            Using ui As New Ui()
+                ui.Expect(Of frmUnderStock)(Sub(f) InDialog(f, Sub()
+                                                                    fullIdx = f.bsInventory.Find("UniqueID", full)
+                                                                    Dim h = f.bsInventory.Find("UniqueID", low)
+                                                                    f.bsInventory.Position = h
+                                                                    f.GridView1.ClearSelection()
+                                                                    f.GridView1.SelectRow(h)
+                                                                    f.rbCreateRequistion.PerformClick()
+                                                                End Sub))
+                ui.Answer(DialogResult.Yes).Answer(DialogResult.OK).Answer(DialogResult.No)
+                frm.rbUnderStock.PerformClick()
+                Check(ui)
+            End Using
+            Assert.Equal(-1, fullIdx)
+            Dim po = Db.Scalar(Db.Buy, "SELECT PO_ID FROM POItems WHERE PartID = @p0 AND Qty = 10", low)
+            Assert.Equal(vendor, CType(Db.Scalar(Db.Buy, "SELECT VendorID FROM Purchase WHERE UniqueID = @p0 AND DocType = 0", po), Guid))
+            Assert.True(CBool(Db.Scalar(Db.Evva, "SELECT OnOrder FROM Inventory WHERE UniqueID = @p0", low)))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ShipToPickedFromListOrDefaultIsSaved()
+        Db.Exec(Db.Buy, "INSERT INTO ShipTo (UniqueID, Description, Address, DType) VALUES (@p0, 'Dock J13', 'Dock 13, Road 1', 1)", Guid.NewGuid())
+        Db.Exec(Db.Buy, "UPDATE POSetup SET ShipTo = 'Main Plant J13'")
+        Dim id = NewPO("SHIP-J13")
+        Dim frm = OpenMain()
+        Try
+            SelectPO(frm, "SHIP-J13")
+            Using ui As New Ui()
+                ui.Expect(Of frmShipTo)(Sub(f) InDialog(f, Sub()
+                                                                f.bsShipTo.Position = f.bsShipTo.Find("Description", "Dock J13")
+                                                                f.btnAccept.PerformClick()
+                                                            End Sub))
+                frm.btnSelShipTo.PerformClick()
+                Check(ui)
+            End Using
+            frm.rbDBPostChanges.PerformClick()
+            Assert.Equal("Dock 13, Road 1", Db.Scalar(Db.Buy, "SELECT ShipTo FROM Purchase WHERE UniqueID = @p0", id))
+            frm.btnDefaultShipTo.PerformClick()
+            frm.rbDBPostChanges.PerformClick()
+            Assert.Equal("Main Plant J13", Db.Scalar(Db.Buy, "SELECT ShipTo FROM Purchase WHERE UniqueID = @p0", id))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub QuickListManageButtonAddsItemAndSetsCombo()
+        Dim id = NewPO("QUICK-J14")
+        Dim frm = OpenMain()
+        Try
+            SelectPO(frm, "QUICK-J14")
+            Using ui As New Ui()
+                ui.Expect(Of frmPOQuick)(Sub(f) InDialog(f, Sub()
+                                                                 f.btnAddNew.PerformClick()
+                                                                 f.bsPOQuick.Position = f.bsPOQuick.Find("QItem", "Project J14")
+                                                                 f.btnSave.PerformClick()
+                                                                 f.btnOK.PerformClick()
+                                                             End Sub))
+                ui.Type("Project J14")
+                frm.btnProject.PerformClick()
+                Check(ui)
+            End Using
+            Assert.Equal(1, CInt(Db.Scalar(Db.Buy, "SELECT COUNT(*) FROM POQuick WHERE QItem = 'Project J14' AND ItemType = 5018")))
+            Assert.Equal("Project J14", frm.cboProject.Text)
+            frm.rbDBPostChanges.PerformClick()
+            Assert.Equal("Project J14", Db.Scalar(Db.Buy, "SELECT Project FROM Purchase WHERE UniqueID = @p0", id))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub VendorRequesterAndPartPickedThroughLookupsAreSaved()
+        Dim vendor = NewRow("Contacts", "ContactID", "Reference, Company", "V-J11", "Vendor J11")
+        Dim emp = NewRow("Employees", "EmployID", "Name", "Requester J12")
+        Dim part = NewRow("Inventory", "UniqueID", "Description, PartNo, ReorderQty, UnitPrice, OnOrder", "Part J17", "PN-17", 3, 2.5, False)
+        Dim id = NewPO("LOOK-J11")
+        Dim frm = OpenMain()
+        Try
+            SelectPO(frm, "LOOK-J11")
+            Using ui As New Ui()
+                Pick(ui, vendor)
+                frm.btnSelectVendor.PerformClick()
+                Pick(ui, emp)
+                frm.txtRequester.PerformClick(frm.txtRequester.Properties.Buttons(0))
+                Pick(ui, part)
+                frm.btnAddPart.PerformClick()
+                Check(ui)
+            End Using
+            Assert.Equal("V-J11", Db.Scalar(Db.Buy, "SELECT VendorReference FROM Purchase WHERE UniqueID = @p0 AND VendorID = @p1", id, vendor))
+            frm.rbDBPostChanges.PerformClick()
+            Assert.Equal(emp, CType(Db.Scalar(Db.Buy, "SELECT RequesterID FROM Purchase WHERE UniqueID = @p0", id), Guid))
+            Assert.Equal("PN-17", Db.Scalar(Db.Buy, "SELECT PartNo FROM POItems WHERE PO_ID = @p0 AND PartID = @p1 AND Qty = 3", id, part))
+            Assert.True(CBool(Db.Scalar(Db.Evva, "SELECT OnOrder FROM Inventory WHERE UniqueID = @p0", part)))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub BuyerAndApproverPickedAreSavedWithThePO()
+        Dim buyer = NewRow("Employees", "EmployID", "Name", "Buyer J12")
+        Dim approver = NewRow("Employees", "EmployID", "Name", "Approver J12")
+        Dim id = NewPO("BUY-J12")
+        Dim frm = OpenMain()
+        Try
+            SelectPO(frm, "BUY-J12")
+            Using ui As New Ui()
+                Pick(ui, buyer)
+                frm.txtBuyer.PerformClick(frm.txtBuyer.Properties.Buttons(0))
+                Pick(ui, approver)
+                frm.btnApproval1.PerformClick()
+                Check(ui)
+            End Using
+            Assert.Equal("Buyer J12", frm.txtBuyer.Text)
+            frm.rbDBPostChanges.PerformClick()
+            Assert.Equal(buyer, CType(Db.Scalar(Db.Buy, "SELECT Buyer FROM Purchase WHERE UniqueID = @p0", id), Guid))
+            Assert.Equal(approver, CType(Db.Scalar(Db.Buy, "SELECT Approval1 FROM Purchase WHERE UniqueID = @p0", id), Guid))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AssetLinkedIsSavedAndLoggedToAssetHistory()
+        Dim asset = NewRow("Equipment", "EquipID", "EquipName", "Pump J16")
+        Dim id = NewPO("ASSET-J16")
+        Dim frm = OpenMain()
+        Try
+            SelectPO(frm, "ASSET-J16")
+            Using ui As New Ui()
+                Pick(ui, asset)
+                frm.txtAsset.PerformClick(frm.txtAsset.Properties.Buttons(0))
+                Check(ui)
+            End Using
+            frm.rbDBPostChanges.PerformClick()
+            Assert.Equal(asset, CType(Db.Scalar(Db.Buy, "SELECT AssetID FROM Purchase WHERE UniqueID = @p0 AND AssetName = 'Pump J16'", id), Guid))
+            Using ui As New Ui()
+                ui.Answer(DialogResult.OK)
+                frm.rbAssetHistory.PerformClick()
+                Check(ui)
+                Assert.Contains("Save History", ui.Seen(0))
+            End Using
+            Assert.Equal(1, CInt(Db.Scalar(Db.Evva, "SELECT COUNT(*) FROM EquipLog WHERE EquipID = @p0 AND ParentID = @p1", asset, id)))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UserWhoseRightsRefuseEditCannotSelectVendor()
+        Dim user = NewRow("Users", "UserID", "UserName, SLevels", "NoEdit", "mod_Other=11111111111111111111;mod_Purchase=01101111111111111111")
+        Dim id = NewPO("RIGHTS-1")
+        Dim frm = OpenMain()
+        Try
+            SelectPO(frm, "RIGHTS-1")
+            UserModRights = New sstModules.clsModules().GetModuleRights(user.ToString(), sstModules.clsModules.ModuleNo.mod_Purchase, "")
+            GetType(frmMainPurchase).Assembly.GetType("ElleRia.modPurchasing").GetMethod("AssignModuleRights", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, Nothing)
+            Assert.False(Rt_Admin Or Rt_Edit Or Rt_New)
+            Assert.True(Rt_Reports And Rt_Mail)
+            Using ui As New Ui()
+                ui.Expect(Of Form)(Sub(f) f.DialogResult = DialogResult.Cancel)
+                frm.btnSelectVendor.PerformClick()
+                Check(ui)
+                Assert.Contains("Action Denied", ui.Seen(0))
+            End Using
+            Assert.True(IsDBNull(Db.Scalar(Db.Buy, "SELECT VendorID FROM Purchase WHERE UniqueID = @p0", id)))
+        Finally
+            frm.Close()
+            MainStartup()
+        End Try
+        Assert.True(Rt_Admin And Rt_Edit)
+    End Sub
+
+    <Fact>
+    Public Sub DocumentLibraryAddsLinkToGroup()
+        Dim grp = NewRow("DocGroups", "GroupID", "Description, DocType", "Group J39", 0)
+        Dim frm = OpenMain()
+        Try
+            Using ui As New Ui()
+                ui.Expect(Of DocsForm)(Sub(f) InDialog(f, Sub()
+                                                               f.lstGroups.SelectedValue = grp
+                                                               f.btnAdd.PerformClick()
+                                                           End Sub))
+                ui.Expect(Of RecordForm)(Sub(r)
+                                             r.Fields("Description").Text = "Doc J39"
+                                             r.Fields("DocLink").Text = "/tmp/doc-j39.pdf"
+                                             r.PressOK()
+                                         End Sub)
+                frm.rbPODocs.PerformClick()
+                Check(ui)
+            End Using
+            Assert.Equal("/tmp/doc-j39.pdf", Db.Scalar(Db.Evva, "SELECT DocLink FROM Documents WHERE Description = 'Doc J39' AND GroupID = @p0 AND DocType = 0", grp))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SupportDatabasesOpenEditableAndShippingAddressesAddRows()
+        Dim editable As New List(Of String)
+        Dim frm = OpenMain()
+        Try
+            Using ui As New Ui()
+                For Each item In {frm.rbSuppliersDB, frm.rbInvntoryDB}
+                    ui.Expect(Of LookupForm)(Sub(f)
+                                                 If f.btnAdd.Visible Then editable.Add(f.Text)
+                                                 f.PressCancel()
+                                             End Sub)
+                    item.PerformClick()
+                Next
+                ui.Expect(Of LookupForm)(Sub(f) InDialog(f, Sub() f.btnAdd.PerformClick()))
+                ui.Expect(Of RecordForm)(Sub(r)
+                                             r.Fields("Name").Text = "Employee J51"
+                                             r.PressOK()
+                                         End Sub)
+                frm.rbEmployeeDB.PerformClick()
+                ui.Expect(Of frmShipTo)(Sub(f) InDialog(f, Sub() f.DataNavigator1.Buttons.DoClick(f.DataNavigator1.Buttons.Append)))
+                ui.Type("Address J51")
+                frm.rbAddresses.PerformClick()
+                Check(ui)
+            End Using
+            Assert.Equal({"Suppliers", "Inventory"}, editable)
+            Assert.Equal(1, CInt(Db.Scalar(Db.Evva, "SELECT COUNT(*) FROM Employees WHERE Name = 'Employee J51'")))
+            Assert.Equal(1, CInt(Db.Scalar(Db.Buy, "SELECT COUNT(*) FROM ShipTo WHERE Description = 'Address J51' AND DType = 1")))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+End Class
