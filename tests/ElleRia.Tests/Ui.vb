@@ -29,7 +29,7 @@ Public Class Ui
     ''' <summary>The next input box gets text and OK.</summary>
     Public Function Type(text As String) As Ui
         pending.Enqueue(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(
-            Function(f) f.GetType().Name.Contains("InputBox"),
+            Function(f) f.GetType().Name.Contains("InputBox") OrElse f.GetType() Is GetType(Form),
             Sub(f)
                 Dim box = Descendants(f).OfType(Of TextBox)().First()
                 box.Text = text
