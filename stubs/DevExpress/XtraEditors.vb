@@ -259,6 +259,13 @@ Namespace DevExpress.XtraEditors
             If t IsNot Nothing AndAlso t.CanFocus Then t.Focus()
         End Sub
 
+        ' Mono's Binding cancels the focus change when it cannot parse the text ("" for a number or date);
+        ' .NET takes "" as DBNull. The editor writes its value itself (OnValidated), so the refusal is not kept.
+        Protected Overrides Sub OnValidating(e As System.ComponentModel.CancelEventArgs)
+            MyBase.OnValidating(e)
+            e.Cancel = False
+        End Sub
+
         Protected Overrides Sub OnValidated(e As System.EventArgs)
             MyBase.OnValidated(e)
             EditValues.PushBindings(Me)

@@ -21,4 +21,15 @@ Public Class StartTests
             frm.Close()
         End Try
     End Sub
+
+    ''' <summary>J54: the window closes after the Details tab was shown with empty numeric fields.</summary>
+    <Fact>
+    Public Sub ModuleClosesAfterDetailsShown()
+        Dim frm = OpenMain()
+        frm.TabControl.SelectedTabPageIndex = 1
+        Application.DoEvents()
+        frm.Close()
+        Application.DoEvents()
+        Assert.True(frm.IsDisposed)
+    End Sub
 End Class
