@@ -62,7 +62,7 @@ Namespace DevExpress.XtraEditors
         Public Shared Sub PushBindings(ctrl As Control)
             For Each b As Binding In ctrl.DataBindings
                 Select Case b.PropertyName
-                    Case "Text", "EditValue", "SelectedIndex", "Checked"
+                    Case "Text", "EditValue", "SelectedIndex", "Checked", "Tag"
                     Case Else : Continue For
                 End Select
                 If b.DataSourceUpdateMode = DataSourceUpdateMode.Never Then Continue For
@@ -219,6 +219,18 @@ Namespace DevExpress.XtraEditors
             mValue = v
             If changed Then OnEditValueChanged()
         End Sub
+
+        ' A bound Tag reaches the row as .NET's EndCurrentEdit would take it.
+        <Bindable(True)>
+        Public Shadows Property Tag As Object
+            Get
+                Return MyBase.Tag
+            End Get
+            Set(value As Object)
+                MyBase.Tag = value
+                EditValues.PushBindings(Me)
+            End Set
+        End Property
 
         Public Property SuperTip As DevExpress.Utils.SuperToolTip
             Get
