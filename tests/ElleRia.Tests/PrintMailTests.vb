@@ -239,9 +239,6 @@ Public Class PrintMailTests
             End Using
         Finally
             frm.Close()
-            ' Under Mono the empty total's binding refuses validation while an editor has the focus, so Close is
-            ' cancelled (see bugs.md); the form is disposed so the next test gets a fresh one.
-            If Not frm.IsDisposed Then frm.Dispose()
             DeleteSetting("Maintenance Coordinator", "Purchasing", "New PO Email")
             Db.Exec(Db.Buy, "UPDATE POSetup SET EmailTo = @p0 WHERE SetupID = @p1", oldTo, Guid.Empty)
         End Try
@@ -345,15 +342,16 @@ Public Class PrintMailTests
             Assert.Contains("Back Orders Report", text)
             Assert.Contains(num, text)
             Assert.DoesNotContain(recent, text)
-            ' J42 purchased items, all dates
-            text = Report(Of frmPOItemsRpt)(frm.rbPurchaseItemsReport,
-                Sub(f)
-                    f.ckIncludeAllDates.Checked = True
-                    f.btnAccept.PerformClick()
-                End Sub, Nothing)
+            ' J42 purchased items and received items, the dialog's own range (today)
+            Dim accept As Action(Of frmPOItemsRpt) = Sub(f) f.btnAccept.PerformClick()
+            text = Report(frm.rbPurchaseItemsReport, accept, Nothing)
             Assert.Contains("Purchased Items Report", text)
             Assert.Contains("Widget-" & id, text)
             Assert.Contains("Gasket-" & id, text)
+            text = Report(frm.rbReceivingReport, accept, Nothing)
+            Assert.Contains("Received Items Report", text)
+            Assert.Contains("Widget-" & id, text)
+            Assert.DoesNotContain("Gasket-" & id, text)
             ' J43 purchasing-receiving
             text = Report(Of frmPOWizard)(frm.rbRptBuyReceive, allDates, "BuyRcv " & id)
             Assert.Contains("BuyRcv " & id, text)
