@@ -59,8 +59,10 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         ' Writes the control's bound value to the current row when it differs from the row's value.
-        Public Shared Sub PushBindings(ctrl As Control)
+        ' Tag bindings only when Tag was set; the value bindings when the value changed.
+        Public Shared Sub PushBindings(ctrl As Control, Optional tag As Boolean = False)
             For Each b As Binding In ctrl.DataBindings
+                If (b.PropertyName = "Tag") <> tag Then Continue For
                 Select Case b.PropertyName
                     Case "Text", "EditValue", "SelectedIndex", "Checked", "Tag"
                     Case Else : Continue For
@@ -178,6 +180,7 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             mProps = CreateProperties()
             AddHandler mProps.Changed, Sub(s, e) ApplyProperties()
+            AddHandler DataBindings.CollectionChanged, Sub(s, e) HookLists()
             MyBase.Size = New Size(100, 20)
         End Sub
 
@@ -228,7 +231,7 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As Object)
                 MyBase.Tag = value
-                EditValues.PushBindings(Me)
+                EditValues.PushBindings(Me, True)
             End Set
         End Property
 
@@ -272,15 +275,43 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         ' Mono's Binding cancels the focus change when it cannot parse the text ("" for a number or date);
-        ' .NET takes "" as DBNull. The editor writes its value itself (OnValidated), so the refusal is not kept.
+        ' .NET takes "" as DBNull. The editor writes its value itself when it changes, so the refusal is not kept.
         Protected Overrides Sub OnValidating(e As System.ComponentModel.CancelEventArgs)
             MyBase.OnValidating(e)
             e.Cancel = False
         End Sub
 
-        Protected Overrides Sub OnValidated(e As System.EventArgs)
-            MyBase.OnValidated(e)
-            EditValues.PushBindings(Me)
+        ' Mono's CurrencyManager stops pushing a changed current row to its controls after the first EndEdit;
+        ' .NET pushes it. The editor re-reads its bindings when its row changes.
+        Private ReadOnly mLists As New List(Of IBindingList)
+
+        Protected Overrides Sub OnBindingContextChanged(e As System.EventArgs)
+            MyBase.OnBindingContextChanged(e)
+            HookLists()
+        End Sub
+
+        Private Sub HookLists()
+            If mLists Is Nothing Then Return
+            For Each b As Binding In DataBindings
+                Dim cm As CurrencyManager = TryCast(b.BindingManagerBase, CurrencyManager)
+                Dim l As IBindingList = TryCast(If(cm Is Nothing, Nothing, cm.List), IBindingList)
+                If l IsNot Nothing AndAlso Not mLists.Contains(l) Then
+                    mLists.Add(l)
+                    AddHandler l.ListChanged, AddressOf SourceListChanged
+                End If
+            Next
+        End Sub
+
+        Private Sub SourceListChanged(sender As Object, e As ListChangedEventArgs)
+            If e.ListChangedType <> ListChangedType.ItemChanged Then Return
+            For Each b As Binding In DataBindings
+                Dim cm As CurrencyManager = TryCast(b.BindingManagerBase, CurrencyManager)
+                If cm Is Nothing OrElse cm.List IsNot sender OrElse cm.Position <> e.NewIndex Then Continue For
+                Try
+                    b.ReadValue()
+                Catch ex As Exception
+                End Try
+            Next
         End Sub
     End Class
 
