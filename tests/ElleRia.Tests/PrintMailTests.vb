@@ -296,20 +296,11 @@ Public Class PrintMailTests
         End Try
     End Sub
 
-    ''' <summary>The next input box (under Mono a plain Form with a TextBox) gets text and OK.</summary>
-    Private Shared Sub TypeTitle(ui As Ui, text As String)
-        ui.Expect(Of Form)(
-            Sub(f)
-                Ui.Descendants(f).OfType(Of TextBox)().First().Text = text
-                Ui.Descendants(f).OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
-            End Sub)
-    End Sub
-
     ''' <summary>Runs a report item whose options are answered by answer, then a title, and returns the previewed text.</summary>
     Private Shared Function Report(Of T As Form)(item As DevExpress.XtraBars.BarButtonItem, answer As Action(Of T), title As String) As String
         Using ui As New Ui()
             If answer IsNot Nothing Then ui.Expect(answer)
-            If title IsNot Nothing Then TypeTitle(ui, title)
+            If title IsNot Nothing Then ui.Type(title)
             Return Previewed(ui, Sub() item.PerformClick())
         End Using
     End Function
@@ -367,7 +358,7 @@ Public Class PrintMailTests
                     Sub(f)
                         f.SelectKey(v.ToString()) : f.PressOK()
                     End Sub)
-                TypeTitle(ui, "Vendor " & id)
+                ui.Type("Vendor " & id)
                 text = Previewed(ui, Sub() frm.rbVendorRpt.PerformClick())
             End Using
             Assert.Contains(num, text)
