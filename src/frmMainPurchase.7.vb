@@ -175,6 +175,7 @@ Partial Public Class frmMainPurchase
         End If
 
         If AddingRecord = False Then Exit Sub
+        AddingRecord = False ' before the dialog: committing the new row moves the position again (Mono)
 
         If frmAttachments.ShowDialog = DialogResult.OK Then
             Try
