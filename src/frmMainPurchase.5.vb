@@ -320,7 +320,7 @@ Partial Public Class frmMainPurchase
                 ' instance builds a fresh form with no values left over.
                 frmReceiveItem.Dispose()
                 ' Stops moving on the last row, so the position stays within the list.
-                If lCounter < bsPOItems.Count Then bsPOItems.MoveNext()
+                If lCounter < bsPOItems.Count Then bsPOItems.Position = lCounter ' by index: receiving refills the items, which resets the position
             Next
             bsPOItems.MoveFirst()
             Dim rvData As DataRowView

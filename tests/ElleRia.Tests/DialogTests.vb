@@ -15,11 +15,11 @@ Public Class DialogTests
     End Function
 
     ''' <summary>A stock part (InStockQty 4, cost 2.5) ordered on the PO: Qty 10 at 3.5.</summary>
-    Private Shared Function NewLine(po As Guid) As Guid
+    Private Shared Function NewLine(po As Guid, Optional itemNo As Integer = 1) As Guid
         Dim part = Guid.NewGuid
         Db.Exec(Db.Evva, "INSERT INTO Inventory (UniqueID, Description, PartNo, InStockQty, UnitPrice, OnOrder) VALUES (@p0, 'Bearing', 'BR-1', 4, 2.5, 1)", part)
         Db.Exec(Db.Buy, "INSERT INTO POItems (ItemID, PO_ID, PartID, ItemNo, Description, PartNo, Account, Qty, QtyReceived, Completed, UnitPrice) " &
-                "VALUES (@p0, @p1, @p2, 1, 'Bearing', 'BR-1', '5000', 10, 0, 0, 3.5)", Guid.NewGuid, po, part)
+                "VALUES (@p0, @p1, @p2, @p3, 'Bearing', 'BR-1', '5000', 10, 0, 0, 3.5)", Guid.NewGuid, po, part, itemNo)
         Return part
     End Function
 
@@ -78,6 +78,30 @@ Public Class DialogTests
             Assert.Equal(1, CInt(Db.Scalar(Db.Evva, "SELECT COUNT(*) FROM Parts_Move WHERE ParentID = @p0 AND DocumentID = @p1 AND Qty = 6 AND ActivityType = 'Received'", part, po)))
             Assert.Equal(1, CInt(Db.Scalar(Db.Evva, "SELECT COUNT(*) FROM Parts_Costs WHERE ParentID = @p0 AND VendorID = @p1 AND Qty = 6 AND UnitCost = 3.5", part, v)))
             Assert.Equal(6, CInt(Db.Scalar(Db.Buy, "SELECT QtyReceived FROM POItems WHERE PO_ID = @p0 AND Completed = 0", po)))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    ''' <summary>J25: receiving all items offers every line once, each with its outstanding quantity, then closes the order.</summary>
+    <Fact>
+    Public Sub ReceivingAllItemsOffersEachLineOnce()
+        Dim po = NewPO("RCA-" & id, NewVendor("RCA-" & id), 2)
+        Dim parts = {NewLine(po, 1), NewLine(po, 2), NewLine(po, 3)}
+        Dim frm = OpenMain()
+        Try
+            SelectPO(frm, "RCA-" & id)
+            Using ui As New Ui()
+                For i = 1 To 3
+                    ui.Expect(Of frmReceiveItem)(Sub(f) f.btnAccept.PerformClick())
+                Next
+                ui.Answer(DialogResult.Yes)
+                Run(ui, Sub() frm.rbReceiveAllItems.PerformClick())
+            End Using
+            Assert.Equal({14, 14, 14}, parts.Select(Function(p) CInt(Db.Scalar(Db.Evva, "SELECT InStockQty FROM Inventory WHERE UniqueID = @p0", p))).ToArray())
+            Assert.Equal(3, CInt(Db.Scalar(Db.Buy, "SELECT COUNT(*) FROM POItems WHERE PO_ID = @p0 AND QtyReceived = 10 AND Completed = 1", po)))
+            ' Marked completed in memory only, so it leaves the open list.
+            Assert.Equal(3, frm.MCBuyDataSet.Purchase.Select("PONum = 'RCA-" & id & "'")(0)("Status"))
         Finally
             frm.Close()
         End Try
