@@ -127,6 +127,19 @@ Public Class PrintMailTests
                 Assert.EndsWith(": Print", ui.Seen(1))
             End Using
             Assert.False(CBool(Db.Scalar(Db.Buy, "SELECT ReqPrinted FROM Purchase WHERE UniqueID = @p0", po)))
+            ' Once printed, with the setup's duplicate warning on, the question comes first and No prints nothing.
+            Dim warn = Db.Scalar(Db.Buy, "SELECT WarnPrintDuplicates FROM POSetup")
+            Db.Exec(Db.Buy, "UPDATE Purchase SET ReqPrinted = 1 WHERE UniqueID = @p0", po)
+            Db.Exec(Db.Buy, "UPDATE POSetup SET WarnPrintDuplicates = 1")
+            Try
+                Using ui As New Ui()
+                    ui.Answer(DialogResult.No)
+                    frm.rbQuickPrintCurrent.PerformClick()
+                    Assert.Equal({"MessageBoxForm: Print Purchase Document"}, ui.Seen)
+                End Using
+            Finally
+                Db.Exec(Db.Buy, "UPDATE POSetup SET WarnPrintDuplicates = @p0", warn)
+            End Try
         Finally
             frm.Close()
         End Try
