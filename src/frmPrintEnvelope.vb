@@ -157,7 +157,7 @@ Public Class frmPrintEnvelope
         ' 40 characters keep the first 39. With no line break, the loop only counts down and the
         ' full text stays.
         For index As Integer = myLength To 0 Step -1
-            If InStr(myReturnAddress, vbCrLf) Then
+            If myReturnAddress.EndsWith(vbCrLf) Then
                 memoReturn.Text = Mid(myReturnAddress, 1, myLength - 1)
                 Exit Sub
             Else

@@ -278,6 +278,7 @@ Public Class PrintMailTests
                 Assert.Contains("ENV-" & id, text)
                 Assert.Contains("9 Mill Road", text)
                 Assert.Contains("Acme Plant Services", text)
+                Assert.Contains("Springfield, IL 62701", text)  ' the whole return address
             End Using
         Finally
             frm.Close()
