@@ -238,7 +238,7 @@ Public Class PrintMailTests
                     frm.rbDBAddNew.PerformClick()
                     Assert.True(ui.Done, String.Join(";", ui.Seen))
                 End Using
-                Dim newDoc = CType(CType(frm.bsPurchase.Current, DataRowView)("UniqueID"), Guid)
+                Dim newDoc = CType(CType(frm.bsPurchase.Current, DataRowView)("UniqueID"), Guid), newNum = CStr(CType(frm.bsPurchase.Current, DataRowView)("PONum"))
                 frm.rbDBPostChanges.PerformClick()
                 Assert.False(CBool(Db.Scalar(Db.Buy, "SELECT SentEmail FROM Purchase WHERE UniqueID = @p0", newDoc)))
                 SelectPO(frm, other)
@@ -248,6 +248,7 @@ Public Class PrintMailTests
                 Threading.Thread.Sleep(500) : Application.DoEvents()
                 Assert.Equal(1, sink.Messages.Count)
                 Assert.Contains("notice-" & id & "@example.com", sink.Messages(0))
+                Assert.Contains("Document No: " & newNum, sink.Messages(0))
                 Assert.True(CBool(Db.Scalar(Db.Buy, "SELECT SentEmail FROM Purchase WHERE UniqueID = @p0", newDoc)))
             End Using
         Finally
