@@ -152,13 +152,10 @@ Public Class frmPrintEnvelope
         memoReturn.Text = myReturnAddress
         myLength = Len(myReturnAddress)
 
-        ' InStr tests the whole string, not the character at myLength. If the address holds a line
-        ' break anywhere, the first pass keeps all but the last character and exits. For example,
-        ' 40 characters keep the first 39. With no line break, the loop only counts down and the
-        ' full text stays.
+        ' A line break at the end of the address is dropped.
         For index As Integer = myLength To 0 Step -1
             If myReturnAddress.EndsWith(vbCrLf) Then
-                memoReturn.Text = Mid(myReturnAddress, 1, myLength - 1)
+                memoReturn.Text = Mid(myReturnAddress, 1, myLength - 2)
                 Exit Sub
             Else
                 myLength = myLength - 1
