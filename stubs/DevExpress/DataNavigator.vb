@@ -186,6 +186,9 @@ Namespace DevExpress.XtraEditors
                 AddHandler mManager.PositionChanged, AddressOf ManagerChanged
                 AddHandler mManager.CurrentChanged, AddressOf ManagerChanged
                 AddHandler mManager.CurrentItemChanged, AddressOf ManagerChanged
+                RemoveHandler mManager.CurrentChanged, AddressOf EditValues.CurrentChanged
+                AddHandler mManager.CurrentChanged, AddressOf EditValues.CurrentChanged
+                EditValues.EditCurrent(mManager)
                 mList = TryCast(TryCast(mManager, CurrencyManager)?.List, IBindingList)
                 If mList IsNot Nothing Then AddHandler mList.ListChanged, AddressOf ListChanged
             End If

@@ -163,7 +163,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If m IsNot mManager Then
                 If mManager IsNot Nothing Then RemoveHandler mManager.PositionChanged, AddressOf ManagerPositionChanged
                 mManager = m
-                If mManager IsNot Nothing Then AddHandler mManager.PositionChanged, AddressOf ManagerPositionChanged
+                If mManager IsNot Nothing Then
+                    AddHandler mManager.PositionChanged, AddressOf ManagerPositionChanged
+                    RemoveHandler mManager.CurrentChanged, AddressOf EditValues.CurrentChanged
+                    AddHandler mManager.CurrentChanged, AddressOf EditValues.CurrentChanged
+                    EditValues.EditCurrent(mManager)
+                End If
             End If
             Dim l As IBindingList = If(m Is Nothing, Nothing, TryCast(m.List, IBindingList))
             If l IsNot mList Then
@@ -710,6 +715,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler mGrid.FindBox.TextChanged, AddressOf FindTextChanged
             AddHandler g.VisibleChanged, AddressOf Grid_Shown
             AddHandler g.HandleCreated, AddressOf Grid_Shown
+            AddHandler g.Enter, AddressOf Grid_Shown
         End Sub
 
         Private Sub Unhook()
@@ -733,8 +739,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return TryCast(Grid.Rows(rowIndex).Tag, RowEntry)
         End Function
 
+        ' Only the user's row changes (the grid has the focus or a mouse button is down) move the data source;
+        ' the DataGridView also moves its current cell by itself when it is rebuilt or shown.
         Private Sub Grid_CurrentCellChanged(sender As Object, e As System.EventArgs)
             If mFilling OrElse Grid.CurrentCell Is Nothing OrElse mManager Is Nothing Then Return
+            If Not Grid.ContainsFocus AndAlso Control.MouseButtons = MouseButtons.None Then Return
             Dim r As RowEntry = EntryAt(Grid.CurrentCell.RowIndex)
             If r Is Nothing OrElse r.Handle < 0 OrElse r.Handle >= mManager.Count Then Return
             If mManager.Position <> r.Handle Then

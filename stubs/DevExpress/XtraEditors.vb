@@ -50,6 +50,18 @@ Namespace DevExpress.XtraEditors
             Return v.ToString
         End Function
 
+        ' .NET's CurrencyManager begins an edit of each item that becomes current (Mono's does not), so the
+        ' current row keeps its place in a sorted or filtered view until its edit ends.
+        Public Shared Sub EditCurrent(m As BindingManagerBase)
+            If m Is Nothing OrElse m.Count = 0 OrElse m.Position < 0 Then Return
+            Dim drv As DataRowView = TryCast(m.Current, DataRowView)
+            If drv IsNot Nothing AndAlso Not drv.IsEdit AndAlso Not drv.IsNew AndAlso drv.Row.RowState <> DataRowState.Detached Then drv.BeginEdit()
+        End Sub
+
+        Public Shared Sub CurrentChanged(sender As Object, e As System.EventArgs)
+            EditCurrent(TryCast(sender, BindingManagerBase))
+        End Sub
+
         ' A row added by AddNew becomes current, as .NET's BindingSource does (Mono's leaves Position where it was).
         Public Shared Sub FollowNewRow(m As BindingManagerBase, e As ListChangedEventArgs)
             If m Is Nothing OrElse e.ListChangedType <> ListChangedType.ItemAdded OrElse e.NewIndex < 0 OrElse e.NewIndex >= m.Count Then Return
@@ -298,6 +310,9 @@ Namespace DevExpress.XtraEditors
                 If l IsNot Nothing AndAlso Not mLists.Contains(l) Then
                     mLists.Add(l)
                     AddHandler l.ListChanged, AddressOf SourceListChanged
+                    RemoveHandler cm.CurrentChanged, AddressOf EditValues.CurrentChanged
+                    AddHandler cm.CurrentChanged, AddressOf EditValues.CurrentChanged
+                    EditValues.EditCurrent(cm)
                 End If
             Next
         End Sub
