@@ -95,7 +95,9 @@ Partial Public Class frmMainPurchase
 
                 ' The record is deleted in the database first, then removed from the bound list.
                 POData.DeleteRecord(theGUID)
+                Dim delRow As DataRow = CType(bsPurchase.Current, DataRowView).Row
                 bsPurchase.RemoveCurrent()
+                If delRow.RowState = DataRowState.Deleted Then delRow.AcceptChanges() ' already gone from the database
 
                 Me.Cursor = Cursors.Default
 

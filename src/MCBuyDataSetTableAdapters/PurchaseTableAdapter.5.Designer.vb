@@ -199,18 +199,6 @@ Namespace MCBuyDataSetTableAdapters
         Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
             Return Me.Adapter.Update(dataRows)
         End Function
-        
-        '- POData.DeleteRecord deletes the document before the form removes its bound row, so the row's own
-        '- DELETE later finds nothing; a document that is no longer there counts as deleted.
-        Private Sub _adapter_RowUpdated(ByVal sender As Object, ByVal e As Global.System.Data.SqlClient.SqlRowUpdatedEventArgs) Handles _adapter.RowUpdated
-            If e.StatementType <> Global.System.Data.StatementType.Delete OrElse e.RecordsAffected <> 0 Then Return
-            Dim cmd As New Global.System.Data.SqlClient.SqlCommand("SELECT COUNT(*) FROM Purchase WHERE UniqueID = @UniqueID", e.Command.Connection, e.Command.Transaction)
-            cmd.Parameters.Add("@UniqueID", Global.System.Data.SqlDbType.UniqueIdentifier).Value = e.Row("UniqueID", Global.System.Data.DataRowVersion.Original)
-            If CInt(cmd.ExecuteScalar()) = 0 Then
-                e.Row.AcceptChanges()
-                e.Status = Global.System.Data.UpdateStatus.SkipCurrentRow
-            End If
-        End Sub
     End Class
     
 End Namespace

@@ -44,13 +44,21 @@ Public Class Ui
         End Get
     End Property
 
+    Private ReadOnly waiting As New Dictionary(Of Form, Date)
+
+    ''' <summary>Answers the next expected window; one nobody expects is cancelled after 15 s, so the test fails, not hangs.</summary>
     Private Sub poll_Tick(sender As Object, e As EventArgs) Handles poll.Tick
-        If pending.Count = 0 Then Return
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If f.Visible AndAlso f.Modal AndAlso pending.Peek().Key(f) Then
+            If Not (f.Visible AndAlso f.Modal) Then Continue For
+            If pending.Count > 0 AndAlso pending.Peek().Key(f) Then
                 Seen.Add(f.GetType().Name & ": " & f.Text)
                 pending.Dequeue().Value.Invoke(f)
                 Exit For
+            End If
+            If Not waiting.ContainsKey(f) Then waiting(f) = Now
+            If Now - waiting(f) > TimeSpan.FromSeconds(15) Then
+                Seen.Add("unexpected " & f.GetType().Name & ": " & f.Text)
+                f.DialogResult = DialogResult.Cancel
             End If
         Next
     End Sub
