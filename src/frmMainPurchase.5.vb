@@ -116,7 +116,6 @@ Partial Public Class frmMainPurchase
             ' The employee UID is kept in the Tag and the name in the text. This and the other
             ' approver lookups do not check edit rights.
             txtApproval1.Tag = emp.recUID
-            If bsPurchase.Count > 0 Then CType(bsPurchase.Current, DataRowView)("Approval1") = emp.recUID
             txtApproval1.Text = emp.recName
         End If
         emp = Nothing
@@ -127,7 +126,6 @@ Partial Public Class frmMainPurchase
         Dim result As Integer = emp.ShowEmployees(POData.MainConnect(), False, False, "")
         If result = 1 Then
             txtApproval2.Tag = emp.recUID
-            If bsPurchase.Count > 0 Then CType(bsPurchase.Current, DataRowView)("Approval2") = emp.recUID
             txtApproval2.Text = emp.recName
         End If
         emp = Nothing
@@ -138,7 +136,6 @@ Partial Public Class frmMainPurchase
         Dim result As Integer = emp.ShowEmployees(POData.MainConnect(), False, False, "")
         If result = 1 Then
             txtApproval3.Tag = emp.recUID
-            If bsPurchase.Count > 0 Then CType(bsPurchase.Current, DataRowView)("Approval3") = emp.recUID
             txtApproval3.Text = emp.recName
         End If
         emp = Nothing

@@ -350,7 +350,6 @@ Partial Public Class frmMainPurchase
         Dim oEmployees As New clsLookups
         If oEmployees.ShowEmployees(POData.MainConnect, False, False, "") = 1 Then
             txtBuyer.Tag = oEmployees.recUID
-            If bsPurchase.Count > 0 Then CType(bsPurchase.Current, DataRowView)("Buyer") = oEmployees.recUID
             txtBuyer.Text = oEmployees.recName
         End If
         oEmployees = Nothing

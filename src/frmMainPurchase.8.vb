@@ -269,7 +269,6 @@ L0:
             If .ShowAssets(POData.MainConnect(), True, True, "") = 1 Then
                 txtAsset.Text = .recDescription
                 txtAsset.Tag = .recUID
-                If bsPurchase.Count > 0 Then CType(bsPurchase.Current, DataRowView)("AssetID") = .recUID
             End If
 
         End With
