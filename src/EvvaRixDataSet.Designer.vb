@@ -23,8 +23,6 @@ Partial Public Class EvvaRixDataSet
     
     Private tableParts_Costs As Parts_CostsDataTable
     
-    Private tableEquipLog As EquipLogDataTable
-    
     Private tableDocGroups As DocGroupsDataTable
     
     Private tableDocuments As DocumentsDataTable
@@ -108,16 +106,6 @@ Partial Public Class EvvaRixDataSet
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property EquipLog() As EquipLogDataTable
-        Get
-            Return Me.tableEquipLog
-        End Get
-    End Property
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-     Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
     Public ReadOnly Property DocGroups() As DocGroupsDataTable
         Get
             Return Me.tableDocGroups
@@ -185,7 +173,6 @@ Partial Public Class EvvaRixDataSet
         Me.tableBudgets = CType(MyBase.Tables("Budgets"),BudgetsDataTable)
         Me.tableParts_Move = CType(MyBase.Tables("Parts_Move"),Parts_MoveDataTable)
         Me.tableParts_Costs = CType(MyBase.Tables("Parts_Costs"),Parts_CostsDataTable)
-        Me.tableEquipLog = CType(MyBase.Tables("EquipLog"),EquipLogDataTable)
         Me.tableDocGroups = CType(MyBase.Tables("DocGroups"),DocGroupsDataTable)
         Me.tableDocuments = CType(MyBase.Tables("Documents"),DocumentsDataTable)
         Me.tableParts_Compare = CType(MyBase.Tables("Parts_Compare"),Parts_CompareDataTable)
@@ -212,8 +199,7 @@ Partial Public Class EvvaRixDataSet
         MyBase.Tables.Add(Me.tableParts_Move)
         Me.tableParts_Costs = New Parts_CostsDataTable()
         MyBase.Tables.Add(Me.tableParts_Costs)
-        Me.tableEquipLog = New EquipLogDataTable()
-        MyBase.Tables.Add(Me.tableEquipLog)
+        MyBase.Tables.Add(New EquipLogDataTable())
         Me.tableDocGroups = New DocGroupsDataTable()
         MyBase.Tables.Add(Me.tableDocGroups)
         Me.tableDocuments = New DocumentsDataTable()

@@ -16,20 +16,12 @@ Public Class frmBatchReceive
         POGuid = New Guid(POUID)
         lblTitle.Text = "Purchase document " & PONum & ": enter the quantities received"
         dtItems = New DataTable("POItems")
-        Dim DA As New SqlDataAdapter("SELECT * FROM POItems WHERE PO_ID = @PO_ID", POData.POConnect())
-        DA.SelectCommand.Parameters.Add("@PO_ID", SqlDbType.UniqueIdentifier).Value = POGuid
-        Dim Con As New SqlConnection(POData.POConnect())
-        Dim Cmd As New SqlCommand("SELECT VendorID FROM Purchase WHERE UniqueID = @UniqueID", Con)
-        Cmd.Parameters.Add("@UniqueID", SqlDbType.UniqueIdentifier).Value = POGuid
         Try
-            DA.Fill(dtItems)
-            Con.Open()
-            VendorID = Cmd.ExecuteScalar()
-            If VendorID Is Nothing Then VendorID = DBNull.Value
+            dtItems = GetTable(POData.POConnect(), "SELECT * FROM POItems WHERE PO_ID = @ID", POGuid)
+            Dim dtPO As DataTable = GetTable(POData.POConnect(), "SELECT VendorID FROM Purchase WHERE UniqueID = @ID", POGuid)
+            VendorID = If(dtPO.Rows.Count > 0, dtPO.Rows(0)("VendorID"), DBNull.Value)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Batch Receive", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        Finally
-            Con.Close()
         End Try
 
         ' Completed lines are dropped; the others start with what is still outstanding.
@@ -65,7 +57,7 @@ Public Class frmBatchReceive
         Me.Hide()
     End Sub
 
-    Private Function ReceiveLine(ByVal row As DataRow, ByVal lQty As Integer) As Boolean
+    Private Sub ReceiveLine(ByVal row As DataRow, ByVal lQty As Integer)
         ' As in ReceiveItem, the line keeps the running total; reaching the ordered quantity
         ' completes it.
         Dim lTotal As Integer = lQty + CInt(Val(row("QtyReceived") & ""))
@@ -79,12 +71,12 @@ Public Class frmBatchReceive
             Else
                 dCost = GetUnitCost(PartID)
             End If
-            If Not POReceiveItem(PartID, lQty, dCost, bDone) Then Return False
+            If Not POReceiveItem(PartID, lQty, dCost, bDone) Then Exit Sub
             Dim strAcct As String = ""
             If Not IsDBNull(row("Account")) Then strAcct = row("Account")
             If Not Record_PartMovement(PartID, "Received", POGuid, lQty, strAcct, "Unknown") Then
                 MessageBox.Show("Could not record inventory movement record", "Parts Movement", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                Return False
+                Exit Sub
             End If
             If Not IsDBNull(VendorID) Then
                 If Not Record_PartsCosts(PartID, lQty, dCost, VendorID) Then
@@ -107,7 +99,7 @@ Public Class frmBatchReceive
             Cmd.ExecuteNonQuery()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Save PO Items", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Return False
+            Exit Sub
         Finally
             Con.Close()
         End Try
@@ -115,6 +107,5 @@ Public Class frmBatchReceive
         row("Completed") = bDone
         row("Receiving") = 0
         row.AcceptChanges()
-        Return True
-    End Function
+    End Sub
 End Class

@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 ''' <summary>
 ''' Fax cover sheet to a vendor (the current document's vendor, or one picked) from the company,
 ''' with the fax number, attention, subject, page count and message; previewed or printed like the
@@ -26,24 +24,17 @@ Public Class frmFaxCover
     End Sub
 
     ''' <summary>Fills the addressee, fax number and attention from the vendor's Contacts row.</summary>
-    Friend Sub ShowVendor(ByVal VendorID As Guid)
+    Private Sub ShowVendor(ByVal VendorID As Guid)
         memoTo.Text = VendorInfomation(VendorID, True, True)
         btnSelectVendor.Tag = VendorID
-        Dim VendorConnect As New SqlConnection(MainConnect)
-        Dim VendorCommand As New SqlCommand("SELECT FaxNumber, ContactName FROM Contacts WHERE ContactID = @ContactID", VendorConnect)
-        VendorCommand.Parameters.Add("@ContactID", SqlDbType.UniqueIdentifier).Value = VendorID
         Try
-            VendorConnect.Open()
-            Dim VendorReader As SqlDataReader = VendorCommand.ExecuteReader
-            If VendorReader.Read Then
-                txtFaxNumber.Text = If(IsDBNull(VendorReader("FaxNumber")), "", VendorReader("FaxNumber"))
-                txtAttention.Text = If(IsDBNull(VendorReader("ContactName")), "", VendorReader("ContactName"))
+            Dim dt As DataTable = GetTable(MainConnect, "SELECT FaxNumber, ContactName FROM Contacts WHERE ContactID = @ID", VendorID)
+            If dt.Rows.Count > 0 Then
+                txtFaxNumber.Text = dt.Rows(0)("FaxNumber") & ""
+                txtAttention.Text = dt.Rows(0)("ContactName") & ""
             End If
-            VendorReader.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Fax Cover Vendor", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        Finally
-            VendorConnect.Close()
         End Try
     End Sub
 
@@ -61,7 +52,7 @@ Public Class frmFaxCover
     End Sub
 
     ''' <summary>The cover sheet as a letter page.</summary>
-    Friend Function FaxDocument() As C1.C1Preview.C1PrintDocument
+    Private Function FaxDocument() As C1.C1Preview.C1PrintDocument
         Dim fDoc As New C1.C1Preview.C1PrintDocument
         fDoc.Clear()
         Dim pLayout As New C1.C1Preview.PageLayout
@@ -105,7 +96,7 @@ Public Class frmFaxCover
         Return fDoc
     End Function
 
-    Public Sub PrintFaxCover(Optional ByVal showPreview As Boolean = True)
+    Private Sub PrintFaxCover(ByVal showPreview As Boolean)
         Me.Cursor = Cursors.WaitCursor
         Try
             Dim gPreview As New SSTPreview.sstPreview

@@ -47,7 +47,7 @@ Public Class frmSpecialGroups
     End Sub
 
     ''' <summary>Adds and saves a group with the name and blank titles, and makes it current.</summary>
-    Friend Sub AddGroup(ByVal GroupName As String)
+    Private Sub AddGroup(ByVal GroupName As String)
         Try
             Dim NewID As Guid = Guid.NewGuid
             bsSpecial.AddNew()
@@ -80,7 +80,7 @@ Public Class frmSpecialGroups
         End If
     End Sub
 
-    Friend Function SaveGroups() As Boolean
+    Private Function SaveGroups() As Boolean
         Try
             Me.Validate()
             bsSpecial.EndEdit()

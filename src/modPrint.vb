@@ -370,7 +370,7 @@ Module modPrint
         Return Color.FromArgb(CInt(dr(Col)))
     End Function
 
-    Private Function Employee(ByVal dr As DataRow, ByVal Col As String) As String
+    Public Function Employee(ByVal dr As DataRow, ByVal Col As String) As String
         If Txt(dr, Col) = "" Then Return ""
         If CType(dr(Col), Guid) = Guid.Empty Then Return ""
         Return EmployeeName(dr(Col))

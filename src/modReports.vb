@@ -31,7 +31,7 @@ Module modReports
     Private Function StatusText(ByVal dr As DataRow) As String
         Dim i As Integer = CInt(Num(dr, "Status"))
         If Txt(dr, "Status") = "" Or i < 0 Or i > 4 Then Return "Unknown"
-        Return Choose(i + 1, "On Hold", "Waiting Approval", "On Order", "Completed", "Canceled")
+        Return modPurchasing.POStatus(i)
     End Function
 
     '- Names looked up once per report
@@ -43,7 +43,7 @@ Module modReports
         If Not NameCache.ContainsKey(sKey) Then
             Select Case Kind
                 Case "V" : NameCache(sKey) = VendorName(dr(Col))
-                Case "E" : NameCache(sKey) = If(CType(dr(Col), Guid) = Guid.Empty, "", EmployeeName(dr(Col)))
+                Case "E" : NameCache(sKey) = Employee(dr, Col)
                 Case "P" : NameCache(sKey) = GetPONum(dr(Col))
             End Select
         End If
