@@ -14,9 +14,7 @@ Namespace C1.C1Preview
 
     Public Enum AlignVertEnum
         Top
-        Center
         Bottom
-        Justify
     End Enum
 
     Public Enum TableHeaderEnum
@@ -56,10 +54,6 @@ Namespace C1.C1Preview
         Public Shared Widening Operator CType(ByVal s As String) As Unit
             Return Parse(s)
         End Operator
-
-        Public Shared Widening Operator CType(ByVal inches As Double) As Unit
-            Return New Unit With {.Points = inches * 72}
-        End Operator
     End Class
 
     Public Class LineDef
@@ -69,10 +63,6 @@ Namespace C1.C1Preview
         Public Sub New(ByVal lineWidth As Unit, ByVal lineColor As Color)
             Width = lineWidth
             Color = lineColor
-        End Sub
-
-        Public Sub New(ByVal lineColor As Color)
-            Me.New("1pt", lineColor)
         End Sub
     End Class
 
@@ -92,11 +82,10 @@ Namespace C1.C1Preview
         End Property
     End Class
 
-    ''' <summary>Table grid lines: All draws every cell edge, Horz/Vert the inner lines only.</summary>
+    ''' <summary>Table grid lines: All draws every cell edge, Horz the inner horizontal lines only.</summary>
     Public Class GridLines
         Public Property All As LineDef
         Public Property Horz As LineDef
-        Public Property Vert As LineDef
     End Class
 
     Public Class Spacing
@@ -104,15 +93,6 @@ Namespace C1.C1Preview
         Public Property Right As Unit = "0pt"
         Public Property Top As Unit = "0pt"
         Public Property Bottom As Unit = "0pt"
-
-        Public Property All As Unit
-            Get
-                Return Left
-            End Get
-            Set(ByVal value As Unit)
-                Left = value : Right = value : Top = value : Bottom = value
-            End Set
-        End Property
     End Class
 
     ''' <summary>Font, colour and alignment are inherited from the parent style; back colour, borders and padding are not.</summary>
@@ -157,31 +137,10 @@ Namespace C1.C1Preview
             End Set
         End Property
 
-        Public Property FontItalic As Boolean
+        Public ReadOnly Property Font As Font
             Get
-                Return GetVal("FontItalic", False)
+                Return New Font(FontName, FontSize, If(FontBold, FontStyle.Bold, FontStyle.Regular), GraphicsUnit.Point)
             End Get
-            Set(ByVal value As Boolean)
-                vals("FontItalic") = value
-            End Set
-        End Property
-
-        Public Property Font As Font
-            Get
-                Return New Font(FontName, FontSize, If(FontBold, FontStyle.Bold, FontStyle.Regular) Or If(FontItalic, FontStyle.Italic, FontStyle.Regular), GraphicsUnit.Point)
-            End Get
-            Set(ByVal value As Font)
-                FontName = value.Name : FontSize = value.SizeInPoints : FontBold = value.Bold : FontItalic = value.Italic
-            End Set
-        End Property
-
-        Public Property TextColor As Color
-            Get
-                Return GetVal("TextColor", Color.Black)
-            End Get
-            Set(ByVal value As Color)
-                vals("TextColor") = value
-            End Set
         End Property
 
         Public Property TextAlignHorz As AlignHorzEnum
@@ -229,8 +188,6 @@ Namespace C1.C1Preview
 
     Public MustInherit Class RenderObject
         Public Property Style As New Style
-        Public Property Width As Unit = "auto"
-        Public Property Height As Unit = "auto"
         Public ReadOnly Property Children As RenderObjectCollection
 
         Public Sub New()
@@ -241,7 +198,7 @@ Namespace C1.C1Preview
         Friend MustOverride Function Content(ByVal width As Single) As List(Of Band)
 
         Friend Function Bands(ByVal avail As Single) As List(Of Band)
-            Dim w As Single = Width.ToPoints(avail)
+            Dim w As Single = avail
             Dim pl As Single = Style.Padding.Left.ToPoints(w), pr As Single = Style.Padding.Right.ToPoints(w)
             Dim list As New List(Of Band)
             Dim pt As Single = Style.Padding.Top.ToPoints(w), pb As Single = Style.Padding.Bottom.ToPoints(w)
@@ -251,10 +208,6 @@ Namespace C1.C1Preview
                 list.Add(b)
             Next
             If pb > 0 Then list.Add(New Band With {.Height = pb})
-            If Not Height.IsAuto Then
-                Dim want As Single = Height.ToPoints(0), have As Single = list.Sum(Function(x) x.Height)
-                If want > have Then list.Add(New Band With {.Height = want - have})
-            End If
             ' Back colour and borders around the whole object, cut at the bands.
             For i As Integer = 0 To list.Count - 1
                 Dim b As Band = list(i)
@@ -284,21 +237,8 @@ Namespace C1.C1Preview
         Inherits RenderObject
         Public Property Text As String = ""
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(ByVal s As String)
             Text = s
-        End Sub
-
-        Public Sub New(ByVal s As String, ByVal f As Font)
-            Text = s
-            Style.Font = f
-        End Sub
-
-        Public Sub New(ByVal s As String, ByVal f As Font, ByVal align As AlignHorzEnum)
-            Me.New(s, f)
-            Style.TextAlignHorz = align
         End Sub
 
         Friend Overrides Function Content(ByVal width As Single) As List(Of Band)
@@ -307,7 +247,7 @@ Namespace C1.C1Preview
             Dim lh As Single = TextLayout.LineHeight(f)
             For Each ln In TextLayout.Wrap(Text, f, width)
                 Dim b As New Band With {.Height = lh}
-                b.Items.Add(PageItem.TextLine(ln, 0, 0, width, lh, f, Style.TextColor, Style.TextAlignHorz))
+                b.Items.Add(PageItem.TextLine(ln, 0, 0, width, lh, f, Color.Black, Style.TextAlignHorz))
                 list.Add(b)
             Next
             Return list
@@ -317,9 +257,6 @@ Namespace C1.C1Preview
     Public Class RenderImage
         Inherits RenderObject
         Public Property Image As Image
-
-        Public Sub New()
-        End Sub
 
         Public Sub New(ByVal img As Image)
             Image = img
@@ -331,7 +268,6 @@ Namespace C1.C1Preview
             Dim rx As Single = Image.HorizontalResolution, ry As Single = Image.VerticalResolution
             Dim w As Single = Image.Width * 72.0F / If(rx < 30, 96, rx)
             Dim h As Single = Image.Height * 72.0F / If(ry < 30, 96, ry)
-            If Not Width.IsAuto Then h = h * avail / w : w = avail
             If w > avail Then h = h * avail / w : w = avail
             Dim x As Single = Choose(Style.TextAlignHorz + 1, 0, (avail - w) / 2, avail - w, 0)
             b.Height = h
@@ -342,7 +278,6 @@ Namespace C1.C1Preview
 
     Public Class PageLayout
         Public Property PageSettings As New C1PageSettings
-        Public Property PageHeader As RenderObject
         Public Property PageFooter As RenderObject
     End Class
 
@@ -362,14 +297,7 @@ Namespace C1.C1Preview
         Public Function PageSize() As SizeF
             Dim s As SizeF
             Select Case PaperKind
-                Case PaperKind.Legal : s = New SizeF(8.5, 14)
-                Case PaperKind.A4 : s = New SizeF(8.27, 11.69)
-                Case PaperKind.A3 : s = New SizeF(11.69, 16.54)
-                Case PaperKind.A5 : s = New SizeF(5.83, 8.27)
-                Case PaperKind.Executive : s = New SizeF(7.25, 10.5)
-                Case PaperKind.Tabloid : s = New SizeF(11, 17)
                 Case PaperKind.Number10Envelope : s = New SizeF(4.125, 9.5)
-                Case PaperKind.DLEnvelope : s = New SizeF(4.33, 8.66)
                 Case Else : s = New SizeF(8.5, 11)
             End Select
             If Landscape Then s = New SizeF(s.Height, s.Width)
@@ -410,11 +338,10 @@ Namespace C1.C1Preview
             Dim ml As Single = ps.LeftMargin.ToPoints(size.Width), mr As Single = ps.RightMargin.ToPoints(size.Width)
             Dim mt As Single = ps.TopMargin.ToPoints(size.Height), mb As Single = ps.BottomMargin.ToPoints(size.Height)
             Dim cw As Single = size.Width - ml - mr
-            Dim header As List(Of Band) = Nothing, footer As List(Of Band) = Nothing
-            Dim hh As Single = 0, fh As Single = 0
-            If lay.PageHeader IsNot Nothing Then lay.PageHeader.Style.Parent = Style : header = lay.PageHeader.Bands(cw) : hh = header.Sum(Function(b) b.Height)
+            Dim footer As List(Of Band) = Nothing
+            Dim fh As Single = 0
             If lay.PageFooter IsNot Nothing Then lay.PageFooter.Style.Parent = Style : footer = lay.PageFooter.Bands(cw) : fh = footer.Sum(Function(b) b.Height)
-            Dim top As Single = mt + hh, bottom As Single = size.Height - mb - fh
+            Dim top As Single = mt, bottom As Single = size.Height - mb - fh
             pageList = New List(Of PreviewPage)
             Dim page As New PreviewPage With {.Width = size.Width, .Height = size.Height}
             pageList.Add(page)
@@ -436,7 +363,6 @@ Namespace C1.C1Preview
             For i As Integer = 0 To pageList.Count - 1
                 Dim n As Integer = i + 1
                 Dim sub1 As Func(Of String, String) = Function(s) s.Replace("[PageNo]", CStr(n)).Replace("[PageCount]", CStr(pageList.Count))
-                If header IsNot Nothing Then PlaceAll(header, pageList(i), ml, mt, sub1)
                 If footer IsNot Nothing Then PlaceAll(footer, pageList(i), ml, bottom, sub1)
             Next
         End Sub

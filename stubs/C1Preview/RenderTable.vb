@@ -15,9 +15,8 @@ Namespace C1.C1Preview
 
     Public Class TableVector
         Public Property Style As New Style
-        ''' <summary>Column width or row height; auto by default.</summary>
+        ''' <summary>Column width; auto by default.</summary>
         Public Property Width As Unit = "auto"
-        Public Property Height As Unit = "auto"
     End Class
 
     Public Class TableRowGroup
@@ -140,7 +139,6 @@ Namespace C1.C1Preview
             Dim need As New Dictionary(Of Long, Single)
             For r As Integer = 0 To nR - 1
                 rh(r) = TextLayout.LineHeight(Rows(r).Style.Font)
-                If Rows.Has(r) AndAlso Not Rows(r).Height.IsAuto Then rh(r) = Rows(r).Height.ToPoints(0)
             Next
             For Each k In lastRow.Keys
                 Dim r As Integer = k \ 100000, c As Integer = k Mod 100000
@@ -152,7 +150,6 @@ Namespace C1.C1Preview
                 For Each k In lastRow.Keys
                     Dim r As Integer = k \ 100000
                     If (lastRow(k) = r) <> (pass = 0) Then Continue For
-                    If Rows.Has(r) AndAlso Not Rows(r).Height.IsAuto AndAlso lastRow(k) = r Then Continue For
                     Dim h As Single = 0
                     For rr As Integer = r To lastRow(k) : h += rh(rr) : Next
                     If need(k) > h Then rh(lastRow(k)) += need(k) - h
@@ -190,7 +187,7 @@ Namespace C1.C1Preview
                             Dim w As Single = 0, h As Single = 0
                             For cc As Integer = c To lastCol(k) : w += cw(cc) : Next
                             For rr As Integer = r To lastRow(k) : h += rh(rr) : Next
-                            DrawCell(b, Cells.Map(k), x, rowY(r - start), w, h, r = 0, lastRow(k) = nR - 1, c = 0, lastCol(k) = nC - 1)
+                            DrawCell(b, Cells.Map(k), x, rowY(r - start), w, h, r = 0, lastRow(k) = nR - 1)
                         End If
                         x += cw(c)
                     Next
@@ -226,7 +223,7 @@ Namespace C1.C1Preview
             Return TextLayout.Wrap(cell.Text, f, Math.Max(1, w - padW)).Count * TextLayout.LineHeight(f) + pad
         End Function
 
-        Private Sub DrawCell(ByVal b As Band, ByVal cell As TableCell, ByVal x As Single, ByVal y As Single, ByVal w As Single, ByVal h As Single, ByVal firstRow As Boolean, ByVal lastRow As Boolean, ByVal firstCol As Boolean, ByVal lastCol As Boolean)
+        Private Sub DrawCell(ByVal b As Band, ByVal cell As TableCell, ByVal x As Single, ByVal y As Single, ByVal w As Single, ByVal h As Single, ByVal firstRow As Boolean, ByVal lastRow As Boolean)
             Dim st As Style = cell.Style
             If Not st.BackColor.IsEmpty Then b.Items.Add(PageItem.Fill(x, y, w, h, st.BackColor))
             Dim pl As Single = st.Padding.Left.ToPoints(w), pr As Single = st.Padding.Right.ToPoints(w)
@@ -261,11 +258,11 @@ Namespace C1.C1Preview
                 For Each ln In lines
                     Dim it As PageItem
                     If angle = 0 Then
-                        it = PageItem.TextLine(ln, x + pl, y + pt + ty, fw, lh, f, st.TextColor, st.TextAlignHorz)
+                        it = PageItem.TextLine(ln, x + pl, y + pt + ty, fw, lh, f, Color.Black, st.TextAlignHorz)
                     ElseIf turned Or CInt(angle) Mod 360 = 180 Then
-                        it = PageItem.TextLine(ln, 0, ty, fw, lh, f, st.TextColor, st.TextAlignHorz)
+                        it = PageItem.TextLine(ln, 0, ty, fw, lh, f, Color.Black, st.TextAlignHorz)
                     Else
-                        it = PageItem.TextLine(ln, -fw / 2, ty - fh / 2, fw, lh, f, st.TextColor, st.TextAlignHorz)
+                        it = PageItem.TextLine(ln, -fw / 2, ty - fh / 2, fw, lh, f, Color.Black, st.TextAlignHorz)
                     End If
                     it.Angle = angle : it.OX = ox : it.OY = oy
                     b.Items.Add(it)
@@ -280,12 +277,11 @@ Namespace C1.C1Preview
             Dim g As GridLines = Style.GridLines
             b.AddLine(If(g.All, If(firstRow, Nothing, g.Horz)), x, y, x + w, y)
             b.AddLine(If(g.All, If(lastRow, Nothing, g.Horz)), x, y + h, x + w, y + h)
-            b.AddLine(If(g.All, If(firstCol, Nothing, g.Vert)), x, y, x, y + h)
-            b.AddLine(If(g.All, If(lastCol, Nothing, g.Vert)), x + w, y, x + w, y + h)
+            b.AddLine(g.All, x, y, x, y + h)
+            b.AddLine(g.All, x + w, y, x + w, y + h)
         End Sub
 
         Private Shared Function VOffset(ByVal a As AlignVertEnum, ByVal spare As Single) As Single
-            If a = AlignVertEnum.Center Then Return spare / 2
             If a = AlignVertEnum.Bottom Then Return spare
             Return 0
         End Function

@@ -1,15 +1,13 @@
 ' Stand-in for the dialogs shared by the suite's lookup and document libraries (sstMainLookups,
 ' daltatoMainLookups, sstDocs): modal System.Windows.Forms windows over System.Data.SqlClient.
-' Every dialog raises SuiteDialog.DialogShown once it is on screen, so a caller without a person
-' (a test) can reach its grid and buttons: PickRow(n), then PressOK() or PressCancel().
+' A caller without a person (a test) reaches a shown dialog's grid and buttons: SelectKey(id), then
+' PressOK() or PressCancel().
 Imports System.Data.SqlClient
 
 Namespace SuiteDialogs
 
     Public Class SuiteDialog
         Inherits Form
-
-        Public Shared Event DialogShown(ByVal dlg As SuiteDialog)
 
         Public btnOK As New Button With {.Text = "OK"}
         Public btnCancel As New Button With {.Text = "Cancel", .DialogResult = DialogResult.Cancel}
@@ -31,11 +29,6 @@ Namespace SuiteDialogs
             Return True
         End Function
 
-        Protected Overrides Sub OnShown(ByVal e As EventArgs)
-            MyBase.OnShown(e)
-            RaiseEvent DialogShown(Me)
-        End Sub
-
         ''' <summary>What the OK button does: closes with OK when the dialog can accept (a lookup needs a current row).</summary>
         Public Sub PressOK()
             If CanAccept() Then DialogResult = DialogResult.OK
@@ -45,12 +38,11 @@ Namespace SuiteDialogs
             DialogResult = DialogResult.Cancel
         End Sub
 
-        Public Function AddButton(ByVal caption As String, ByVal onClick As Action) As Button
+        Public Sub AddButton(ByVal caption As String, ByVal onClick As Action)
             Dim b As New Button With {.Text = caption, .AutoSize = True}
             AddHandler b.Click, Sub() onClick()
             pnlButtons.Controls.Add(b)
-            Return b
-        End Function
+        End Sub
 
         Friend Sub ShowError(ByVal ex As Exception)
             MessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -54,8 +54,6 @@ Namespace SuiteDialogs
         Inherits LookupForm
 
         Public lstGroups As New ListBox With {.Dock = DockStyle.Left, .Width = 200, .IntegralHeight = False}
-        Public btnOpen As Button
-        Public btnNewGroup As Button
         Private mDocType As Short
 
         Public Sub New(ByVal conn As String, ByVal docType As Short)
@@ -63,8 +61,8 @@ Namespace SuiteDialogs
             mDocType = docType
             btnOK.Text = "Close"
             btnCancel.Visible = False
-            btnOpen = AddButton("Open", AddressOf OpenDocument)
-            btnNewGroup = AddButton("New Group", AddressOf NewGroup)
+            AddButton("Open", AddressOf OpenDocument)
+            AddButton("New Group", AddressOf NewGroup)
             Controls.Add(lstGroups)
             Grid.BringToFront()
             AddHandler lstGroups.SelectedIndexChanged, Sub() ShowGroup()
@@ -80,10 +78,6 @@ Namespace SuiteDialogs
             lstGroups.ValueMember = "GroupID"
             lstGroups.DataSource = dt
             ShowGroup()
-        End Sub
-
-        Public Sub PickGroup(ByVal n As Integer)
-            lstGroups.SelectedIndex = n
         End Sub
 
         Private Sub ShowGroup()
