@@ -211,29 +211,6 @@ Partial Public Class EvvaRixDataSet
     End Sub
     
     '''<summary>
-    '''Adds the columns given as "Name:Type, ..." to a table; the first column is its primary key.
-    '''</summary>
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Friend Shared Sub InitColumns(ByVal table As Global.System.Data.DataTable, ByVal columns As String)
-        For Each column As String In columns.Split(","c)
-            Dim parts() As String = column.Split(":"c)
-            Dim columnType As Global.System.Type = GetType(String)
-            Select Case parts(1).Trim
-                Case "Guid" : columnType = GetType(Global.System.Guid)
-                Case "Date" : columnType = GetType(Date)
-                Case "Boolean" : columnType = GetType(Boolean)
-                Case "Double" : columnType = GetType(Double)
-                Case "Integer" : columnType = GetType(Integer)
-                Case "Short" : columnType = GetType(Short)
-                Case "Byte()" : columnType = GetType(Byte())
-            End Select
-            table.Columns.Add(New Global.System.Data.DataColumn(parts(0).Trim, columnType, Nothing, Global.System.Data.MappingType.Element))
-        Next
-        table.PrimaryKey = New Global.System.Data.DataColumn() {table.Columns(0)}
-    End Sub
-    
-    '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
     Partial Public Class ContactsDataTable
@@ -258,7 +235,7 @@ Partial Public Class EvvaRixDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            EvvaRixDataSet.InitColumns(Me, "ContactID:Guid, Reference:String, Company:String, ContactName:String, BusinessPh"& _ 
+            MCBuyDataSet.InitColumns(Me, "ContactID:Guid, Reference:String, Company:String, ContactName:String, BusinessPh"& _ 
                     "one:String, FaxNumber:String, Address1:String, Address2:String, City:String, Sta"& _ 
                     "te:String, Postal:String")
         End Sub
@@ -289,7 +266,7 @@ Partial Public Class EvvaRixDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            EvvaRixDataSet.InitColumns(Me, "EmployID:Guid, Name:String")
+            MCBuyDataSet.InitColumns(Me, "EmployID:Guid, Name:String")
         End Sub
     End Class
     
@@ -318,7 +295,7 @@ Partial Public Class EvvaRixDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            EvvaRixDataSet.InitColumns(Me, "UniqueID:Guid, Reference:String, Description:String, Manufacturer:String, PartNo"& _ 
+            MCBuyDataSet.InitColumns(Me, "UniqueID:Guid, Reference:String, Description:String, Manufacturer:String, PartNo"& _ 
                     ":String, Picture:Byte(), Location:String, StorageLocation:String, Classification"& _ 
                     ":String, EquipmentName:String, EquipmentID:Guid, Uses:String, Specs:String, Note"& _ 
                     "s:String, InStockQty:Integer, ItemUnit:String, MaxLevel:Integer, MinLevel:Intege"& _ 
@@ -355,7 +332,7 @@ Partial Public Class EvvaRixDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            EvvaRixDataSet.InitColumns(Me, "BudgetID:Guid, BudCat:String, BudType:Short, BudGroup:Short, BudYear:Short, act_"& _ 
+            MCBuyDataSet.InitColumns(Me, "BudgetID:Guid, BudCat:String, BudType:Short, BudGroup:Short, BudYear:Short, act_"& _ 
                     "JAN:Double, act_FEB:Double, act_MAR:Double, act_APR:Double, act_MAY:Double, act_"& _ 
                     "JUN:Double, act_JUL:Double, act_AUG:Double, act_SEP:Double, act_OCT:Double, act_"& _ 
                     "NOV:Double, act_DEC:Double, bud_JAN:Double, bud_FEB:Double, bud_MAR:Double, bud_"& _ 
@@ -389,7 +366,7 @@ Partial Public Class EvvaRixDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            EvvaRixDataSet.InitColumns(Me, "MoveID:Guid, ParentID:Guid, ActivityType:String, Date:Date, DocumentID:Guid, Use"& _ 
+            MCBuyDataSet.InitColumns(Me, "MoveID:Guid, ParentID:Guid, ActivityType:String, Date:Date, DocumentID:Guid, Use"& _ 
                     "rName:String, Qty:Integer, Account:String")
         End Sub
     End Class
@@ -419,7 +396,7 @@ Partial Public Class EvvaRixDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            EvvaRixDataSet.InitColumns(Me, "CostID:Guid, ParentID:Guid, Date:Date, Qty:Integer, UnitCost:Double, VendorID:Gu"& _ 
+            MCBuyDataSet.InitColumns(Me, "CostID:Guid, ParentID:Guid, Date:Date, Qty:Integer, UnitCost:Double, VendorID:Gu"& _ 
                     "id, VendorName:String")
         End Sub
     End Class
@@ -449,7 +426,7 @@ Partial Public Class EvvaRixDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            EvvaRixDataSet.InitColumns(Me, "LogID:Guid, EquipID:Guid, ParentID:Guid, Date:Date, LogType:String, Entry:String"& _ 
+            MCBuyDataSet.InitColumns(Me, "LogID:Guid, EquipID:Guid, ParentID:Guid, Date:Date, LogType:String, Entry:String"& _ 
                     ", Details:String")
         End Sub
     End Class
@@ -479,7 +456,7 @@ Partial Public Class EvvaRixDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            EvvaRixDataSet.InitColumns(Me, "GroupID:Guid, Description:String, DocType:Short, RecordID:Guid")
+            MCBuyDataSet.InitColumns(Me, "GroupID:Guid, Description:String, DocType:Short, RecordID:Guid")
         End Sub
     End Class
     
@@ -508,7 +485,7 @@ Partial Public Class EvvaRixDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            EvvaRixDataSet.InitColumns(Me, "DocumentID:Guid, Description:String, GroupID:Guid, DocType:Short, DocLink:String"& _ 
+            MCBuyDataSet.InitColumns(Me, "DocumentID:Guid, Description:String, GroupID:Guid, DocType:Short, DocLink:String"& _ 
                     ", Picture:Byte()")
         End Sub
     End Class
@@ -538,7 +515,7 @@ Partial Public Class EvvaRixDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            EvvaRixDataSet.InitColumns(Me, "CompareID:Guid, ParentID:Guid, Date:Date, ContactID:Guid, ContactCo:String, Unit"& _ 
+            MCBuyDataSet.InitColumns(Me, "CompareID:Guid, ParentID:Guid, Date:Date, ContactID:Guid, ContactCo:String, Unit"& _ 
                     "Price:Double, IsCompatible:Boolean")
         End Sub
     End Class
@@ -568,7 +545,7 @@ Partial Public Class EvvaRixDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            EvvaRixDataSet.InitColumns(Me, "UserID:Guid, EmployeeID:Guid, SLevels:String, Password:String, UserName:String, "& _ 
+            MCBuyDataSet.InitColumns(Me, "UserID:Guid, EmployeeID:Guid, SLevels:String, Password:String, UserName:String, "& _ 
                     "Level:Integer")
         End Sub
     End Class

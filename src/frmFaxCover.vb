@@ -51,7 +51,7 @@ Public Class frmFaxCover
         End With
     End Sub
 
-    ''' <summary>The cover sheet as a letter page.</summary>
+    ''' <summary>The cover sheet as a letter page (ShowPrintDocument lays it out).</summary>
     Private Function FaxDocument() As C1.C1Preview.C1PrintDocument
         Dim fDoc As New C1.C1Preview.C1PrintDocument
         fDoc.Clear()
@@ -92,20 +92,13 @@ Public Class frmFaxCover
         Dim tArea As New C1.C1Preview.RenderArea
         tArea.Children.Add(tbles)
         fDoc.Body.Children.Add(tArea)
-        fDoc.Reflow()
         Return fDoc
     End Function
 
     Private Sub PrintFaxCover(ByVal showPreview As Boolean)
         Me.Cursor = Cursors.WaitCursor
         Try
-            Dim gPreview As New SSTPreview.sstPreview
-            If showPreview Then
-                gPreview.ShowDocument(FaxDocument(), SSTPreview.sstPreview.pntAction.View, "")
-            Else
-                gPreview.ShowDocument(FaxDocument(), SSTPreview.sstPreview.pntAction.Print, "")
-            End If
-            gPreview = Nothing
+            ShowPrintDocument(FaxDocument(), showPreview, False, "")
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Fax Cover Sheet", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
