@@ -22,7 +22,7 @@ Namespace C1.C1Preview
         Page
     End Enum
 
-    ''' <summary>A length: "1pt", ".125in", "2cm", "5mm", "50%", "auto"; a bare number is in inches.</summary>
+    ''' <summary>A length: "1pt", ".125in", "50%", "auto"; a bare number is in inches.</summary>
     Public Class Unit
         Public Points As Double
         Public Percent As Double = -1
@@ -34,10 +34,10 @@ Namespace C1.C1Preview
             If s = "" Or s = "auto" Then u.IsAuto = True : Return u
             Dim f As Double = 72
             Dim num As String = s
-            For Each suf In New String() {"pt", "in", "cm", "mm", "px", "%"}
+            For Each suf In New String() {"pt", "in", "%"}
                 If s.EndsWith(suf) Then
                     num = Trim(s.Substring(0, s.Length - suf.Length))
-                    f = Choose(Array.IndexOf(New String() {"pt", "in", "cm", "mm", "px", "%"}, suf) + 1, 1, 72, 72 / 2.54, 72 / 25.4, 0.75, -1)
+                    f = Choose(Array.IndexOf(New String() {"pt", "in", "%"}, suf) + 1, 1, 72, -1)
                 End If
             Next
             Dim v As Double = Double.Parse(num, Globalization.CultureInfo.InvariantCulture)
@@ -72,10 +72,7 @@ Namespace C1.C1Preview
         Public Property Left As LineDef
         Public Property Right As LineDef
 
-        Public Property All As LineDef
-            Get
-                Return Top
-            End Get
+        Public WriteOnly Property All As LineDef
             Set(ByVal value As LineDef)
                 Top = value : Bottom = value : Left = value : Right = value
             End Set

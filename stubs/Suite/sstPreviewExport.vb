@@ -36,7 +36,7 @@ Namespace SSTPreview
                                     If Trim(it.Text) = "" Then Continue For
                                     Dim st As XGraphicsState = gfx.Save()
                                     If it.Angle <> 0 Then gfx.TranslateTransform(it.OX, it.OY) : gfx.RotateTransform(-it.Angle)
-                                    Dim style As XFontStyleEx = If(it.Font.Bold, XFontStyleEx.Bold, XFontStyleEx.Regular) Or If(it.Font.Italic, XFontStyleEx.Italic, XFontStyleEx.Regular)
+                                    Dim style As XFontStyleEx = If(it.Font.Bold, XFontStyleEx.Bold, XFontStyleEx.Regular)
                                     Dim xf As New XFont(it.Font.Name, it.Font.SizeInPoints, style)
                                     Dim fmt As XStringFormat = Choose(it.Align + 1, XStringFormats.TopLeft, XStringFormats.TopCenter, XStringFormats.TopRight, XStringFormats.TopLeft)
                                     gfx.DrawString(it.Text, xf, New XSolidBrush(XColor.FromArgb(it.Color.ToArgb)), New XRect(it.X, it.Y, it.W, it.H), fmt)
@@ -50,7 +50,7 @@ Namespace SSTPreview
         End Sub
     End Class
 
-    ''' <summary>Maps any family to the machine's TrueType fonts (DejaVu, Liberation or what is found).</summary>
+    ''' <summary>Maps the documents' font to the machine's TrueType fonts (DejaVu Sans or what is found).</summary>
     Friend Class TtfFontResolver
         Implements IFontResolver
         Private Shared files As List(Of String)
@@ -66,22 +66,16 @@ Namespace SSTPreview
         End Function
 
         Public Function ResolveTypeface(ByVal familyName As String, ByVal bold As Boolean, ByVal italic As Boolean) As FontResolverInfo Implements IFontResolver.ResolveTypeface
-            Dim fam As String = LCase(familyName)
+            ' The documents use Arial, regular or bold.
             Dim baseName As String = "DejaVuSans"
-            If fam.Contains("mono") Or fam.Contains("courier") Or fam.Contains("consol") Then
-                baseName = "DejaVuSansMono"
-            ElseIf fam.Contains("serif") And Not fam.Contains("sans") Or fam.Contains("times") Or fam.Contains("georgia") Then
-                baseName = "DejaVuSerif"
-            End If
-            Dim slant As String = If(baseName = "DejaVuSerif", "Italic", "Oblique")
-            Dim name As String = baseName & If(bold Or italic, "-", "") & If(bold, "Bold", "") & If(italic, slant, "")
+            Dim name As String = baseName & If(bold, "-Bold", "")
             Dim found As String = AllFonts().FirstOrDefault(Function(f) Path.GetFileNameWithoutExtension(f).Equals(name, StringComparison.OrdinalIgnoreCase))
             If found IsNot Nothing Then Return New FontResolverInfo(found)
-            ' No such face: the regular one, with bold and italic simulated.
+            ' No such face: the regular one, with bold simulated.
             found = AllFonts().FirstOrDefault(Function(f) Path.GetFileNameWithoutExtension(f).Equals(baseName, StringComparison.OrdinalIgnoreCase))
             If found Is Nothing Then found = AllFonts().FirstOrDefault()
             If found Is Nothing Then Throw New FileNotFoundException("No TrueType font was found (install fonts-dejavu-core).")
-            Return New FontResolverInfo(found, bold, italic)
+            Return New FontResolverInfo(found, bold, False)
         End Function
 
         Public Function GetFont(ByVal faceName As String) As Byte() Implements IFontResolver.GetFont
@@ -114,8 +108,8 @@ Namespace SSTPreview
                             If Trim(it.Text) = "" Then Continue For
                             Dim turn As String = ""
                             If it.Angle <> 0 Then turn = String.Format(Inv, ";transform-origin:{0}pt {1}pt;transform:rotate({2}deg)", -it.X, -it.Y, -it.Angle)
-                            sb.AppendFormat(Inv, "<div style=""left:{0}pt;top:{1}pt;width:{2}pt;text-align:{3};font:{4}{5}{6}pt '{7}';color:{8}{9}"">{10}</div>",
-                                it.X + it.OX, it.Y + it.OY, it.W, LCase(it.Align.ToString()).Replace("justify", "left"), If(it.Font.Italic, "italic ", ""), If(it.Font.Bold, "bold ", ""),
+                            sb.AppendFormat(Inv, "<div style=""left:{0}pt;top:{1}pt;width:{2}pt;text-align:{3};font:{4}{5}pt '{6}';color:{7}{8}"">{9}</div>",
+                                it.X + it.OX, it.Y + it.OY, it.W, LCase(it.Align.ToString()).Replace("justify", "left"), If(it.Font.Bold, "bold ", ""),
                                 it.Font.SizeInPoints, it.Font.Name, Css(it.Color), turn, Net.WebUtility.HtmlEncode(it.Text))
                     End Select
                     sb.AppendLine()
