@@ -316,7 +316,7 @@ Module modReports
             Next
             Dim GroupOf As Func(Of DataRow, String) = Nothing
             If dt.Rows.Count > 1 Then GroupOf = Function(r) CStr(r("Budget"))
-            ShowReport(Title, "", Months.Rows.Cast(Of DataRow), BudgetCols("Month", "Month"), GroupOf, False)
+            ShowReport(Title, "", Months.Rows.Cast(Of DataRow), BudgetCols("Month"), GroupOf, False)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Budget Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -337,7 +337,7 @@ Module modReports
                 Next
                 Cats.Rows.Add(Txt(dr, "BudCat"), If(Num(dr, "BudType") = 0, "Account", "Cost Center"), dBud, dAct)
             Next
-            Dim Cols As List(Of RptCol) = BudgetCols("Category", "Category")
+            Dim Cols As List(Of RptCol) = BudgetCols("Category")
             Cols.Insert(1, New RptCol("Type", "1in", "t", Function(r) r("Type")))
             ShowReport(Title, "", Cats.Rows.Cast(Of DataRow), Cols, Nothing, False)
         Catch ex As Exception
@@ -345,9 +345,9 @@ Module modReports
         End Try
     End Sub
 
-    Private Function BudgetCols(ByVal Caption As String, ByVal Col As String) As List(Of RptCol)
+    Private Function BudgetCols(ByVal Col As String) As List(Of RptCol)
         Return New List(Of RptCol) From {
-            New RptCol(Caption, "", "t", Function(r) r(Col)),
+            New RptCol(Col, "", "t", Function(r) r(Col)),
             New RptCol("Budget", "1.1in", "c", Function(r) r("Bud")),
             New RptCol("Actual", "1.1in", "c", Function(r) r("Act")),
             New RptCol("Remaining", "1.1in", "c", Function(r) r("Bud") - r("Act")),

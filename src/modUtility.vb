@@ -73,10 +73,6 @@ Module modUtility
         Try
             Using oMsg As New MailMessage, oSmtp As New SmtpClient
                 If Trim(MsgFrom) <> "" Then oMsg.From = New MailAddress(Trim(MsgFrom))
-                If oMsg.From Is Nothing Then
-                    Dim smtp = TryCast(System.Configuration.ConfigurationManager.GetSection("system.net/mailSettings/smtp"), System.Net.Configuration.SmtpSection)
-                    If Not smtp Is Nothing AndAlso Trim(smtp.From) <> "" Then oMsg.From = New MailAddress(smtp.From)
-                End If
                 For Each sAddr As String In Split(Replace(MsgTo, ",", ";"), ";")
                     If Trim(sAddr) <> "" Then oMsg.To.Add(Trim(sAddr))
                 Next
