@@ -158,7 +158,7 @@ Namespace C1.C1Preview
             End Set
         End Property
 
-        ''' <summary>Degrees counter-clockwise; 90, 180 and 270 are laid out, other angles are drawn turned.</summary>
+        ''' <summary>Degrees counter-clockwise: 0, or 90 (the text runs up the page).</summary>
         Public Property TextAngle As Single
             Get
                 Return GetVal("TextAngle", 0.0F)

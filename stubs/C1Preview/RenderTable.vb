@@ -213,7 +213,7 @@ Namespace C1.C1Preview
                 Return cell.RenderObject.Bands(Math.Max(1, w - padW)).Sum(Function(b) b.Height) + pad
             End If
             Dim f As Font = st.Font
-            If TextLayout.IsTurned(st.TextAngle) Then
+            If st.TextAngle <> 0 Then
                 Dim longest As Single = 0
                 For Each ln In TextLayout.Wrap(cell.Text, f, 100000)
                     longest = Math.Max(longest, TextLayout.Measure(ln, f))
@@ -242,27 +242,19 @@ Namespace C1.C1Preview
                 Next
             ElseIf cell.Text <> "" Then
                 Dim f As Font = st.Font, lh As Single = TextLayout.LineHeight(f)
-                Dim turned As Boolean = TextLayout.IsTurned(angle)
+                Dim turned As Boolean = angle <> 0
                 ' Text frame: width along the text, height across it.
                 Dim fw As Single = If(turned, h - pt - pb, w - pl - pr), fh As Single = If(turned, w - pl - pr, h - pt - pb)
                 Dim lines = TextLayout.Wrap(cell.Text, f, Math.Max(1, fw))
                 Dim ty As Single = VOffset(st.TextAlignVert, fh - lines.Count * lh)
                 Dim ox As Single = 0, oy As Single = 0
-                Select Case CInt(((angle Mod 360) + 360) Mod 360)
-                    Case 90 : ox = x + pl : oy = y + h - pb
-                    Case 180 : ox = x + w - pr : oy = y + h - pb
-                    Case 270 : ox = x + w - pr : oy = y + pt
-                    Case Else
-                        If angle <> 0 Then ox = x + w / 2 : oy = y + h / 2
-                End Select
+                If turned Then ox = x + pl : oy = y + h - pb
                 For Each ln In lines
                     Dim it As PageItem
-                    If angle = 0 Then
-                        it = PageItem.TextLine(ln, x + pl, y + pt + ty, fw, lh, f, Color.Black, st.TextAlignHorz)
-                    ElseIf turned Or CInt(angle) Mod 360 = 180 Then
+                    If turned Then
                         it = PageItem.TextLine(ln, 0, ty, fw, lh, f, Color.Black, st.TextAlignHorz)
                     Else
-                        it = PageItem.TextLine(ln, -fw / 2, ty - fh / 2, fw, lh, f, Color.Black, st.TextAlignHorz)
+                        it = PageItem.TextLine(ln, x + pl, y + pt + ty, fw, lh, f, Color.Black, st.TextAlignHorz)
                     End If
                     it.Angle = angle : it.OX = ox : it.OY = oy
                     b.Items.Add(it)
@@ -402,11 +394,6 @@ Namespace C1.C1Preview
         ''' <summary>The font sized in drawing units, so a scaled Graphics draws it at its point size.</summary>
         Public Shared Function WorldFont(ByVal f As Font) As Font
             Return New Font(f.FontFamily, f.SizeInPoints, f.Style, GraphicsUnit.Pixel)
-        End Function
-
-        Public Shared Function IsTurned(ByVal angle As Single) As Boolean
-            Dim a As Integer = CInt(((angle Mod 360) + 360) Mod 360)
-            Return a = 90 Or a = 270
         End Function
 
         Public Shared Function LineHeight(ByVal f As Font) As Single
