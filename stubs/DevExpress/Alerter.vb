@@ -62,8 +62,6 @@ Namespace DevExpress.XtraSplashScreen
             StartPosition = FormStartPosition.CenterScreen
             ShowInTaskbar = False
         End Sub
-        Public Overridable Sub ProcessCommand(cmd As [Enum], arg As Object)
-        End Sub
     End Class
 
     ''' <summary>Created at the start of a form's InitializeComponent: shows the named splash form at once
@@ -82,12 +80,6 @@ Namespace DevExpress.XtraSplashScreen
                 AddHandler parentForm.Disposed, Sub(s, e) CloseSplash()
             End If
         End Sub
-
-        Public ReadOnly Property IsSplashFormVisible As Boolean
-            Get
-                Return mSplash IsNot Nothing AndAlso mSplash.Visible
-            End Get
-        End Property
 
         Private Sub CloseSplash()
             If mSplash Is Nothing Then Return

@@ -11,7 +11,6 @@ Namespace DevExpress.BarCodes
         Code128 = 0
         Code39 = 1
         Code39Extended = 2
-        QRCode = 3
     End Enum
 
     Public Class Code39Options
@@ -41,7 +40,6 @@ Namespace DevExpress.BarCodes
         Public Property DpiY As Single = 96.0F
         ''' <summary>Narrow bar width in inches.</summary>
         Public Property [Module] As Single = 0.03F
-        Public Property ImageHeight As Integer
 
         ''' <summary>A new bitmap of CodeText in the chosen symbology.</summary>
         Public ReadOnly Property BarCodeImage As Image
@@ -76,7 +74,7 @@ Namespace DevExpress.BarCodes
                     i = j
                 End While
                 Dim quiet As Integer = 10 * narrow
-                Dim barH As Integer = If(ImageHeight > 0, ImageHeight, CInt(DpiY * 0.5F))
+                Dim barH As Integer = CInt(DpiY * 0.5F)
                 Dim font As New Font("Arial", 8.0F)
                 Dim textH As Integer = If(o.ShowCodeText, font.Height + 2, 0)
                 Dim bmp As New Bitmap(total + 2 * quiet, barH + textH + 2 * narrow, PixelFormat.Format24bppRgb)

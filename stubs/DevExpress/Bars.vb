@@ -11,8 +11,6 @@ Namespace DevExpress.XtraBars
     Public Enum BarItemVisibility
         Always = 0
         Never = 1
-        OnlyInCustomizing = 2
-        OnlyInRuntime = 3
     End Enum
 
     Public Enum BarItemLinkAlignment

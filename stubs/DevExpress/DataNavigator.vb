@@ -33,7 +33,6 @@ Namespace DevExpress.XtraEditors
         Private mEnabled As Boolean = True
         Friend Owner As DataNavigatorButtons
         Public ReadOnly Property ButtonType As NavigatorButtonType
-        Public Property Hint As String = ""
         Public Property Tag As Object
         Public Sub New(type As NavigatorButtonType)
             ButtonType = type

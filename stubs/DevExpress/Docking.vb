@@ -126,7 +126,6 @@ Namespace DevExpress.XtraNavBar
         Public Property Caption As String = ""
         Public Property Hint As String = ""
         Public Property SmallImageIndex As Integer = -1
-        Public Property LargeImageIndex As Integer = -1
         Public ReadOnly Property Links As New List(Of NavBarItemLink)
 
         Public Event LinkClicked As NavBarLinkEventHandler
@@ -202,7 +201,6 @@ Namespace DevExpress.XtraNavBar
         Public Property Name As String = ""
         Public Property Caption As String = ""
         Public Property LargeImageIndex As Integer = -1
-        Public Property SmallImageIndex As Integer = -1
         Public ReadOnly Property ItemLinks As NavLinkCollection
 
         Public Sub New()
@@ -341,10 +339,4 @@ Namespace DevExpress.XtraNavBar
         End Sub
     End Class
 
-End Namespace
-
-Namespace DevExpress.XtraNavBar.ViewInfo
-    ''' <summary>Placeholder: the module only imports this namespace.</summary>
-    Public Class NavBarViewInfo
-    End Class
 End Namespace

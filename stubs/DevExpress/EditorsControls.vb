@@ -7,23 +7,15 @@ Namespace DevExpress.XtraEditors.Controls
 
     ' Member order (and so the numeric values) as in DevExpress.
     Public Enum ButtonPredefines
-        Glyph = 0
         Down = 1
         Up = 2
         Left = 3
-        Right = 4
         Ellipsis = 5
         Delete = 6
-        OK = 7
-        Plus = 8
-        Minus = 9
         Redo = 10
-        Undo = 11
         Combo = 12
         SpinUp = 13
         SpinDown = 14
-        SpinLeft = 15
-        SpinRight = 16
         Close = 17
         DropDown = 18
     End Enum
@@ -38,10 +30,6 @@ Namespace DevExpress.XtraEditors.Controls
         NoBorder = 0
         Simple = 1
         Flat = 2
-        HotFlat = 3
-        UltraFlat = 4
-        Style3D = 5
-        Office2003 = 6
         [Default] = 7
     End Enum
 
@@ -54,9 +42,7 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property IsLeft As Boolean
         Public Property ImageLocation As ImageLocation
         Public Property Image As System.Drawing.Image
-        Public Property Shortcut As DevExpress.Utils.KeyShortcut
         Public Property Appearance As DevExpress.Utils.AppearanceObject
-        Public Property ToolTip As String = ""
         Public Property Tag As Object
         Public Property SuperTip As DevExpress.Utils.SuperToolTip
 
@@ -72,8 +58,8 @@ Namespace DevExpress.XtraEditors.Controls
                        appearance As DevExpress.Utils.AppearanceObject, toolTip As String, tag As Object,
                        superTip As DevExpress.Utils.SuperToolTip, enableImageTransparency As Boolean)
             Me.Kind = kind : Me.Caption = If(caption, "") : Me.Width = width : Me.Enabled = enabled : Me.Visible = visible
-            Me.IsLeft = isLeft : Me.ImageLocation = imageLocation : Me.Image = image : Me.Shortcut = shortcut
-            Me.Appearance = appearance : Me.ToolTip = If(toolTip, "") : Me.Tag = tag : Me.SuperTip = superTip
+            Me.IsLeft = isLeft : Me.ImageLocation = imageLocation : Me.Image = image
+            Me.Appearance = appearance : Me.Tag = tag : Me.SuperTip = superTip
         End Sub
 
         ' Text drawn on the button face for the predefined kinds.
@@ -82,16 +68,10 @@ Namespace DevExpress.XtraEditors.Controls
             Select Case Kind
                 Case ButtonPredefines.Combo, ButtonPredefines.DropDown, ButtonPredefines.Down, ButtonPredefines.SpinDown : Return "v"
                 Case ButtonPredefines.Up, ButtonPredefines.SpinUp : Return "^"
-                Case ButtonPredefines.Left, ButtonPredefines.SpinLeft : Return "<"
-                Case ButtonPredefines.Right, ButtonPredefines.SpinRight : Return ">"
+                Case ButtonPredefines.Left : Return "<"
                 Case ButtonPredefines.Close : Return "x"
-                Case ButtonPredefines.Plus : Return "+"
-                Case ButtonPredefines.Minus : Return "-"
-                Case ButtonPredefines.OK : Return "OK"
                 Case ButtonPredefines.Delete : Return "Del"
                 Case ButtonPredefines.Redo : Return "Redo"
-                Case ButtonPredefines.Undo : Return "Undo"
-                Case ButtonPredefines.Glyph : Return ""
                 Case Else : Return "..."
             End Select
         End Function
@@ -180,22 +160,11 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
     Public Delegate Sub ButtonPressedEventHandler(sender As Object, e As ButtonPressedEventArgs)
 
-    Public Enum PopupCloseMode
-        Normal = 0
-        Cancel = 1
-        Immediate = 2
-    End Enum
-
     Public Class CloseUpEventArgs
         Inherits System.EventArgs
         Public Property Value As Object
-        Public Property AcceptValue As Boolean
-        Public ReadOnly Property CloseMode As PopupCloseMode
-        Public Sub New(value As Object, acceptValue As Boolean, closeMode As PopupCloseMode)
-            Me.Value = value : Me.AcceptValue = acceptValue : Me.CloseMode = closeMode
-        End Sub
         Public Sub New(value As Object)
-            Me.New(value, True, PopupCloseMode.Normal)
+            Me.Value = value
         End Sub
     End Class
     Public Delegate Sub CloseUpEventHandler(sender As Object, e As CloseUpEventArgs)

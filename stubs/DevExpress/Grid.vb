@@ -25,23 +25,13 @@ Namespace DevExpress.XtraGrid
     Public Enum FormatConditionEnum
         None = 0
         Equal = 1
-        NotEqual = 2
-        Between = 3
-        NotBetween = 4
-        Less = 5
-        Greater = 6
-        GreaterOrEqual = 7
-        LessOrEqual = 8
-        Expression = 9
     End Enum
 
-    ' Colours a row (ApplyToRow) or the column's cell whose value meets the condition.
+    ' Colours the column's cell whose value meets the condition.
     Public Class StyleFormatCondition
         Public Property Column As GridColumn
         Public Property Condition As FormatConditionEnum
         Public Property Value1 As Object
-        Public Property Value2 As Object
-        Public Property ApplyToRow As Boolean
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
         Public Sub New()
         End Sub
@@ -58,11 +48,6 @@ Namespace DevExpress.XtraGrid
             End Try
             Select Case Condition
                 Case FormatConditionEnum.Equal : Return c = 0
-                Case FormatConditionEnum.NotEqual : Return c <> 0
-                Case FormatConditionEnum.Less : Return c < 0
-                Case FormatConditionEnum.Greater : Return c > 0
-                Case FormatConditionEnum.GreaterOrEqual : Return c >= 0
-                Case FormatConditionEnum.LessOrEqual : Return c <= 0
             End Select
             Return False
         End Function

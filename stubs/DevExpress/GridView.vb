@@ -16,7 +16,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
     Public Enum GridMultiSelectMode
         RowSelect = 0
-        CellSelect = 1
         CheckBoxRowSelect = 2
     End Enum
 
@@ -68,20 +67,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
     Public Class GridOptionsCustomization
         Public Property AllowGroup As Boolean = True
         Public Property AllowSort As Boolean = True
-        Public Property AllowFilter As Boolean = True
-    End Class
-
-    Public Class GridOptionsBehavior
-        Friend View As GridView
-        Private mEditable As Boolean = True
-        Public Property Editable As Boolean
-            Get
-                Return mEditable
-            End Get
-            Set(value As Boolean)
-                mEditable = value : View.LayoutChanged()
-            End Set
-        End Property
     End Class
 
     Public Class GridView
@@ -112,12 +97,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property OptionsView As New GridOptionsView With {.View = Me}
         Public ReadOnly Property OptionsSelection As New GridOptionsSelection With {.View = Me}
         Public ReadOnly Property OptionsCustomization As New GridOptionsCustomization
-        Public ReadOnly Property OptionsBehavior As New GridOptionsBehavior With {.View = Me}
         Public ReadOnly Property FormatConditions As New DevExpress.XtraGrid.StyleFormatConditionCollection
         Public ReadOnly Property SortInfo As New GridColumnSortInfoCollection
         Public Property Images As Object
-        Public Event FocusedRowChanged As EventHandler
-        Public Event SelectionChanged As EventHandler
 
         Public Sub New()
             AddHandler Columns.Changed, Sub(s, e)
@@ -210,7 +192,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private Sub ManagerPositionChanged(sender As Object, e As System.EventArgs)
             If mFilling Then Return
             FocusGridRow(mManager.Position)
-            RaiseEvent FocusedRowChanged(Me, System.EventArgs.Empty)
         End Sub
 #End Region
 
@@ -240,24 +221,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return If(drv Is Nothing, Nothing, drv.Row)
         End Function
 
-        Public Function GetFocusedDataRow() As DataRow
-            Return GetDataRow(FocusedRowHandle)
-        End Function
-
-        Public Function GetFocusedRow() As Object
-            Return GetRow(FocusedRowHandle)
-        End Function
-
-        ' Handle of the n-th line the view shows (group lines included).
-        Public Function GetRowHandle(visibleIndex As Integer) As Integer
-            If visibleIndex < 0 OrElse visibleIndex >= Entries.Count Then Return Integer.MinValue
-            Return Entries(visibleIndex).Handle
-        End Function
-
-        Public Function GetVisibleIndex(rowHandle As Integer) As Integer
-            Return Entries.FindIndex(Function(r) r.Handle = rowHandle)
-        End Function
-
         Public Function GetRowCellValue(rowHandle As Integer, col As GridColumn) As Object
             Dim item As Object = GetRow(rowHandle)
             Dim pd As PropertyDescriptor = Prop(col)
@@ -271,10 +234,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Public Function GetRowCellDisplayText(rowHandle As Integer, col As GridColumn) As String
             Return DisplayText(col, GetRowCellValue(rowHandle, col))
-        End Function
-
-        Public Function GetRowCellDisplayText(rowHandle As Integer, fieldName As String) As String
-            Return GetRowCellDisplayText(rowHandle, If(Columns(fieldName), New GridColumn With {.FieldName = fieldName}))
         End Function
 
         Friend Function DisplayText(col As GridColumn, v As Object) As String
@@ -304,10 +263,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If drv IsNot Nothing AndAlso Not drv.IsEdit AndAlso Not drv.IsNew AndAlso mManager.Position = rowHandle Then drv.BeginEdit()
             pd.SetValue(item, value)
             RefreshRow(rowHandle)
-        End Sub
-
-        Public Sub SetRowCellValue(rowHandle As Integer, fieldName As String, value As Object)
-            SetRowCellValue(rowHandle, Columns(fieldName), value)
         End Sub
 
         Public Property FocusedRowHandle As Integer
@@ -356,16 +311,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             ShowSelection()
         End Sub
 
-        Public Sub UnselectRow(rowHandle As Integer)
-            If IsDataRow(rowHandle) Then mSelected.Remove(RowKey(List(rowHandle)))
-            ShowSelection()
-        End Sub
-
-        Public Function IsRowSelected(rowHandle As Integer) As Boolean
-            If Not OptionsSelection.MultiSelect Then Return rowHandle = FocusedRowHandle
-            Return IsDataRow(rowHandle) AndAlso mSelected.Contains(RowKey(List(rowHandle)))
-        End Function
-
         ' Handles of the selected rows in the order the view shows them.
         Public Function GetSelectedRows() As Integer()
             If Not OptionsSelection.MultiSelect Then
@@ -393,7 +338,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     mFilling = False
                 End Try
             End If
-            RaiseEvent SelectionChanged(Me, System.EventArgs.Empty)
         End Sub
 
         Public ReadOnly Property IsFindPanelVisible As Boolean
@@ -416,15 +360,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
         End Sub
 
-        Public Property FindFilterText As String
-            Get
-                Return If(mGrid Is Nothing, "", mGrid.FindBox.Text)
-            End Get
-            Set(value As String)
-                If mGrid IsNot Nothing Then mGrid.FindBox.Text = If(value, "")
-            End Set
-        End Property
-
         Public Sub RefreshData()
             RowsChanged()
         End Sub
@@ -434,11 +369,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Friend Sub SetGroup(col As GridColumn, index As Integer)
             GroupedColumns.Remove(col)
             If index >= 0 Then GroupedColumns.Insert(Math.Min(index, GroupedColumns.Count), col)
-            RowsChanged()
-        End Sub
-
-        Public Sub SetAutoFilterValue(col As GridColumn, text As String)
-            If String.IsNullOrEmpty(text) Then mFilters.Remove(col) Else mFilters(col) = text
             RowsChanged()
         End Sub
 
@@ -553,7 +483,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Private Function CanEdit(col As GridColumn) As Boolean
-            Return OptionsBehavior.Editable AndAlso col.OptionsColumn.AllowEdit AndAlso Not col.OptionsColumn.ReadOnly AndAlso
+            Return col.OptionsColumn.AllowEdit AndAlso Not col.OptionsColumn.ReadOnly AndAlso
                 (col.ColumnEdit Is Nothing OrElse Not col.ColumnEdit.ReadOnly) AndAlso Prop(col) IsNot Nothing AndAlso Not Prop(col).IsReadOnly
         End Function
 
@@ -622,7 +552,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Private Sub FillCells(row As DataGridViewRow, h As Integer)
             Dim g As DataGridView = Grid
-            Dim back As Color = Color.Empty, fore As Color = Color.Empty
             For i As Integer = 0 To g.Columns.Count - 1
                 Dim col As GridColumn = ColumnOf(i)
                 If col Is Nothing Then
@@ -638,15 +567,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 row.Cells(i).Style.BackColor = Color.Empty : row.Cells(i).Style.ForeColor = Color.Empty
                 For Each fc As DevExpress.XtraGrid.StyleFormatCondition In FormatConditions
                     If fc.Column Is col AndAlso fc.Matches(v) Then
-                        If fc.ApplyToRow Then
-                            back = fc.Appearance.BackColor : fore = fc.Appearance.ForeColor
-                        Else
-                            row.Cells(i).Style.BackColor = fc.Appearance.BackColor : row.Cells(i).Style.ForeColor = fc.Appearance.ForeColor
-                        End If
+                        row.Cells(i).Style.BackColor = fc.Appearance.BackColor : row.Cells(i).Style.ForeColor = fc.Appearance.ForeColor
                     End If
                 Next
             Next
-            row.DefaultCellStyle.BackColor = back : row.DefaultCellStyle.ForeColor = fore
+            row.DefaultCellStyle.BackColor = Color.Empty : row.DefaultCellStyle.ForeColor = Color.Empty
         End Sub
 
         Private Sub RefreshRow(h As Integer)
@@ -753,7 +678,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Finally
                     mFilling = False
                 End Try
-                RaiseEvent FocusedRowChanged(Me, System.EventArgs.Empty)
             End If
             If OptionsSelection.MultiSelect AndAlso Not CheckSelect Then
                 mSelected.Clear()
@@ -789,7 +713,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If r Is Nothing OrElse r.Handle < 0 Then Return
             If col Is Nothing Then
                 If CBool(If(cell.Value, False)) Then mSelected.Add(RowKey(List(r.Handle))) Else mSelected.Remove(RowKey(List(r.Handle)))
-                RaiseEvent SelectionChanged(Me, System.EventArgs.Empty)
                 Return
             End If
             Try
@@ -1024,11 +947,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
 #End Region
     End Class
 
-End Namespace
-
-Namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
-    Public Class GridViewInfoPlaceholder
-    End Class
 End Namespace
 
 Namespace DevExpress.XtraPrinting

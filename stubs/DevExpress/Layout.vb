@@ -11,16 +11,14 @@ Namespace DevExpress.XtraLayout
 
     Public Enum SizeConstraintsType
         [Default] = 0
-        SupportHorzAlignment = 1
         Custom = 2
     End Enum
 
     Public Class LayoutTabPageChangedEventArgs
         Inherits System.EventArgs
         Public ReadOnly Property Page As LayoutGroup
-        Public ReadOnly Property PrevPage As LayoutGroup
-        Public Sub New(prevPage As LayoutGroup, page As LayoutGroup)
-            Me.PrevPage = prevPage : Me.Page = page
+        Public Sub New(page As LayoutGroup)
+            Me.Page = page
         End Sub
     End Class
 
@@ -113,7 +111,6 @@ Namespace DevExpress.XtraLayout
         Private mContext As BindingContext
         Public Property TextToControlDistance As Integer = 5
         Public Property MinSize As Size
-        Public Property MaxSize As Size
         Public Property SizeConstraintsType As SizeConstraintsType = SizeConstraintsType.Default
 
         Public Event DoubleClick As EventHandler
@@ -244,7 +241,7 @@ Namespace DevExpress.XtraLayout
                 Dim prev As LayoutGroup = If(Owner Is Nothing OrElse Owner.Initializing, Nothing, SelectedTabPage)
                 mSelected = value
                 Changed()
-                If prev IsNot Nothing AndAlso value IsNot prev Then RaiseEvent SelectedPageChanged(Me, New LayoutTabPageChangedEventArgs(prev, value))
+                If prev IsNot Nothing AndAlso value IsNot prev Then RaiseEvent SelectedPageChanged(Me, New LayoutTabPageChangedEventArgs(value))
             End Set
         End Property
 
@@ -475,14 +472,4 @@ Namespace DevExpress.XtraLayout
         End Sub
     End Class
 
-End Namespace
-
-Namespace DevExpress.XtraLayout.Utils
-    ''' <summary>Placeholder: the module only imports this namespace.</summary>
-    Public Enum LayoutVisibility
-        Always = 0
-        Never = 1
-        OnlyInCustomization = 2
-        OnlyInRuntime = 3
-    End Enum
 End Namespace

@@ -8,7 +8,6 @@ Namespace DevExpress.LookAndFeel
     Public Class UserLookAndFeel
         Public Shared ReadOnly [Default] As New UserLookAndFeel
         Public Property SkinName As String = "DevExpress Style"
-        Public Property UseDefaultLookAndFeel As Boolean = True
         Public Overrides Function ToString() As String
             Return SkinName
         End Function

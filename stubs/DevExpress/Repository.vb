@@ -181,7 +181,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property MinValue As Decimal
         Public Property MaxValue As Decimal
         Public Property IsFloatValue As Boolean = True
-        Public Property Increment As Decimal = 1D
     End Class
 
     Public Class RepositoryItemTimeEdit

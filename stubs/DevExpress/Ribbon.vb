@@ -11,9 +11,7 @@ Namespace DevExpress.XtraBars.Ribbon
 
     Public Enum RibbonControlStyle
         [Default] = 0
-        Office2007 = 1
         Office2010 = 2
-        Office2013 = 3
     End Enum
 
     <ToolboxItem(False), DesignTimeVisible(False)>
@@ -181,8 +179,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property ShowExpandCollapseButton As DefaultBoolean = DefaultBoolean.Default
         Public Property StatusBar As RibbonStatusBar
 
-        Public Event SelectedPageChanged As EventHandler
-
         Public Sub New()
             Items = New RibbonBarItems(Me)
             Pages = New RibbonPageCollection(Me)
@@ -215,7 +211,6 @@ Namespace DevExpress.XtraBars.Ribbon
                 If value Is mSelected Then Return
                 mSelected = value
                 StructureChanged()
-                RaiseEvent SelectedPageChanged(Me, System.EventArgs.Empty)
             End Set
         End Property
 

@@ -1,20 +1,9 @@
 ' Stand-in for DevExpress.XtraTab (DevExpress WinForms tab control): a System.Windows.Forms.TabControl
-' whose pages can be hidden (PageVisible) and which raises SelectedPageChanged when the page changes.
+' whose pages can be hidden (PageVisible).
 Imports System.ComponentModel
 Imports System.Windows.Forms
 
 Namespace DevExpress.XtraTab
-
-    Public Class TabPageChangedEventArgs
-        Inherits System.EventArgs
-        Public ReadOnly Property Page As XtraTabPage
-        Public ReadOnly Property PrevPage As XtraTabPage
-        Public Sub New(prevPage As XtraTabPage, page As XtraTabPage)
-            Me.PrevPage = prevPage : Me.Page = page
-        End Sub
-    End Class
-
-    Public Delegate Sub TabPageChangedEventHandler(sender As Object, e As TabPageChangedEventArgs)
 
     <ToolboxItem(False)>
     Public Class XtraTabPage
@@ -42,9 +31,6 @@ Namespace DevExpress.XtraTab
         ' Every page ever added, in order (hidden ones included).
         Private ReadOnly mAll As New List(Of XtraTabPage)
         Private mPending As XtraTabPage
-        Private mPrev As XtraTabPage
-
-        Public Event SelectedPageChanged As TabPageChangedEventHandler
 
         Public Property SelectedTabPage As XtraTabPage
             Get
@@ -71,7 +57,6 @@ Namespace DevExpress.XtraTab
             If Not mAll.Contains(p) Then mAll.Add(p)
             p.OwnerTab = Me
             If p Is mPending Then mPending = Nothing : SelectedTab = p
-            If mPrev Is Nothing Then mPrev = SelectedTabPage
         End Sub
 
         Friend Sub ShowPage(p As XtraTabPage, visible As Boolean)
@@ -81,15 +66,6 @@ Namespace DevExpress.XtraTab
             ElseIf Not visible AndAlso TabPages.Contains(p) Then
                 TabPages.Remove(p)
             End If
-        End Sub
-
-        Protected Overrides Sub OnSelectedIndexChanged(e As System.EventArgs)
-            MyBase.OnSelectedIndexChanged(e)
-            Dim cur As XtraTabPage = SelectedTabPage
-            If cur Is mPrev Then Return
-            Dim prev As XtraTabPage = mPrev
-            mPrev = cur
-            RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs(prev, cur))
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

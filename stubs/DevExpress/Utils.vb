@@ -17,13 +17,6 @@ Namespace DevExpress.Utils
         Far = 3
     End Enum
 
-    Public Enum VertAlignment
-        [Default] = 0
-        Top = 1
-        Center = 2
-        Bottom = 3
-    End Enum
-
     Public Enum FormatType
         None = 0
         Numeric = 1
@@ -33,16 +26,12 @@ Namespace DevExpress.Utils
 
     Public Class AppearanceOptions
         Public Property UseForeColor As Boolean
-        Public Property UseBackColor As Boolean
-        Public Property UseFont As Boolean
         Public Property UseTextOptions As Boolean
-        Public Property UseImage As Boolean
     End Class
 
     Public Class TextOptions
         Private mH As HorzAlignment = HorzAlignment.Default
         Friend Event Changed As EventHandler
-        Public Property VAlignment As VertAlignment = VertAlignment.Default
 
         Public Property HAlignment As HorzAlignment
             Get
@@ -90,7 +79,7 @@ Namespace DevExpress.Utils
                 Return mBack
             End Get
             Set(value As Color)
-                mBack = value : Options.UseBackColor = True : RaiseEvent Changed(Me, System.EventArgs.Empty)
+                mBack = value : RaiseEvent Changed(Me, System.EventArgs.Empty)
             End Set
         End Property
 
@@ -99,7 +88,7 @@ Namespace DevExpress.Utils
                 Return mFont
             End Get
             Set(value As Font)
-                mFont = value : Options.UseFont = True : RaiseEvent Changed(Me, System.EventArgs.Empty)
+                mFont = value : RaiseEvent Changed(Me, System.EventArgs.Empty)
             End Set
         End Property
     End Class
@@ -117,11 +106,6 @@ Namespace DevExpress.Utils
         Public Sub New(key As Keys)
             Me.Key = key
         End Sub
-        Public ReadOnly Property IsExist As Boolean
-            Get
-                Return Key <> Keys.None
-            End Get
-        End Property
     End Class
 
     Public MustInherit Class BaseToolTipItem

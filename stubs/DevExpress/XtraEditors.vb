@@ -398,10 +398,6 @@ Namespace DevExpress.XtraEditors
             OnTextChanged(e)
             If Not mShowing Then SetValueFromUser(ParseText(mBox.Text))
         End Sub
-
-        Public Sub SelectAll()
-            mBox.SelectAll()
-        End Sub
     End Class
 
     Public Class MemoEdit
@@ -427,7 +423,6 @@ Namespace DevExpress.XtraEditors
         Private mButtonCtls As New List(Of Button)
         Private mShownButtons As New List(Of EditorButton)
         Public Event ButtonClick As ButtonPressedEventHandler
-        Public Event ButtonPressed As ButtonPressedEventHandler
 
         Protected Overrides Function CreateProperties() As RepositoryItem
             Return New RepositoryItemButtonEdit
@@ -488,7 +483,6 @@ Namespace DevExpress.XtraEditors
 
         Protected Overridable Sub OnButtonClick(button As EditorButton)
             Dim e As New ButtonPressedEventArgs(button)
-            RaiseEvent ButtonPressed(Me, e)
             RaiseEvent ButtonClick(Me, e)
         End Sub
     End Class
@@ -498,7 +492,6 @@ Namespace DevExpress.XtraEditors
         Inherits ButtonEdit
         Protected mPopup As ToolStripDropDown
         Public Event CloseUp As CloseUpEventHandler
-        Public Event QueryPopUp As CancelEventHandler
 
         Protected Overrides Function CreateProperties() As RepositoryItem
             Return New RepositoryItemPopupBase
@@ -526,18 +519,11 @@ Namespace DevExpress.XtraEditors
 
         Public Sub ShowPopup()
             If mProps.ReadOnly OrElse Not Enabled OrElse IsPopupOpen Then Return
-            Dim ce As New CancelEventArgs
-            RaiseEvent QueryPopUp(Me, ce)
-            If ce.Cancel Then Return
             mPopup = CreatePopup()
             If mPopup Is Nothing Then Return
             ' CloseUp comes after the pick is applied, whatever order the menu raises Click and Closed in.
             AddHandler mPopup.Closed, Sub(s, e) If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf RaiseCloseUp)) Else RaiseCloseUp()
             mPopup.Show(Me, New Point(0, Height))
-        End Sub
-
-        Public Sub ClosePopup()
-            If mPopup IsNot Nothing Then mPopup.Close()
         End Sub
 
         Protected Sub RaiseCloseUp()
@@ -550,7 +536,6 @@ Namespace DevExpress.XtraEditors
         Inherits PopupBaseEdit
         Private mLastIndex As Integer = -1
         Public Event SelectedIndexChanged As EventHandler
-        Public Event SelectedValueChanged As EventHandler
 
         Protected Overrides Function CreateProperties() As RepositoryItem
             Return New RepositoryItemComboBox
@@ -592,16 +577,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Property SelectedItem As Object
-            Get
-                Dim i As Integer = SelectedIndex
-                Return If(i < 0, Nothing, ItemValue(i))
-            End Get
-            Set(value As Object)
-                EditValue = value
-            End Set
-        End Property
-
         Protected Overrides Sub OnEditValueChanged()
             Dim i As Integer = SelectedIndex
             Dim changed As Boolean = i <> mLastIndex
@@ -609,7 +584,6 @@ Namespace DevExpress.XtraEditors
             MyBase.OnEditValueChanged()
             If changed Then
                 RaiseEvent SelectedIndexChanged(Me, System.EventArgs.Empty)
-                RaiseEvent SelectedValueChanged(Me, System.EventArgs.Empty)
             End If
         End Sub
 
@@ -864,8 +838,8 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnButtonClick(button As EditorButton)
             MyBase.OnButtonClick(button)
             If mProps.ReadOnly Then Return
-            If button Is mUp Then Value = Value + Properties.Increment
-            If button Is mDown Then Value = Value - Properties.Increment
+            If button Is mUp Then Value = Value + 1D
+            If button Is mDown Then Value = Value - 1D
         End Sub
 
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
@@ -883,7 +857,6 @@ Namespace DevExpress.XtraEditors
         Inherits BaseEdit
         Private WithEvents mCheck As CheckBox
         Public Event CheckedChanged As EventHandler
-        Public Event CheckStateChanged As EventHandler
 
         Public Sub New()
             mCheck = New CheckBox With {.Dock = DockStyle.Fill, .AutoSize = False}
@@ -931,7 +904,6 @@ Namespace DevExpress.XtraEditors
         Private Sub mCheck_CheckedChanged(sender As Object, e As System.EventArgs) Handles mCheck.CheckedChanged
             If Not mShowing Then SetValueFromUser(mCheck.Checked)
             RaiseEvent CheckedChanged(Me, e)
-            RaiseEvent CheckStateChanged(Me, e)
         End Sub
     End Class
 
