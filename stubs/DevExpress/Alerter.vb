@@ -12,8 +12,6 @@ Namespace DevExpress.XtraBars.Alerter
         Inherits Component
         Public Property AutoFormDelay As Integer = 7000
 
-        Public Sub New()
-        End Sub
         Public Sub New(container As IContainer)
             If container IsNot Nothing Then container.Add(Me)
         End Sub

@@ -113,13 +113,8 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Description As String
         Public Property Value As Object
         Public Property ImageIndex As Integer = -1
-        Public Sub New()
-        End Sub
         Public Sub New(description As String, value As Object, imageIndex As Integer)
             Me.Description = description : Me.Value = value : Me.ImageIndex = imageIndex
-        End Sub
-        Public Sub New(description As String, value As Object)
-            Me.New(description, value, -1)
         End Sub
         Public Overrides Function ToString() As String
             Return If(Description, "")
@@ -140,8 +135,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Value As Object
         Public Property Description As String
         Public Property Enabled As Boolean = True
-        Public Sub New()
-        End Sub
         Public Sub New(value As Object, description As String)
             Me.Value = value : Me.Description = description
         End Sub

@@ -33,11 +33,6 @@ Namespace DevExpress.XtraGrid
         Public Property Condition As FormatConditionEnum
         Public Property Value1 As Object
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
-        Public Sub New()
-        End Sub
-        Public Sub New(condition As FormatConditionEnum, column As GridColumn, tag As Object, val1 As Object)
-            Me.Condition = condition : Me.Column = column : Value1 = val1
-        End Sub
         Friend Function Matches(v As Object) As Boolean
             If EditValues.IsEmpty(v) Then Return Condition = FormatConditionEnum.Equal AndAlso EditValues.IsEmpty(Value1)
             Dim c As Integer

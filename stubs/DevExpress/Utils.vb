@@ -100,9 +100,6 @@ Namespace DevExpress.Utils
     Public Class KeyShortcut
         Public Shared ReadOnly Empty As New KeyShortcut(Keys.None)
         Public ReadOnly Property Key As Keys
-        Public Sub New()
-            Key = Keys.None
-        End Sub
         Public Sub New(key As Keys)
             Me.Key = key
         End Sub
