@@ -15,7 +15,6 @@ Namespace DevExpress.XtraBars
 
     Public Enum BarItemLinkAlignment
         [Default] = 0
-        Left = 1
         Right = 2
     End Enum
 
@@ -51,9 +50,6 @@ Namespace DevExpress.XtraBars
         Public Sub New(item As BarItem, beginGroup As Boolean)
             Me.Item = item : Me.BeginGroup = beginGroup
         End Sub
-        Public Sub PerformClick()
-            Item.OnClick(Me)
-        End Sub
     End Class
 
     Public Class BarItemLinkCollection
@@ -68,11 +64,6 @@ Namespace DevExpress.XtraBars
             Add(l)
             Return l
         End Function
-        Public Sub AddRange(items As BarItem())
-            For Each i As BarItem In items
-                Add(i, False)
-            Next
-        End Sub
         Protected Overrides Sub InsertItem(index As Integer, item As BarItemLink)
             MyBase.InsertItem(index, item) : RaiseEvent Changed(Me, System.EventArgs.Empty)
         End Sub
@@ -141,7 +132,6 @@ Namespace DevExpress.XtraBars
         Public Property ImageIndex As Integer = -1
         Public Property LargeImageIndex As Integer = -1
         Public Property SuperTip As SuperToolTip
-        Public Property Tag As Object
 
         Public Event ItemClick As ItemClickEventHandler
 
@@ -314,12 +304,6 @@ Namespace DevExpress.XtraBars
             mMenu.Dispose()
             mMenu = Nothing
         End Sub
-
-        Public ReadOnly Property Visible As Boolean
-            Get
-                Return mMenu IsNot Nothing AndAlso mMenu.Visible
-            End Get
-        End Property
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub

@@ -7,7 +7,6 @@ Imports System.Windows.Forms
 Namespace DevExpress.XtraEditors
 
     Public Enum NavigatorButtonType
-        Custom = 0
         First = 1
         PrevPage = 2
         Prev = 3
@@ -33,7 +32,6 @@ Namespace DevExpress.XtraEditors
         Private mEnabled As Boolean = True
         Friend Owner As DataNavigatorButtons
         Public ReadOnly Property ButtonType As NavigatorButtonType
-        Public Property Tag As Object
         Public Sub New(type As NavigatorButtonType)
             ButtonType = type
         End Sub

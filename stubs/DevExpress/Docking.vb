@@ -9,11 +9,7 @@ Namespace DevExpress.XtraBars.Docking
 
     Public Enum DockingStyle
         Float = 0
-        Top = 1
-        Bottom = 2
         Left = 3
-        Right = 4
-        Fill = 5
     End Enum
 
     Public Class DockPanelOptions
@@ -181,11 +177,6 @@ Namespace DevExpress.XtraNavBar
                 Add(l)
             Next
         End Sub
-        Public Overloads Function Add(item As NavBarItem) As NavBarItemLink
-            Dim l As New NavBarItemLink(item)
-            Add(l)
-            Return l
-        End Function
         Protected Overrides Sub InsertItem(index As Integer, item As NavBarItemLink)
             MyBase.InsertItem(index, item)
             item.Group = mOwner

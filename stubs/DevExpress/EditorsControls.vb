@@ -28,8 +28,6 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Enum BorderStyles
         NoBorder = 0
-        Simple = 1
-        Flat = 2
         [Default] = 7
     End Enum
 

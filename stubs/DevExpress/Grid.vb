@@ -178,11 +178,6 @@ Namespace DevExpress.XtraGrid
             dlg.Show(FindForm())
         End Sub
 
-        Public Sub Print()
-            Dim gv As GridView = TryCast(mView, GridView)
-            If gv IsNot Nothing Then Call New DevExpress.XtraPrinting.GridPrintDocument(gv).Print()
-        End Sub
-
         Public Overrides Sub Refresh()
             MyBase.Refresh()
         End Sub
@@ -202,8 +197,6 @@ Namespace DevExpress.XtraGrid.Columns
         Friend Owner As GridColumn
         Private mAllowEdit As Boolean = True
         Private mReadOnly As Boolean
-        Public Property AllowSort As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.Default
-        Public Property AllowGroup As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.Default
         Public Property AllowEdit As Boolean
             Get
                 Return mAllowEdit
@@ -234,7 +227,6 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property FieldName As String = ""
         Public Property ImageIndex As Integer = -1
         Public Property ImageAlignment As StringAlignment = StringAlignment.Near
-        Public Property Tag As Object
         Public ReadOnly Property OptionsColumn As New OptionsColumn With {.Owner = Me}
         Public ReadOnly Property DisplayFormat As New FormatInfo
 

@@ -43,7 +43,6 @@ Namespace DevExpress.XtraLayout
         Public Property Size As Size
         Public Property TextSize As Size
         Public Property AllowHotTrack As Boolean = True
-        Public Property Tag As Object
 
         Public Overridable Property Text As String
             Get
@@ -72,11 +71,6 @@ Namespace DevExpress.XtraLayout
             End Get
         End Property
 
-        Public ReadOnly Property Parent As LayoutGroup
-            Get
-                Return TryCast(ParentItem, LayoutGroup)
-            End Get
-        End Property
 
         Friend Sub Changed()
             Dim o As LayoutControl = Owner

@@ -12,7 +12,6 @@ Namespace DevExpress.Utils
 
     Public Enum HorzAlignment
         [Default] = 0
-        Near = 1
         Center = 2
         Far = 3
     End Enum
@@ -20,8 +19,6 @@ Namespace DevExpress.Utils
     Public Enum FormatType
         None = 0
         Numeric = 1
-        DateTime = 2
-        Custom = 3
     End Enum
 
     Public Class AppearanceOptions
@@ -55,10 +52,9 @@ Namespace DevExpress.Utils
     Public Class AppearanceObject
         Private mFore As Color = Color.Empty
         Private mBack As Color = Color.Empty
-        Private mFont As Font
         Public ReadOnly Property Options As New AppearanceOptions
         Public ReadOnly Property TextOptions As New TextOptions
-        ''' <summary>Raised when a color, the font or the text alignment is set.</summary>
+        ''' <summary>Raised when a color or the text alignment is set.</summary>
         Public Event Changed As EventHandler
 
         Public Sub New()
@@ -82,15 +78,6 @@ Namespace DevExpress.Utils
                 mBack = value : RaiseEvent Changed(Me, System.EventArgs.Empty)
             End Set
         End Property
-
-        Public Property Font As Font
-            Get
-                Return mFont
-            End Get
-            Set(value As Font)
-                mFont = value : RaiseEvent Changed(Me, System.EventArgs.Empty)
-            End Set
-        End Property
     End Class
 
     Public Class SerializableAppearanceObject
@@ -98,7 +85,6 @@ Namespace DevExpress.Utils
     End Class
 
     Public Class KeyShortcut
-        Public Shared ReadOnly Empty As New KeyShortcut(Keys.None)
         Public ReadOnly Property Key As Keys
         Public Sub New(key As Keys)
             Me.Key = key

@@ -17,10 +17,7 @@ Namespace DevExpress.XtraEditors
         TopLeft = 2
         TopRight = 3
         MiddleCenter = 4
-        MiddleLeft = 5
         MiddleRight = 6
-        BottomCenter = 7
-        BottomLeft = 8
         BottomRight = 9
     End Enum
 
