@@ -5,19 +5,14 @@ Imports System.Windows.Forms
 
 Namespace DevExpress.XtraBars.Alerter
 
-    ''' <summary>Show pops a small window at the bottom right of the screen that closes itself after AutoFormDelay ms.
+    ''' <summary>Show pops a small window at the bottom right of the screen that closes itself after 7 seconds.
     ''' The window does not belong to the component: disposing the component leaves it open.</summary>
     <ToolboxItem(False), DesignTimeVisible(False)>
     Public Class AlertControl
         Inherits Component
-        Public Property AutoFormDelay As Integer = 7000
 
         Public Sub New(container As IContainer)
             If container IsNot Nothing Then container.Add(Me)
-        End Sub
-
-        Public Sub Show(owner As Form, caption As String, text As String)
-            Show(owner, caption, text, "")
         End Sub
 
         Public Sub Show(owner As Form, caption As String, text As String, hotTrackedText As String)
@@ -34,7 +29,7 @@ Namespace DevExpress.XtraBars.Alerter
             End If
             Dim area As Rectangle = If(owner IsNot Nothing AndAlso owner.IsHandleCreated, Screen.FromControl(owner), Screen.PrimaryScreen).WorkingArea
             f.Location = New Point(area.Right - f.Width - 8, area.Bottom - f.Height - 8)
-            Dim t As New Timer With {.Interval = Math.Max(1, AutoFormDelay)}
+            Dim t As New Timer With {.Interval = 7000}
             AddHandler t.Tick, Sub(s, e)
                                    t.Stop()
                                    f.Close()

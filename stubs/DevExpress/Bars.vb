@@ -127,7 +127,6 @@ Namespace DevExpress.XtraBars
         Public Property Name As String = ""
         Public Property Id As Integer
         Public Property Description As String = ""
-        Public Property Hint As String = ""
         Public Property CategoryGuid As Guid
         Public Property ImageIndex As Integer = -1
         Public Property LargeImageIndex As Integer = -1
@@ -214,7 +213,7 @@ Namespace DevExpress.XtraBars
             v.Text = mCaption
             v.Enabled = mEnabled
             v.Available = mVisibility <> BarItemVisibility.Never
-            v.ToolTipText = If(SuperTip IsNot Nothing, SuperTip.ToString(), If(Hint, ""))
+            v.ToolTipText = If(SuperTip IsNot Nothing, SuperTip.ToString(), "")
             Dim mi As ToolStripMenuItem = TryCast(v, ToolStripMenuItem)
             If mi IsNot Nothing AndAlso mShortcut IsNot Nothing Then mi.ShortcutKeyDisplayString = mShortcut.ToString()
         End Sub

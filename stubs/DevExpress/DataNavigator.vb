@@ -76,7 +76,6 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property Edit As NavigatorButton
         Public ReadOnly Property EndEdit As NavigatorButton
         Public ReadOnly Property CancelEdit As NavigatorButton
-        Public Property PageRecordCount As Integer = 10
 
         Friend Sub New(nav As DataNavigator)
             Navigator = nav
@@ -111,7 +110,6 @@ Namespace DevExpress.XtraEditors
     Public Class DataNavigator
         Inherits Control
         Private mSource As Object
-        Private mMember As String = ""
         Private mManager As BindingManagerBase
         Private mList As IBindingList
         Private ReadOnly mCtls As New Dictionary(Of NavigatorButton, Button)
@@ -150,15 +148,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Property DataMember As String
-            Get
-                Return mMember
-            End Get
-            Set(value As String)
-                mMember = If(value, "") : Rebind()
-            End Set
-        End Property
-
         Private ReadOnly Property Source As BindingSource
             Get
                 Return TryCast(mSource, BindingSource)
@@ -175,10 +164,10 @@ Namespace DevExpress.XtraEditors
             mManager = Nothing
             mList = Nothing
             If mSource IsNot Nothing Then
-                If Source IsNot Nothing AndAlso mMember = "" Then
+                If Source IsNot Nothing Then
                     mManager = Source.CurrencyManager
                 Else
-                    mManager = If(BindingContext, New BindingContext)(mSource, mMember)
+                    mManager = If(BindingContext, New BindingContext)(mSource)
                 End If
                 AddHandler mManager.PositionChanged, AddressOf ManagerChanged
                 AddHandler mManager.CurrentChanged, AddressOf ManagerChanged
@@ -225,7 +214,7 @@ Namespace DevExpress.XtraEditors
             Dim e As New NavigatorButtonClickEventArgs(nb)
             RaiseEvent ButtonClick(Me, e)
             If e.Handled OrElse mManager Is Nothing Then UpdateButtons() : Return
-            Dim page As Integer = Math.Max(1, Buttons.PageRecordCount)
+            Dim page As Integer = 10
             Try
                 Select Case nb.ButtonType
                     Case NavigatorButtonType.First : mManager.Position = 0

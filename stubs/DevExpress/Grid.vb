@@ -1,5 +1,5 @@
 ' Stand-in for DevExpress.XtraGrid (DevExpress WinForms): GridControl, GridView, GridColumn, sort info, format
-' conditions, and DevExpress.Data.ColumnSortOrder. The view shows the rows of the control's DataSource/DataMember
+' conditions, and DevExpress.Data.ColumnSortOrder. The view shows the rows of the control's DataSource
 ' in an unbound System.Windows.Forms.DataGridView. Sorting, grouping, the auto-filter row and the find panel are
 ' kept in the view's own row index, so the data source's Sort/Filter are never touched and there is no new-row
 ' placeholder. Row handles are indexes into the data source's list; the focused row follows its Position both ways.
@@ -61,7 +61,6 @@ Namespace DevExpress.XtraGrid
         Implements ISupportInitialize
 
         Private mSource As Object
-        Private mMember As String = ""
         Private mView As BaseView
         Friend ReadOnly Grid As New DataGridView
         Friend ReadOnly FindPanel As New Panel With {.Dock = DockStyle.Top, .Height = 30, .Visible = False}
@@ -118,15 +117,6 @@ Namespace DevExpress.XtraGrid
             End Set
         End Property
 
-        Public Property DataMember As String
-            Get
-                Return mMember
-            End Get
-            Set(value As String)
-                mMember = If(value, "") : DataChanged()
-            End Set
-        End Property
-
         Public Property MainView As BaseView
             Get
                 Return mView
@@ -145,16 +135,16 @@ Namespace DevExpress.XtraGrid
 
         Protected Overrides Sub OnBindingContextChanged(e As System.EventArgs)
             MyBase.OnBindingContextChanged(e)
-            If mSource IsNot Nothing AndAlso Not (TypeOf mSource Is BindingSource AndAlso mMember = "") Then DataChanged()
+            If mSource IsNot Nothing AndAlso Not TypeOf mSource Is BindingSource Then DataChanged()
         End Sub
 
-        ' The list and currency manager behind DataSource/DataMember.
+        ' The list and currency manager behind DataSource.
         Friend Function GetManager() As CurrencyManager
             If mSource Is Nothing Then Return Nothing
-            If TypeOf mSource Is BindingSource AndAlso mMember = "" Then Return CType(mSource, BindingSource).CurrencyManager
+            If TypeOf mSource Is BindingSource Then Return CType(mSource, BindingSource).CurrencyManager
             Dim ctx As BindingContext = If(BindingContext, New BindingContext)
             Try
-                Return TryCast(ctx(mSource, mMember), CurrencyManager)
+                Return TryCast(ctx(mSource), CurrencyManager)
             Catch ex As Exception
                 Return Nothing
             End Try
