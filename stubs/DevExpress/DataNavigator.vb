@@ -121,7 +121,6 @@ Namespace DevExpress.XtraEditors
         Public Property ShowToolTips As Boolean = True
         Public Property StyleController As Object
         Public Event ButtonClick As NavigatorButtonClickEventHandler
-        Public Event PositionChanged As EventHandler
 
         Private Shared ReadOnly Faces As String() = {"", "|<", "<<", "<", ">", ">>", ">|", "+", "-", "Edit", "OK", "X"}
         Private Shared ReadOnly Hints As String() = {"", "First", "Previous Page", "Previous", "Next", "Next Page", "Last", "Append", "Delete", "Edit", "End Edit", "Cancel Edit"}
@@ -188,7 +187,6 @@ Namespace DevExpress.XtraEditors
 
         Private Sub ManagerChanged(sender As Object, e As System.EventArgs)
             UpdateButtons()
-            If e IsNot Nothing AndAlso sender Is mManager Then RaiseEvent PositionChanged(Me, System.EventArgs.Empty)
         End Sub
 
         Protected Overrides Sub OnBindingContextChanged(e As System.EventArgs)

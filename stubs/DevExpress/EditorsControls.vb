@@ -132,7 +132,6 @@ Namespace DevExpress.XtraEditors.Controls
     Public Class RadioGroupItem
         Public Property Value As Object
         Public Property Description As String
-        Public Property Enabled As Boolean = True
         Public Sub New(value As Object, description As String)
             Me.Value = value : Me.Description = description
         End Sub
