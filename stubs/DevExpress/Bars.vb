@@ -96,18 +96,12 @@ Namespace DevExpress.XtraBars
 
     ''' <summary>Designer form of a sub item's links: each entry becomes a link of the owner.</summary>
     Public Class LinksInfo
-        Inherits Collection(Of LinkPersistInfo)
+        Inherits DevExpress.Utils.OwnedCollection(Of LinkPersistInfo)
         Private ReadOnly mOwner As BarSubItem
         Friend Sub New(owner As BarSubItem)
             mOwner = owner
         End Sub
-        Public Sub AddRange(items As LinkPersistInfo())
-            For Each i As LinkPersistInfo In items
-                Add(i)
-            Next
-        End Sub
-        Protected Overrides Sub InsertItem(index As Integer, item As LinkPersistInfo)
-            MyBase.InsertItem(index, item)
+        Protected Overrides Sub Added(item As LinkPersistInfo)
             mOwner.ItemLinks.Add(item.Item, item.BeginGroup)
         End Sub
     End Class

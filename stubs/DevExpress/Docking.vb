@@ -167,18 +167,12 @@ Namespace DevExpress.XtraNavBar
     End Class
 
     Public Class NavLinkCollection
-        Inherits Collection(Of NavBarItemLink)
+        Inherits DevExpress.Utils.OwnedCollection(Of NavBarItemLink)
         Private ReadOnly mOwner As NavBarGroup
         Friend Sub New(owner As NavBarGroup)
             mOwner = owner
         End Sub
-        Public Sub AddRange(links As NavBarItemLink())
-            For Each l As NavBarItemLink In links
-                Add(l)
-            Next
-        End Sub
-        Protected Overrides Sub InsertItem(index As Integer, item As NavBarItemLink)
-            MyBase.InsertItem(index, item)
+        Protected Overrides Sub Added(item As NavBarItemLink)
             item.Group = mOwner
             If mOwner.NavBar IsNot Nothing Then mOwner.NavBar.Rebuild()
         End Sub
@@ -210,33 +204,22 @@ Namespace DevExpress.XtraNavBar
     End Class
 
     Public Class NavBarGroupCollection
-        Inherits Collection(Of NavBarGroup)
+        Inherits DevExpress.Utils.OwnedCollection(Of NavBarGroup)
         Private ReadOnly mOwner As NavBarControl
         Friend Sub New(owner As NavBarControl)
             mOwner = owner
         End Sub
-        Public Sub AddRange(groups As NavBarGroup())
-            For Each g As NavBarGroup In groups
-                Add(g)
-            Next
-        End Sub
-        Protected Overrides Sub InsertItem(index As Integer, item As NavBarGroup)
-            MyBase.InsertItem(index, item)
+        Protected Overrides Sub Added(item As NavBarGroup)
             item.NavBar = mOwner
             mOwner.Rebuild()
         End Sub
     End Class
 
     Public Class NavItemCollection
-        Inherits Collection(Of NavBarItem)
+        Inherits DevExpress.Utils.OwnedCollection(Of NavBarItem)
         Private ReadOnly mOwner As NavBarControl
         Friend Sub New(owner As NavBarControl)
             mOwner = owner
-        End Sub
-        Public Sub AddRange(items As NavBarItem())
-            For Each i As NavBarItem In items
-                Add(i)
-            Next
         End Sub
         ''' <summary>The item with this Name (Nothing if none).</summary>
         Default Public Overloads ReadOnly Property Item(name As String) As NavBarItem
@@ -244,8 +227,7 @@ Namespace DevExpress.XtraNavBar
                 Return Me.FirstOrDefault(Function(i) String.Equals(i.Name, name, StringComparison.OrdinalIgnoreCase))
             End Get
         End Property
-        Protected Overrides Sub InsertItem(index As Integer, item As NavBarItem)
-            MyBase.InsertItem(index, item)
+        Protected Overrides Sub Added(item As NavBarItem)
             item.NavBar = mOwner
         End Sub
     End Class

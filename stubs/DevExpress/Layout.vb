@@ -168,18 +168,12 @@ Namespace DevExpress.XtraLayout
     End Class
 
     Public Class LayoutGroupItemCollection
-        Inherits Collection(Of BaseLayoutItem)
+        Inherits DevExpress.Utils.OwnedCollection(Of BaseLayoutItem)
         Private ReadOnly mOwner As BaseLayoutItem
         Friend Sub New(owner As BaseLayoutItem)
             mOwner = owner
         End Sub
-        Public Sub AddRange(items As BaseLayoutItem())
-            For Each i As BaseLayoutItem In items
-                Add(i)
-            Next
-        End Sub
-        Protected Overrides Sub InsertItem(index As Integer, item As BaseLayoutItem)
-            MyBase.InsertItem(index, item)
+        Protected Overrides Sub Added(item As BaseLayoutItem)
             item.ParentItem = mOwner
             mOwner.Changed()
         End Sub

@@ -43,18 +43,12 @@ Namespace DevExpress.XtraBars.Ribbon
     End Class
 
     Public Class RibbonPageGroupCollection
-        Inherits Collection(Of RibbonPageGroup)
+        Inherits DevExpress.Utils.OwnedCollection(Of RibbonPageGroup)
         Private ReadOnly mOwner As RibbonPage
         Friend Sub New(owner As RibbonPage)
             mOwner = owner
         End Sub
-        Public Sub AddRange(groups As RibbonPageGroup())
-            For Each g As RibbonPageGroup In groups
-                Add(g)
-            Next
-        End Sub
-        Protected Overrides Sub InsertItem(index As Integer, item As RibbonPageGroup)
-            MyBase.InsertItem(index, item)
+        Protected Overrides Sub Added(item As RibbonPageGroup)
             item.Page = mOwner
             If mOwner.Ribbon IsNot Nothing Then mOwner.Ribbon.StructureChanged()
         End Sub
@@ -95,18 +89,12 @@ Namespace DevExpress.XtraBars.Ribbon
     End Class
 
     Public Class RibbonPageCollection
-        Inherits Collection(Of RibbonPage)
+        Inherits DevExpress.Utils.OwnedCollection(Of RibbonPage)
         Private ReadOnly mOwner As RibbonControl
         Friend Sub New(owner As RibbonControl)
             mOwner = owner
         End Sub
-        Public Sub AddRange(pages As RibbonPage())
-            For Each p As RibbonPage In pages
-                Add(p)
-            Next
-        End Sub
-        Protected Overrides Sub InsertItem(index As Integer, item As RibbonPage)
-            MyBase.InsertItem(index, item)
+        Protected Overrides Sub Added(item As RibbonPage)
             item.Ribbon = mOwner
             mOwner.StructureChanged()
         End Sub
@@ -114,23 +102,17 @@ Namespace DevExpress.XtraBars.Ribbon
 
     ''' <summary>Every item of a ribbon; Item(name) finds one by its Name.</summary>
     Public Class RibbonBarItems
-        Inherits Collection(Of BarItem)
+        Inherits DevExpress.Utils.OwnedCollection(Of BarItem)
         Private ReadOnly mOwner As RibbonControl
         Friend Sub New(owner As RibbonControl)
             mOwner = owner
-        End Sub
-        Public Sub AddRange(items As BarItem())
-            For Each i As BarItem In items
-                Add(i)
-            Next
         End Sub
         Default Public Overloads ReadOnly Property Item(name As String) As BarItem
             Get
                 Return Me.FirstOrDefault(Function(i) String.Equals(i.Name, name, StringComparison.OrdinalIgnoreCase))
             End Get
         End Property
-        Protected Overrides Sub InsertItem(index As Integer, item As BarItem)
-            MyBase.InsertItem(index, item)
+        Protected Overrides Sub Added(item As BarItem)
             item.Ribbon = mOwner
         End Sub
     End Class

@@ -116,4 +116,18 @@ Namespace DevExpress.Utils
         End Function
     End Class
 
+    ''' <summary>A designer collection (AddRange) whose owner is told of each item added.</summary>
+    Public MustInherit Class OwnedCollection(Of T)
+        Inherits System.Collections.ObjectModel.Collection(Of T)
+        Public Sub AddRange(items As T())
+            For Each i As T In items
+                Add(i)
+            Next
+        End Sub
+        Protected MustOverride Sub Added(item As T)
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
+            MyBase.InsertItem(index, item)
+            Added(item)
+        End Sub
+    End Class
 End Namespace
