@@ -177,7 +177,7 @@ Partial Public Class frmPOBudgets
         ' changes nothing.
         Dim rc = MessageBox.Show("Do you want to retreive new actual amounts at the same time?", "Recalculate Budget", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
         If rc = DialogResult.Yes Then
-            GetCurrentPOCosts()
+            rbGetActuals_ItemClick(sender, e)
         ElseIf rc = DialogResult.No Then
             CalculateBudget()
         Else

@@ -243,7 +243,7 @@ Partial Public Class frmPOBudgets
         'Prepare the SQL 
         '-----------------------------------------------------------------------------------------------------------------------------------
         SSql = "SELECT * FROM Purchase WHERE " &
-            "CostCenter = '" & BudGUID.ToString & "' AND " &
+            "CostCenter = '" & Replace(dBudgets.Item("BudCat"), "'", "''") & "' AND " &
             "Date >= '" & FromDate & "' AND " &
             "Date <= '" & ToDate & "' ORDER BY Date"
         MsgBox(SSql)

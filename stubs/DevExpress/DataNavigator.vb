@@ -171,8 +171,7 @@ Namespace DevExpress.XtraEditors
                 AddHandler mManager.PositionChanged, AddressOf ManagerChanged
                 AddHandler mManager.CurrentChanged, AddressOf ManagerChanged
                 AddHandler mManager.CurrentItemChanged, AddressOf ManagerChanged
-                RemoveHandler mManager.CurrentChanged, AddressOf EditValues.CurrentChanged
-                AddHandler mManager.CurrentChanged, AddressOf EditValues.CurrentChanged
+                EditValues.HookCurrent(mManager)
                 EditValues.EditCurrent(mManager)
                 mList = TryCast(TryCast(mManager, CurrencyManager)?.List, IBindingList)
                 If mList IsNot Nothing Then AddHandler mList.ListChanged, AddressOf ListChanged

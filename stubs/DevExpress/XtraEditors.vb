@@ -55,8 +55,26 @@ Namespace DevExpress.XtraEditors
             If drv IsNot Nothing AndAlso Not drv.IsEdit AndAlso Not drv.IsNew AndAlso drv.Row.RowState <> DataRowState.Detached Then drv.BeginEdit()
         End Sub
 
+        ' .NET's CurrencyManager shows the new current row in its bound controls before it raises CurrentChanged;
+        ' Mono's does it on PositionChanged, after. So the controls read their row first, then its edit begins.
         Public Shared Sub CurrentChanged(sender As Object, e As System.EventArgs)
-            EditCurrent(TryCast(sender, BindingManagerBase))
+            Dim m As BindingManagerBase = TryCast(sender, BindingManagerBase)
+            If m IsNot Nothing AndAlso m.Count > 0 AndAlso m.Position >= 0 Then
+                For Each b As Binding In m.Bindings
+                    Try
+                        b.ReadValue()
+                    Catch ex As Exception
+                    End Try
+                Next
+            End If
+            EditCurrent(m)
+        End Sub
+
+        ' Puts CurrentChanged first among the manager's handlers (ahead of the BindingSource that forwards the event).
+        Public Shared Sub HookCurrent(m As BindingManagerBase)
+            Dim fi As Reflection.FieldInfo = GetType(BindingManagerBase).GetField("onCurrentChangedHandler", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim h As EventHandler = AddressOf CurrentChanged
+            fi.SetValue(m, [Delegate].Combine(h, [Delegate].Remove(CType(fi.GetValue(m), EventHandler), h)))
         End Sub
 
         ' A row added by AddNew becomes current, as .NET's BindingSource does (Mono's leaves Position where it was).
@@ -307,8 +325,7 @@ Namespace DevExpress.XtraEditors
                 If l IsNot Nothing AndAlso Not mLists.Contains(l) Then
                     mLists.Add(l)
                     AddHandler l.ListChanged, AddressOf SourceListChanged
-                    RemoveHandler cm.CurrentChanged, AddressOf EditValues.CurrentChanged
-                    AddHandler cm.CurrentChanged, AddressOf EditValues.CurrentChanged
+                    EditValues.HookCurrent(cm)
                     EditValues.EditCurrent(cm)
                 End If
             Next

@@ -100,40 +100,6 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
-    Public Sub BudgetsOpenWithRowsGetActualsAndAddCategory()
-        Dim yr = Date.Today.Year
-        NewRow("Budgets", "BudgetID", "BudCat, BudType, BudGroup, BudYear, bud_JAN", "ACC-J49", 0, 1, yr, 100.0)
-        Db.Exec(Db.Buy, "INSERT INTO POItems (ItemID, PO_ID, Date, ItemNo, Account, Qty, UnitPrice) VALUES (@p0, @p1, @p2, 1, 'ACC-J49', 4, 12.5)",
-                Guid.NewGuid(), Guid.NewGuid(), New Date(yr, 1, 15))
-        Dim actJan = "", difJan = "", found = -1
-        Dim frm = OpenMain()
-        Try
-            Using ui As New Ui()
-                ui.Expect(Of frmPOBudgets)(Sub(f) InDialog(f, Sub()
-                                                                   found = f.bsBudgets.Find("BudCat", "ACC-J49")
-                                                                   f.bsBudgets.Position = found
-                                                                   f.rbGetActuals.PerformClick()
-                                                                   actJan = f.txtAct_JAN.Text : difJan = f.txtDif_JAN.Text
-                                                                   f.rbAddCategory.PerformClick()
-                                                               End Sub))
-                ui.Answer(DialogResult.OK)
-                ui.Expect(Of frmNewBudget)(Sub(f)
-                                               f.txtCategory.Text = "ACC-N49"
-                                               f.btnAccept.PerformClick()
-                                           End Sub)
-                frm.rbBudgets.PerformClick()
-                Check(ui)
-            End Using
-            Assert.True(found >= 0)
-            Assert.Equal("50.00", actJan)
-            Assert.Equal("50.00", difJan)
-            Assert.Equal(yr, CInt(Db.Scalar(Db.Evva, "SELECT BudYear FROM Budgets WHERE BudCat = 'ACC-N49' AND BudType = 0")))
-        Finally
-            frm.Close()
-        End Try
-    End Sub
-
-    <Fact>
     Public Sub UnderstockListCreatesRequisitionForSelectedParts()
         Dim vendor = NewRow("Contacts", "ContactID", "Reference, Company", "V-J47", "Vendor J47")
         Dim low = NewRow("Inventory", "UniqueID", "Description, InStockQty, MinLevel, ReorderQty, OnOrder, UnitPrice, VendorID", "Part J47 low", 1, 5, 10, False, 3.0, vendor)
@@ -369,6 +335,83 @@ Public Class MainFormTests
             Assert.Equal({"Suppliers", "Inventory"}, editable)
             Assert.Equal(1, CInt(Db.Scalar(Db.Evva, "SELECT COUNT(*) FROM Employees WHERE Name = 'Employee J51'")))
             Assert.Equal(1, CInt(Db.Scalar(Db.Buy, "SELECT COUNT(*) FROM ShipTo WHERE Description = 'Address J51' AND DType = 1")))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub BudgetsSavedShowOnReopenRemoveAndCloseLeaveMainUsable()
+        Dim pos = -2, janShown = "", jan = ""
+        Dim frm = OpenMain()
+        Try
+            Using ui As New Ui()
+                ui.Expect(Of frmPOBudgets)(Sub(f) InDialog(f, Sub()
+                                                                   For Each cat In {"BUD-A14", "BUD-B14"}
+                                                                       f.rbAddCategory.PerformClick()
+                                                                       f.txtBud_JAN.Text = "75"
+                                                                   Next
+                                                                   f.rbClose.PerformClick()
+                                                               End Sub))
+                For Each cat In {"BUD-A14", "BUD-B14"}
+                    ui.Expect(Of frmNewBudget)(Sub(f)
+                                                   f.txtCategory.Text = cat
+                                                   f.btnAccept.PerformClick()
+                                               End Sub)
+                Next
+                ui.Answer(DialogResult.Yes)
+                frm.rbBudgets.PerformClick()
+                ui.Expect(Of frmPOBudgets)(Sub(f) InDialog(f, Sub()
+                                                                   pos = f.bsBudgets.Position
+                                                                   jan = f.bsBudgets.Current("bud_JAN").ToString
+                                                                   janShown = f.txtBud_JAN.Text
+                                                                   f.bsBudgets.Position = f.bsBudgets.Find("BudCat", "BUD-B14")
+                                                                   f.rbRemoveCategory.PerformClick()
+                                                                   f.rbClose.PerformClick()
+                                                               End Sub))
+                ui.Answer(DialogResult.Yes).Answer(DialogResult.No)
+                frm.rbBudgets.PerformClick()
+                Check(ui)
+            End Using
+            Assert.Equal(0, pos)
+            Assert.Equal(Val(jan), Val(janShown))
+            Assert.True(frm.Enabled)
+            Assert.Equal(1, CInt(Db.Scalar(Db.Evva, "SELECT COUNT(*) FROM Budgets WHERE BudCat IN ('BUD-A14', 'BUD-B14') AND bud_JAN = 75")))
+            Assert.Equal(0, CInt(Db.Scalar(Db.Evva, "SELECT COUNT(*) FROM Budgets WHERE BudCat = 'BUD-B14'")))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub BudgetActualsComeFromCostCenterPOsAndRecalculateFetchesAccountItems()
+        Dim yr = Date.Today.Year
+        Db.Exec(Db.Buy, "INSERT INTO POQuick (AssignID, QItem, ItemType) VALUES (@p0, 'CC-100 Plant', 5002)", Guid.NewGuid())
+        Db.Exec(Db.Buy, "INSERT INTO Purchase (UniqueID, PONum, CostCenter, Date, CostTotal) VALUES (@p0, 'CC-J49', 'CC-100 Plant', @p1, 250)", Guid.NewGuid(), New Date(yr, 3, 9))
+        NewRow("Budgets", "BudgetID", "BudCat, BudType, BudGroup, BudYear, bud_MAR", "CC-100 Plant", 1, 1, yr, 400.0)
+        NewRow("Budgets", "BudgetID", "BudCat, BudType, BudGroup, BudYear, bud_FEB", "ACC-R49", 0, 1, yr, 100.0)
+        Db.Exec(Db.Buy, "INSERT INTO POItems (ItemID, PO_ID, Date, ItemNo, Account, Qty, UnitPrice) VALUES (@p0, @p1, @p2, 1, 'ACC-R49', 2, 10)",
+                Guid.NewGuid(), Guid.NewGuid(), New Date(yr, 2, 3))
+        Dim ccMar = "", ccDifMar = "", difFebShown = "", accFeb = "", accDifFeb = ""
+        Dim frm = OpenMain()
+        Try
+            Using ui As New Ui()
+                ui.Expect(Of frmPOBudgets)(Sub(f) InDialog(f, Sub()
+                                                                   f.bsBudgets.Position = f.bsBudgets.Find("BudCat", "CC-100 Plant")
+                                                                   f.rbGetActuals.PerformClick()
+                                                                   ccMar = f.txtAct_MAR.Text : ccDifMar = f.txtDif_MAR.Text
+                                                                   f.bsBudgets.Position = f.bsBudgets.Find("BudCat", "ACC-R49")
+                                                                   difFebShown = f.txtDif_FEB.Text
+                                                                   f.rbRecalulateTotals.PerformClick()
+                                                                   accFeb = f.txtAct_FEB.Text : accDifFeb = f.txtDif_FEB.Text
+                                                               End Sub))
+                ui.Answer(DialogResult.OK).Answer(DialogResult.Yes).Answer(DialogResult.OK)
+                frm.rbBudgets.PerformClick()
+                Check(ui)
+            End Using
+            Assert.Equal({"250.00", "150.00"}, {ccMar, ccDifMar})
+            Assert.Equal("100.00", difFebShown)
+            Assert.Equal({"20.00", "80.00"}, {accFeb, accDifFeb})
         Finally
             frm.Close()
         End Try
