@@ -546,11 +546,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 mFilling = False
             End Try
             ShowGroupPanel()
-            ' A list that has rows and no current one gets its first row focused, and so current (Mono's
-            ' CurrencyManager stays at -1 when rows come in under a filter or after a Reset).
-            If mManager IsNot Nothing AndAlso mManager.Count > 0 Then
-                If mManager.Position < 0 Then mManager.Position = 0 Else FocusGridRow(mManager.Position)
-            End If
+            If mManager IsNot Nothing AndAlso mManager.Count > 0 Then FocusGridRow(mManager.Position)
         End Sub
 
         Private Sub FillCells(row As DataGridViewRow, h As Integer)
@@ -691,14 +687,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
         End Sub
 
-        ' The DataGridView makes its first line current when shown; focus the data source's row instead. A list
-        ' with rows and none current got them without a list event (Mono's DataView misses the Reset that ends
-        ' a Fill), so the rows are built now and the first becomes current.
+        ' The DataGridView makes its first line current when shown; focus the data source's row instead.
         Private Sub Grid_Shown(sender As Object, e As System.EventArgs)
-            If Grid.IsHandleCreated Then Grid.BeginInvoke(New MethodInvoker(Sub()
-                                                                                If mManager Is Nothing OrElse mManager.Count = 0 Then Return
-                                                                                If mManager.Position < 0 Then RowsChanged() Else FocusGridRow(mManager.Position)
-                                                                            End Sub))
+            If Grid.IsHandleCreated Then Grid.BeginInvoke(New MethodInvoker(Sub() If mManager IsNot Nothing AndAlso mManager.Count > 0 Then FocusGridRow(mManager.Position)))
         End Sub
 
         Private Sub Grid_DirtyStateChanged(sender As Object, e As System.EventArgs)

@@ -70,11 +70,21 @@ Namespace DevExpress.XtraEditors
             EditCurrent(m)
         End Sub
 
-        ' Puts CurrentChanged first among the manager's handlers (ahead of the BindingSource that forwards the event).
+        ' When a Reset brings rows to a list with no current row, Mono's CurrencyManager raises PositionChanged
+        ' while the position is still -1 (so a handler that reads Current fails, and the list event is lost);
+        ' .NET makes the first row current first.
+        Public Shared Sub PositionChanged(sender As Object, e As System.EventArgs)
+            Dim m As BindingManagerBase = TryCast(sender, BindingManagerBase)
+            If m IsNot Nothing AndAlso m.Position < 0 AndAlso m.Count > 0 Then m.Position = 0
+        End Sub
+
+        ' Puts CurrentChanged and PositionChanged first among the manager's handlers (ahead of the BindingSource
+        ' that forwards the events).
         Public Shared Sub HookCurrent(m As BindingManagerBase)
-            Dim fi As Reflection.FieldInfo = GetType(BindingManagerBase).GetField("onCurrentChangedHandler", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            Dim h As EventHandler = AddressOf CurrentChanged
-            fi.SetValue(m, [Delegate].Combine(h, [Delegate].Remove(CType(fi.GetValue(m), EventHandler), h)))
+            For Each kv In {New KeyValuePair(Of String, EventHandler)("onCurrentChangedHandler", AddressOf CurrentChanged), New KeyValuePair(Of String, EventHandler)("onPositionChangedHandler", AddressOf PositionChanged)}
+                Dim fi As Reflection.FieldInfo = GetType(BindingManagerBase).GetField(kv.Key, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                fi.SetValue(m, [Delegate].Combine(kv.Value, [Delegate].Remove(CType(fi.GetValue(m), EventHandler), kv.Value)))
+            Next
         End Sub
 
         ' A row added by AddNew becomes current, as .NET's BindingSource does (Mono's leaves Position where it was).
