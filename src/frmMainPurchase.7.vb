@@ -57,7 +57,7 @@ Partial Public Class frmMainPurchase
                 ' The exported file is opened with the program associated with its extension. A
                 ' failure here does not undo the export.
                 oSendMail.StartInfo.FileName = SaveDialog.FileName
-                oSendMail.Start()
+                LaunchApp(oSendMail.StartInfo.FileName)
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Export File", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try

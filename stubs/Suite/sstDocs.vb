@@ -142,7 +142,13 @@ Namespace SuiteDialogs
             Dim link As String = LookupHelper.Txt(SelectedRow("DocLink"))
             If link = "" Then Exit Sub
             Try
-                Process.Start(New ProcessStartInfo(link) With {.UseShellExecute = True})
+                ' As the module's LaunchApp opens files: Mono does not hand a document path to the desktop.
+                If IO.Path.DirectorySeparatorChar = "/"c Then
+                    If Not link.Contains("://") Then link = link.Replace("\"c, "/"c)
+                    Process.Start(New ProcessStartInfo("xdg-open", """" & link.Replace("""", "\""") & """") With {.UseShellExecute = False})
+                Else
+                    Process.Start(New ProcessStartInfo(link) With {.UseShellExecute = True})
+                End If
             Catch ex As Exception
                 ShowError(ex)
             End Try

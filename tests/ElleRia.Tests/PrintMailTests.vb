@@ -433,4 +433,35 @@ Public Class PrintMailTests
             frm.Close()
         End Try
     End Sub
+
+    ''' <summary>J29: the exported file is handed to the system's opener (xdg-open), as F1 hands the help file.</summary>
+    <Fact>
+    Public Sub ExportOpensTheFileWithXdgOpen()
+        Dim num = "XDG" & id
+        NewPO(num, 1)
+        Dim bin = Path.Combine(Path.GetTempPath(), "opener-" & id), log = Path.Combine(bin, "opened.txt"), pdf = Path.Combine(bin, num & ".pdf")
+        Directory.CreateDirectory(bin)
+        File.WriteAllText(Path.Combine(bin, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & log & """" & vbLf)
+        Run("chmod", "+x """ & Path.Combine(bin, "xdg-open") & """")
+        Dim oldPath = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", bin & ":" & oldPath)
+        Dim frm = OpenMain()
+        Try
+            SelectPO(frm, num)
+            Using ui As New Ui()
+                ui.Expect(Of Form)(Sub(f) SaveAs(f, pdf, "PDF", ""))
+                frm.rbExportCurrent.PerformClick()
+                Dim until = Now.AddSeconds(10)
+                While Not File.Exists(log) And Now < until
+                    Application.DoEvents() : Threading.Thread.Sleep(50)
+                End While
+                Assert.Equal({"DialogForm: Export Purchase Document"}, ui.Seen)
+            End Using
+            Assert.Equal(pdf, File.ReadAllText(log).Trim())
+        Finally
+            frm.Close()
+            Environment.SetEnvironmentVariable("PATH", oldPath)
+            Directory.Delete(bin, True)
+        End Try
+    End Sub
 End Class
