@@ -413,6 +413,25 @@ Namespace DevExpress.XtraEditors
                 Return CType(mProps, RepositoryItemMemoEdit)
             End Get
         End Property
+
+        ' Mono's TextBox breaks a typed line with LF alone; the Windows edit control gives CR+LF, on which the
+        ' module splits addresses. The memo gives and stores CR+LF.
+        Public Overrides Property Text As String
+            Get
+                Return CrLf(MyBase.Text)
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+            End Set
+        End Property
+
+        Protected Overrides Function ParseText(s As String) As Object
+            Return CrLf(s)
+        End Function
+
+        Private Shared Function CrLf(s As String) As String
+            Return s.Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)
+        End Function
     End Class
 
     Public Class ButtonEdit

@@ -373,4 +373,29 @@ Public Class MainFormTests
             frm.Close()
         End Try
     End Sub
+
+    ''' <summary>Types text into a control as the keyboard does: one WM_CHAR per character, CR for Enter.</summary>
+    Private Shared Sub Typed(c As Control, text As String)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        For Each ch In text
+            wndProc.Invoke(c, {Message.Create(c.Handle, &H102, New IntPtr(AscW(ch)), IntPtr.Zero)})
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub InsertRequesterPutsAttnLineIntoTypedAddress()
+        Dim emp = NewRow("Employees", "EmployID", "Name", "Requester J13")
+        Dim id = NewPO("ATTN-J13")
+        Db.Exec(Db.Buy, "UPDATE Purchase SET RequesterID = @p0 WHERE UniqueID = @p1", emp, id)
+        Dim frm = OpenMain()
+        Try
+            SelectPO(frm, "ATTN-J13")
+            Typed(Ui.Descendants(frm.txtShipTo).OfType(Of TextBox)().First(), "Main Plant" & vbCr & "12 Road")
+            frm.btnInsertRequester.PerformClick()
+            frm.rbDBPostChanges.PerformClick()
+            Assert.Equal("Main Plant" & vbCrLf & "Attn: Requester J13" & vbCrLf & "12 Road", Db.Scalar(Db.Buy, "SELECT ShipTo FROM Purchase WHERE UniqueID = @p0", id))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
 End Class
