@@ -5,9 +5,10 @@ Imports System.Windows.Forms
 
 Namespace DevExpress.XtraEditors.Controls
 
-    ' Member order (and so the numeric values) as in DevExpress.
+    ' Numeric values as the module's designer files give them for the DevExpress version it was built against:
+    ' txtPONum's buttons are CType(1, ...) "Edit PO Number" (the code's Close) and CType(3, ...) "Check if Unique" (Left).
     Public Enum ButtonPredefines
-        Down = 1
+        Close = 1
         Up = 2
         Left = 3
         Ellipsis = 5
@@ -16,7 +17,6 @@ Namespace DevExpress.XtraEditors.Controls
         Combo = 12
         SpinUp = 13
         SpinDown = 14
-        Close = 17
         DropDown = 18
     End Enum
 
@@ -64,7 +64,7 @@ Namespace DevExpress.XtraEditors.Controls
         Friend Function FaceText() As String
             If Caption <> "" Then Return Caption
             Select Case Kind
-                Case ButtonPredefines.Combo, ButtonPredefines.DropDown, ButtonPredefines.Down, ButtonPredefines.SpinDown : Return "v"
+                Case ButtonPredefines.Combo, ButtonPredefines.DropDown, ButtonPredefines.SpinDown : Return "v"
                 Case ButtonPredefines.Up, ButtonPredefines.SpinUp : Return "^"
                 Case ButtonPredefines.Left : Return "<"
                 Case ButtonPredefines.Close : Return "x"

@@ -398,4 +398,25 @@ Public Class MainFormTests
             frm.Close()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub PONumberFirstButtonEditsNumberSecondChecksIt()
+        Dim id = NewPO("PONUM-J10")
+        Dim frm = OpenMain()
+        Try
+            SelectPO(frm, "PONUM-J10")
+            Using ui As New Ui()
+                ui.Type("PONUM-J10-NEW")
+                frm.txtPONum.PerformClick(frm.txtPONum.Properties.Buttons(0))
+                ui.Answer(DialogResult.OK)
+                frm.txtPONum.PerformClick(frm.txtPONum.Properties.Buttons(1))
+                Check(ui)
+                Assert.EndsWith(": Edit Document Number", ui.Seen(0))
+                Assert.Equal("MessageBoxForm: Check PO Number", ui.Seen(1))
+            End Using
+            Assert.Equal("PONUM-J10-NEW", Db.Scalar(Db.Buy, "SELECT PONum FROM Purchase WHERE UniqueID = @p0", id))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
 End Class
