@@ -468,7 +468,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     c.Width = col.Width
                     c.Tag = col
                     c.SortMode = DataGridViewColumnSortMode.Programmatic
-                    c.ReadOnly = Not CanEdit(col)
+                    ' A text column stays open to the auto-filter row's cell; its data cells refuse edits in CellBeginEdit.
+                    c.ReadOnly = isBool AndAlso Not CanEdit(col)
                     If TypeOf col.ColumnEdit Is RepositoryItemTextEdit AndAlso TypeOf c Is DataGridViewTextBoxColumn AndAlso CType(col.ColumnEdit, RepositoryItemTextEdit).MaxLength > 0 Then
                         CType(c, DataGridViewTextBoxColumn).MaxInputLength = CType(col.ColumnEdit, RepositoryItemTextEdit).MaxLength
                     End If
@@ -743,7 +744,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private Sub Grid_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
             Dim col As GridColumn = ColumnOf(e.ColumnIndex)
             If Grid.Rows(e.RowIndex).Tag Is FilterRowTag Then Return
-            If col IsNot Nothing AndAlso (TypeOf col.ColumnEdit Is RepositoryItemImageComboBox OrElse TypeOf col.ColumnEdit Is RepositoryItemLookUpEdit) Then e.Cancel = True
+            If col IsNot Nothing AndAlso (Not CanEdit(col) OrElse TypeOf col.ColumnEdit Is RepositoryItemImageComboBox OrElse TypeOf col.ColumnEdit Is RepositoryItemLookUpEdit) Then e.Cancel = True
         End Sub
 
         ' A click on an editable cell of a list column drops its list (the current Items / lookup rows).

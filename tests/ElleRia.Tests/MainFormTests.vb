@@ -419,4 +419,30 @@ Public Class MainFormTests
             frm.Close()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub FilterRowTypedValueNarrowsLookupList()
+        NewPO("FR8-1001")
+        NewPO("FR8-2002")
+        Dim frm = OpenMain()
+        Try
+            Dim all = frm.GridView2.RowCount
+            Dim g = Ui.Descendants(frm.gridLookup).OfType(Of DataGridView)().First()
+            Dim col = g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Tag Is frm.colPONum).Index
+            Dim typeIn = Sub(value As String)
+                             g.CurrentCell = g.Rows(0).Cells(col)  ' the filter row's cell
+                             g.BeginEdit(True)
+                             g.EditingControl.Text = ""
+                             Typed(g.EditingControl, value)
+                             g.EndEdit()
+                             Application.DoEvents()
+                         End Sub
+            typeIn("FR8-1")
+            Assert.Equal({"FR8-1001"}, g.Rows.Cast(Of DataGridViewRow)().Skip(1).Select(Function(r) r.Cells(col).Value).ToArray())
+            typeIn("")
+            Assert.Equal(all, frm.GridView2.RowCount)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
 End Class
