@@ -189,6 +189,27 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
         End Sub
 
+        ' Mono's DataView tells a value set on a row only when the row's edit ends (.NET's tells it at once), so
+        ' the view repaints a shown row when one of its values changes, from its table's ColumnChanged.
+        Private mTable As DataTable
+
+        Private Sub HookTable()
+            Dim dv As DataView = TryCast(If(TypeOf mList Is BindingSource, CType(mList, BindingSource).List, mList), DataView)
+            Dim t As DataTable = If(dv Is Nothing, Nothing, dv.Table)
+            If t Is mTable Then Return
+            If mTable IsNot Nothing Then RemoveHandler mTable.ColumnChanged, AddressOf TableColumnChanged
+            mTable = t
+            If mTable IsNot Nothing Then AddHandler mTable.ColumnChanged, AddressOf TableColumnChanged
+        End Sub
+
+        Private Sub TableColumnChanged(sender As Object, e As DataColumnChangeEventArgs)
+            Dim l As IList = List
+            If l Is Nothing Then Return
+            For Each h As Integer In mRowOf.Keys
+                If h < l.Count AndAlso TypeOf l(h) Is DataRowView AndAlso CType(l(h), DataRowView).Row Is e.Row Then RefreshRow(h) : Return
+            Next
+        End Sub
+
         Private Sub ManagerPositionChanged(sender As Object, e As System.EventArgs)
             If mFilling Then Return
             FocusGridRow(mManager.Position)
@@ -498,6 +519,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If mProps Is Nothing AndAlso mManager IsNot Nothing Then LayoutChanged() : Return
             Dim g As DataGridView = Grid
             If g.IsCurrentCellInEditMode Then g.CancelEdit()
+            HookTable()
             BuildEntries()
             mFilling = True
             Try
