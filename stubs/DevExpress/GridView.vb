@@ -188,6 +188,27 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
         End Sub
 
+        ' Mono's DataView tells a value set on a row only when the row's edit ends (.NET's tells it at once), so
+        ' the view repaints a shown row when one of its values changes, from its table's ColumnChanged.
+        Private mTable As DataTable
+
+        Private Sub HookTable()
+            Dim dv As DataView = TryCast(If(TypeOf mList Is BindingSource, CType(mList, BindingSource).List, mList), DataView)
+            Dim t As DataTable = If(dv Is Nothing, Nothing, dv.Table)
+            If t Is mTable Then Return
+            If mTable IsNot Nothing Then RemoveHandler mTable.ColumnChanged, AddressOf TableColumnChanged
+            mTable = t
+            If mTable IsNot Nothing Then AddHandler mTable.ColumnChanged, AddressOf TableColumnChanged
+        End Sub
+
+        Private Sub TableColumnChanged(sender As Object, e As DataColumnChangeEventArgs)
+            Dim l As IList = List
+            If l Is Nothing Then Return
+            For Each h As Integer In mRowOf.Keys
+                If h < l.Count AndAlso TypeOf l(h) Is DataRowView AndAlso CType(l(h), DataRowView).Row Is e.Row Then RefreshRow(h) : Return
+            Next
+        End Sub
+
         Private Sub ManagerPositionChanged(sender As Object, e As System.EventArgs)
             If mFilling Then Return
             FocusGridRow(mManager.Position)
@@ -467,7 +488,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     c.Width = col.Width
                     c.Tag = col
                     c.SortMode = DataGridViewColumnSortMode.Programmatic
-                    c.ReadOnly = Not CanEdit(col)
+                    ' A text column stays open to the auto-filter row's cell; its data cells refuse edits in CellBeginEdit.
+                    c.ReadOnly = isBool AndAlso Not CanEdit(col)
                     If TypeOf col.ColumnEdit Is RepositoryItemTextEdit AndAlso TypeOf c Is DataGridViewTextBoxColumn AndAlso CType(col.ColumnEdit, RepositoryItemTextEdit).MaxLength > 0 Then
                         CType(c, DataGridViewTextBoxColumn).MaxInputLength = CType(col.ColumnEdit, RepositoryItemTextEdit).MaxLength
                     End If
@@ -496,6 +518,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If mProps Is Nothing AndAlso mManager IsNot Nothing Then LayoutChanged() : Return
             Dim g As DataGridView = Grid
             If g.IsCurrentCellInEditMode Then g.CancelEdit()
+            HookTable()
             BuildEntries()
             mFilling = True
             Try
@@ -742,7 +765,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private Sub Grid_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
             Dim col As GridColumn = ColumnOf(e.ColumnIndex)
             If Grid.Rows(e.RowIndex).Tag Is FilterRowTag Then Return
-            If col IsNot Nothing AndAlso (TypeOf col.ColumnEdit Is RepositoryItemImageComboBox OrElse TypeOf col.ColumnEdit Is RepositoryItemLookUpEdit) Then e.Cancel = True
+            If col IsNot Nothing AndAlso (Not CanEdit(col) OrElse TypeOf col.ColumnEdit Is RepositoryItemImageComboBox OrElse TypeOf col.ColumnEdit Is RepositoryItemLookUpEdit) Then e.Cancel = True
         End Sub
 
         ' A click on an editable cell of a list column drops its list (the current Items / lookup rows).

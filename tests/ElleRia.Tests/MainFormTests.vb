@@ -416,4 +416,76 @@ Public Class MainFormTests
             frm.Close()
         End Try
     End Sub
+
+    ''' <summary>Types text into a control as the keyboard does: one WM_CHAR per character, CR for Enter.</summary>
+    Private Shared Sub Typed(c As Control, text As String)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        For Each ch In text
+            wndProc.Invoke(c, {Message.Create(c.Handle, &H102, New IntPtr(AscW(ch)), IntPtr.Zero)})
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub InsertRequesterPutsAttnLineIntoTypedAddress()
+        Dim emp = NewRow("Employees", "EmployID", "Name", "Requester J13")
+        Dim id = NewPO("ATTN-J13")
+        Db.Exec(Db.Buy, "UPDATE Purchase SET RequesterID = @p0 WHERE UniqueID = @p1", emp, id)
+        Dim frm = OpenMain()
+        Try
+            SelectPO(frm, "ATTN-J13")
+            Typed(Ui.Descendants(frm.txtShipTo).OfType(Of TextBox)().First(), "Main Plant" & vbCr & "12 Road")
+            frm.btnInsertRequester.PerformClick()
+            frm.rbDBPostChanges.PerformClick()
+            Assert.Equal("Main Plant" & vbCrLf & "Attn: Requester J13" & vbCrLf & "12 Road", Db.Scalar(Db.Buy, "SELECT ShipTo FROM Purchase WHERE UniqueID = @p0", id))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PONumberFirstButtonEditsNumberSecondChecksIt()
+        Dim id = NewPO("PONUM-J10")
+        Dim frm = OpenMain()
+        Try
+            SelectPO(frm, "PONUM-J10")
+            Using ui As New Ui()
+                ui.Type("PONUM-J10-NEW")
+                frm.txtPONum.PerformClick(frm.txtPONum.Properties.Buttons(0))
+                ui.Answer(DialogResult.OK)
+                frm.txtPONum.PerformClick(frm.txtPONum.Properties.Buttons(1))
+                Check(ui)
+                Assert.EndsWith(": Edit Document Number", ui.Seen(0))
+                Assert.Equal("MessageBoxForm: Check PO Number", ui.Seen(1))
+            End Using
+            Assert.Equal("PONUM-J10-NEW", Db.Scalar(Db.Buy, "SELECT PONum FROM Purchase WHERE UniqueID = @p0", id))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FilterRowTypedValueNarrowsLookupList()
+        NewPO("FR8-1001")
+        NewPO("FR8-2002")
+        Dim frm = OpenMain()
+        Try
+            Dim all = frm.GridView2.RowCount
+            Dim g = Ui.Descendants(frm.gridLookup).OfType(Of DataGridView)().First()
+            Dim col = g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Tag Is frm.colPONum).Index
+            Dim typeIn = Sub(value As String)
+                             g.CurrentCell = g.Rows(0).Cells(col)  ' the filter row's cell
+                             g.BeginEdit(True)
+                             g.EditingControl.Text = ""
+                             Typed(g.EditingControl, value)
+                             g.EndEdit()
+                             Application.DoEvents()
+                         End Sub
+            typeIn("FR8-1")
+            Assert.Equal({"FR8-1001"}, g.Rows.Cast(Of DataGridViewRow)().Skip(1).Select(Function(r) r.Cells(col).Value).ToArray())
+            typeIn("")
+            Assert.Equal(all, frm.GridView2.RowCount)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
 End Class
