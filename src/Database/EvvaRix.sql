@@ -40,7 +40,7 @@ CREATE TABLE Inventory (
     MaxLevel int,
     MinLevel int,
     ReorderQty int,
-    OnOrder bit,
+    OnOrder bit NOT NULL DEFAULT 0,
     Discontinue bit,
     SellPrice float,
     UnitPrice float,

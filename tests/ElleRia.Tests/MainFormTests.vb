@@ -373,4 +373,36 @@ Public Class MainFormTests
             frm.Close()
         End Try
     End Sub
+
+    ''' <summary>Issue 15 (J17, J47): a part made in Go > Inventory, with no on-order flag typed, is listed as understock and added to a PO.</summary>
+    <Fact>
+    Public Sub PartMadeInInventoryIsUnderstockAndAddedToPO()
+        Dim id = NewPO("PART-J17"), found = -1
+        Dim frm = OpenMain()
+        Try
+            SelectPO(frm, "PART-J17")
+            Using ui As New Ui()
+                ui.Expect(Of LookupForm)(Sub(f) InDialog(f, Sub() f.btnAdd.PerformClick()))
+                ui.Expect(Of RecordForm)(Sub(r)
+                                             r.Fields("Description").Text = "Part J17 made" : r.Fields("InStockQty").Text = "1"
+                                             r.Fields("MinLevel").Text = "4" : r.Fields("ReorderQty").Text = "6"
+                                             r.PressOK()
+                                         End Sub)
+                frm.rbInvntoryDB.PerformClick()
+                Dim part = CType(Db.Scalar(Db.Evva, "SELECT UniqueID FROM Inventory WHERE Description = 'Part J17 made'"), Guid)
+                ui.Expect(Of frmUnderStock)(Sub(f) InDialog(f, Sub() found = f.bsInventory.Find("UniqueID", part)))
+                ui.Answer(DialogResult.No)
+                frm.rbUnderStock.PerformClick()
+                Pick(ui, part)
+                frm.btnAddPart.PerformClick()
+                Check(ui)
+                Assert.True(found >= 0)
+                frm.rbDBPostChanges.PerformClick()
+                Assert.Equal(6.0, Db.Scalar(Db.Buy, "SELECT Qty FROM POItems WHERE PO_ID = @p0 AND PartID = @p1", id, part))
+                Assert.True(CBool(Db.Scalar(Db.Evva, "SELECT OnOrder FROM Inventory WHERE UniqueID = @p0", part)))
+            End Using
+        Finally
+            frm.Close()
+        End Try
+    End Sub
 End Class
