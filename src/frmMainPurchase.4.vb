@@ -10,6 +10,7 @@ Partial Public Class frmMainPurchase
         Try
             Me.Cursor = Cursors.WaitCursor
 
+            SendNewNotices(POGuid) ' before the Fill, so the list loads the SentEmail it writes
             Me.taPurchase.Fill(Me.MCBuyDataSet.Purchase)
             Me.taPOItems.Fill(Me.MCBuyDataSet.POItems)
             Me.taAttachments.Fill(Me.MCBuyDataSet.Attachments)
@@ -271,7 +272,6 @@ Partial Public Class frmMainPurchase
         ' Runs on every change of row, including the row added by AddNewRecord.
         RefreshInfo()
         ShowPurchaseRecord()
-        SendNewNotices(POGuid)
     End Sub
 
     Private Sub FilterAssoicated(ByVal RecUID As Guid)

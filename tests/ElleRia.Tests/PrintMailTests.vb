@@ -221,9 +221,9 @@ Public Class PrintMailTests
         End Try
     End Sub
 
-    ''' <summary>Issue 11 (J33): a new document saved, then a move to another document, sends one notice and marks it sent.</summary>
+    ''' <summary>Issue 11 (J33): a new document saved, then a refresh on another document, sends one notice and marks it sent.</summary>
     <Fact>
-    Public Sub NewDocumentNoticeIsSentOnceAfterMove()
+    Public Sub NewDocumentNoticeIsSentOnceOnRefresh()
         Dim other = "NTC" & id
         NewPO(other, 1)
         Db.Exec(Db.Buy, "UPDATE Purchase SET SentEmail = 1 WHERE SentEmail = 0")  ' only this test's new document is waiting
@@ -242,9 +242,9 @@ Public Class PrintMailTests
                 frm.rbDBPostChanges.PerformClick()
                 Assert.False(CBool(Db.Scalar(Db.Buy, "SELECT SentEmail FROM Purchase WHERE UniqueID = @p0", newDoc)))
                 SelectPO(frm, other)
+                frm.rbRefresh.PerformClick()
                 Assert.True(sink.WaitFor(1))
-                frm.bsPurchase.Position = frm.bsPurchase.Find("UniqueID", newDoc)
-                SelectPO(frm, other)
+                frm.rbRefresh.PerformClick()
                 Threading.Thread.Sleep(500) : Application.DoEvents()
                 Assert.Equal(1, sink.Messages.Count)
                 Assert.Contains("notice-" & id & "@example.com", sink.Messages(0))
@@ -431,6 +431,36 @@ Public Class PrintMailTests
             Assert.Equal("COPY" & id, box.Text)
         Finally
             frm.Close()
+        End Try
+    End Sub
+
+    ''' <summary>Issue 15 (J33, J36): a comment typed on a document whose notice has gone out is saved.</summary>
+    <Fact>
+    Public Sub CommentOnNotifiedDocumentIsSaved()
+        Dim num = "ZCM" & id
+        Dim po = NewPO(num, 1)
+        Db.Exec(Db.Buy, "UPDATE Purchase SET SentEmail = 1 WHERE SentEmail = 0")
+        Db.Exec(Db.Buy, "UPDATE Purchase SET SentEmail = 0, MailTo = @p1 WHERE UniqueID = @p0", po, "notice-" & id & "@example.com")
+        SaveSetting("Maintenance Coordinator", "Purchasing", "New PO Email", "True")
+        Dim frm As frmMainPurchase = Nothing
+        Try
+            Using sink As New SmtpSink(), ui As New Ui()
+                frm = OpenMain()
+                Assert.True(sink.WaitFor(1))
+                Assert.Contains("Document No: " & num, sink.Messages(0))
+                SelectPO(frm, num)
+                ui.Expect(Of frmComments)(Sub(f)
+                                              f.txtComments.Text = "Comment " & id
+                                              f.btnOK.PerformClick()
+                                          End Sub)
+                frm.rbPOComments.PerformClick()
+                frm.rbDBPostChanges.PerformClick()
+                Assert.True(ui.Done, String.Join(";", ui.Seen))
+            End Using
+            Assert.Equal("Comment " & id, Db.Scalar(Db.Buy, "SELECT Comments FROM Purchase WHERE UniqueID = @p0", po))
+        Finally
+            If frm IsNot Nothing Then frm.Close()
+            DeleteSetting("Maintenance Coordinator", "Purchasing", "New PO Email")
         End Try
     End Sub
 End Class
