@@ -316,6 +316,7 @@ Public Class frmPOQuick
         AddingRecord = True
         Try
             bsPOQuick.AddNew()
+            If Not AddingRecord Then Exit Try ' CurrentChanged ran AddNewItem, which saved the item; the row now current may be another
             Dim drV As DataRowView = CType(bsPOQuick.Current, DataRowView)
             Dim newAssignID As Guid = Guid.NewGuid()
             drV("AssignID") = newAssignID

@@ -405,4 +405,31 @@ Public Class MainFormTests
             frm.Close()
         End Try
     End Sub
+
+    ''' <summary>Issue 15 (J14): two Add New in a quick list add both names and change no other item.</summary>
+    <Fact>
+    Public Sub QuickListAddNewTwiceAddsBothAndChangesNoOther()
+        Dim kept = Guid.NewGuid()
+        Db.Exec(Db.Buy, "INSERT INTO POQuick (AssignID, QItem, ItemType) VALUES (@p0, 'Project Omega', 5018)", kept)
+        NewPO("QUICK2-J14")
+        Dim frm = OpenMain()
+        Try
+            SelectPO(frm, "QUICK2-J14")
+            Using ui As New Ui()
+                ui.Expect(Of frmPOQuick)(Sub(f) InDialog(f, Sub()
+                                                                 f.btnAddNew.PerformClick()
+                                                                 f.btnAddNew.PerformClick()
+                                                             End Sub))
+                ui.Type("Project Alpha").Type("Project Beta").Answer(DialogResult.Yes)
+                frm.btnProject.PerformClick()
+                Check(ui)
+            End Using
+            For Each name In {"Project Alpha", "Project Beta"}
+                Assert.Equal(1, CInt(Db.Scalar(Db.Buy, "SELECT COUNT(*) FROM POQuick WHERE QItem = @p0 AND ItemType = 5018", name)))
+            Next
+            Assert.Equal("Project Omega", Db.Scalar(Db.Buy, "SELECT QItem FROM POQuick WHERE AssignID = @p0", kept))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
 End Class
