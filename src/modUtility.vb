@@ -79,7 +79,11 @@ Module modUtility
                 oMsg.Subject = Replace(Replace(MsgSubject, vbCr, " "), vbLf, " ")
                 oMsg.Body = MsgText
                 If Trim(Attachment) <> "" Then oMsg.Attachments.Add(New Attachment(LocalPath(Trim(Attachment))))
-                oSmtp.Send(oMsg)
+                Try
+                    oSmtp.Send(oMsg)
+                Finally
+                    oMsg.Attachments.Dispose() ' under Mono, disposing the message leaves its attachments' files open
+                End Try
             End Using
             Return True
         Catch ex As Exception

@@ -49,7 +49,11 @@ Namespace SSTMail
                     If IO.Path.DirectorySeparatorChar = "/"c Then f = f.Replace("\"c, "/"c)
                     msg.Attachments.Add(New Attachment(f))
                 Next
-                smtp.Send(msg)
+                Try
+                    smtp.Send(msg)
+                Finally
+                    msg.Attachments.Dispose() ' under Mono, disposing the message leaves its attachments' files open
+                End Try
             End Using
         End Sub
     End Class

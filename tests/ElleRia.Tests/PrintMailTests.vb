@@ -463,4 +463,52 @@ Public Class PrintMailTests
             DeleteSetting("Maintenance Coordinator", "Purchasing", "New PO Email")
         End Try
     End Sub
+
+    ''' <summary>Holds the finalizer thread until Gate is set, so no collection closes a file the program left open.</summary>
+    Private Class FinalizerHold
+        Public Shared ReadOnly Gate As New Threading.ManualResetEvent(False), Holding As New Threading.ManualResetEvent(False)
+        Protected Overrides Sub Finalize()
+            Holding.Set()
+            Gate.WaitOne()
+        End Sub
+    End Class
+
+    ''' <summary>Issue 15 (J30): two mails in a row both carry the document's PDF, with no collection between them.</summary>
+    <Fact>
+    Public Sub TwoMailsInARowBothCarryThePdf()
+        Dim num = "MP2" & id
+        NewPO(num, 1)
+        Dim frm = OpenMain()
+        Do
+            For i = 1 To 10 : Dim hold As New FinalizerHold : Next
+            GC.Collect()
+        Loop Until FinalizerHold.Holding.WaitOne(200)
+        Try
+            SelectPO(frm, num)
+            Using sink As New SmtpSink(), ui As New Ui()
+                For i = 1 To 2
+                    ui.Expect(Of Form)(
+                        Sub(f)
+                            If f.Text <> "New Message" Then Exit Sub  ' another window (an error) fails the test below
+                            Ui.Descendants(f).OfType(Of TextBox)().First().Text = "vendor-" & id & "@example.com"
+                            Ui.Descendants(f).OfType(Of Button)().First(Function(b) b.Text = "Send").PerformClick()
+                        End Sub)
+                    frm.rbMailPurchaseOrder.PerformClick()
+                Next
+                FinalizerHold.Gate.Set()  ' pdftotext below needs the finalizer thread
+                Assert.Equal({"frmComposer: New Message", "frmComposer: New Message"}, ui.Seen)
+                Assert.True(sink.WaitFor(2))
+                Dim file = Path.Combine(Path.GetTempPath(), "mail-" & id & ".pdf")
+                For Each msg In sink.Messages
+                    Dim m = Regex.Match(msg, "name=""?PODoc\.pdf""?.*?\r?\n\r?\n(?<b>[A-Za-z0-9+/=\r\n]+)", RegexOptions.Singleline)
+                    IO.File.WriteAllBytes(file, Convert.FromBase64String(Regex.Replace(m.Groups("b").Value, "\s", "")))
+                    Assert.Contains("Widget-" & id, PdfText(file))
+                Next
+                IO.File.Delete(file)
+            End Using
+        Finally
+            FinalizerHold.Gate.Set()
+            frm.Close()
+        End Try
+    End Sub
 End Class
