@@ -4,7 +4,7 @@ Imports C1.C1Preview
 Module modReports
 
     '- One report column: caption, width ("" shares what is left), kind (t text, d date,
-    '- n number and c currency, both summed) and the value taken from a row
+    '- n number and c currency, both summed, p a price: currency not summed) and the value taken from a row
     Private Class RptCol
         Public Caption As String
         Public Width As String
@@ -81,7 +81,7 @@ Module modReports
         Dim nCols As Integer = Cols.Count
         For c As Integer = 0 To nCols - 1
             If Cols(c).Width <> "" Then t.Cols(c).Width = Cols(c).Width
-            SetCell(t, 0, c, Cols(c).Caption, True, cHead, 8, If(Cols(c).Kind = "n" Or Cols(c).Kind = "c", AlignHorzEnum.Right, AlignHorzEnum.Left))
+            SetCell(t, 0, c, Cols(c).Caption, True, cHead, 8, If(InStr("ncp", Cols(c).Kind) > 0, AlignHorzEnum.Right, AlignHorzEnum.Left))
         Next
         t.RowGroups(0, 1).Header = TableHeaderEnum.Page
         Dim iRow As Integer = 1
@@ -117,16 +117,16 @@ Module modReports
                 Dim oVal As Object = Cols(c).Value(dr)
                 Dim sVal As String = ""
                 Select Case Cols(c).Kind
-                    Case "c", "n"
+                    Case "c", "n", "p"
                         Dim dVal As Double = If(IsNumeric(oVal), CDbl(oVal), 0)
-                        Totals(c) += dVal : GroupTotals(c) += dVal
-                        sVal = If(Cols(c).Kind = "c", FormatCurrency(dVal, 2), FormatNumber(dVal, If(dVal = Int(dVal), 0, 2)))
+                        If Cols(c).Kind <> "p" Then Totals(c) += dVal : GroupTotals(c) += dVal
+                        sVal = If(Cols(c).Kind <> "n", FormatCurrency(dVal, 2), FormatNumber(dVal, If(dVal = Int(dVal), 0, 2)))
                     Case "d"
                         If IsDate(oVal) Then sVal = FormatDateTime(CDate(oVal), DateFormat.ShortDate)
                     Case Else
                         sVal = If(oVal Is Nothing OrElse IsDBNull(oVal), "", CStr(oVal))
                 End Select
-                SetCell(t, iRow, c, sVal, False, Color.Empty, 9, If(Cols(c).Kind = "n" Or Cols(c).Kind = "c", AlignHorzEnum.Right, AlignHorzEnum.Left))
+                SetCell(t, iRow, c, sVal, False, Color.Empty, 9, If(InStr("ncp", Cols(c).Kind) > 0, AlignHorzEnum.Right, AlignHorzEnum.Left))
             Next
             iRow += 1
         Next
@@ -234,7 +234,7 @@ Module modReports
                 New RptCol("Description", "", "t", Function(r) Txt(r, "Description")),
                 New RptCol("Account", "1.1in", "t", Function(r) Txt(r, "Account")),
                 New RptCol(If(QtyCol = "Qty", "Qty", "Qty Received"), "0.8in", "n", Function(r) Num(r, QtyCol)),
-                New RptCol("Unit Price", "0.85in", "c", Function(r) Num(r, "UnitPrice")),
+                New RptCol("Unit Price", "0.85in", "p", Function(r) Num(r, "UnitPrice")),
                 New RptCol("Amount", "0.95in", "c", Function(r) Num(r, QtyCol) * Num(r, "UnitPrice"))}
             Dim GroupOf As Func(Of DataRow, String) = Nothing
             If GroupIndex = 1 Then GroupOf = Function(r) MonthGroup(r, DateCol)
