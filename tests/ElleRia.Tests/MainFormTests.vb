@@ -488,4 +488,63 @@ Public Class MainFormTests
             frm.Close()
         End Try
     End Sub
+
+    ''' <summary>Issue 15 (J17, J47): a part made in Go > Inventory, with no on-order flag typed, is listed as understock and added to a PO.</summary>
+    <Fact>
+    Public Sub PartMadeInInventoryIsUnderstockAndAddedToPO()
+        Dim id = NewPO("PART-J17"), found = -1
+        Dim frm = OpenMain()
+        Try
+            SelectPO(frm, "PART-J17")
+            Using ui As New Ui()
+                ui.Expect(Of LookupForm)(Sub(f) InDialog(f, Sub() f.btnAdd.PerformClick()))
+                ui.Expect(Of RecordForm)(Sub(r)
+                                             r.Fields("Description").Text = "Part J17 made" : r.Fields("InStockQty").Text = "1"
+                                             r.Fields("MinLevel").Text = "4" : r.Fields("ReorderQty").Text = "6"
+                                             r.PressOK()
+                                         End Sub)
+                frm.rbInvntoryDB.PerformClick()
+                Dim part = CType(Db.Scalar(Db.Evva, "SELECT UniqueID FROM Inventory WHERE Description = 'Part J17 made'"), Guid)
+                ui.Expect(Of frmUnderStock)(Sub(f) InDialog(f, Sub() found = f.bsInventory.Find("UniqueID", part)))
+                ui.Answer(DialogResult.No)
+                frm.rbUnderStock.PerformClick()
+                Pick(ui, part)
+                frm.btnAddPart.PerformClick()
+                Check(ui)
+                Assert.True(found >= 0)
+                frm.rbDBPostChanges.PerformClick()
+                Assert.Equal(6.0, Db.Scalar(Db.Buy, "SELECT Qty FROM POItems WHERE PO_ID = @p0 AND PartID = @p1", id, part))
+                Assert.True(CBool(Db.Scalar(Db.Evva, "SELECT OnOrder FROM Inventory WHERE UniqueID = @p0", part)))
+            End Using
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    ''' <summary>Issue 15 (J14): two Add New in a quick list add both names and change no other item.</summary>
+    <Fact>
+    Public Sub QuickListAddNewTwiceAddsBothAndChangesNoOther()
+        Dim kept = Guid.NewGuid()
+        Db.Exec(Db.Buy, "INSERT INTO POQuick (AssignID, QItem, ItemType) VALUES (@p0, 'Project Omega', 5018)", kept)
+        NewPO("QUICK2-J14")
+        Dim frm = OpenMain()
+        Try
+            SelectPO(frm, "QUICK2-J14")
+            Using ui As New Ui()
+                ui.Expect(Of frmPOQuick)(Sub(f) InDialog(f, Sub()
+                                                                 f.btnAddNew.PerformClick()
+                                                                 f.btnAddNew.PerformClick()
+                                                             End Sub))
+                ui.Type("Project Alpha").Type("Project Beta").Answer(DialogResult.Yes)
+                frm.btnProject.PerformClick()
+                Check(ui)
+            End Using
+            For Each name In {"Project Alpha", "Project Beta"}
+                Assert.Equal(1, CInt(Db.Scalar(Db.Buy, "SELECT COUNT(*) FROM POQuick WHERE QItem = @p0 AND ItemType = 5018", name)))
+            Next
+            Assert.Equal("Project Omega", Db.Scalar(Db.Buy, "SELECT QItem FROM POQuick WHERE AssignID = @p0", kept))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
 End Class
