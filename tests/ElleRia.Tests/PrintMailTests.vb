@@ -145,38 +145,6 @@ Public Class PrintMailTests
         End Try
     End Sub
 
-    ''' <summary>J30: mailing the PO opens the composer with the PDF attached; Send delivers it with the attachment.</summary>
-    <Fact>
-    Public Sub MailPurchaseOrderSendsPdfAttachment()
-        Dim num = "MPO" & id
-        NewPO(num, 1)
-        Dim frm = OpenMain()
-        Try
-            SelectPO(frm, num)
-            Using sink As New SmtpSink(), ui As New Ui()
-                ui.Expect(Of Form)(
-                    Sub(f)
-                        Ui.Descendants(f).OfType(Of TextBox)().First().Text = "vendor-" & id & "@example.com"
-                        Ui.Descendants(f).OfType(Of Button)().First(Function(b) b.Text = "Send").PerformClick()
-                    End Sub)
-                frm.rbMailPurchaseOrder.PerformClick()
-                Assert.True(ui.Done, String.Join(";", ui.Seen))
-                Assert.True(sink.WaitFor(1))
-                Dim msg = sink.Messages(0)
-                Assert.Contains("vendor-" & id & "@example.com", msg)
-                Assert.Contains("Subject: New Purchase Order", msg)
-                Dim m = Regex.Match(msg, "name=""?PODoc\.pdf""?.*?\r?\n\r?\n(?<b>[A-Za-z0-9+/=\r\n]+)", RegexOptions.Singleline)
-                Assert.True(m.Success, msg)
-                Dim file = Path.Combine(Path.GetTempPath(), "mail-" & id & ".pdf")
-                IO.File.WriteAllBytes(file, Convert.FromBase64String(Regex.Replace(m.Groups("b").Value, "\s", "")))
-                Assert.Contains("Widget-" & id, PdfText(file))
-                IO.File.Delete(file)
-            End Using
-        Finally
-            frm.Close()
-        End Try
-    End Sub
-
     ''' <summary>J31: the mail composer sends what the user typed.</summary>
     <Fact>
     Public Sub MailComposerSendsTypedMessage()
@@ -383,34 +351,47 @@ Public Class PrintMailTests
         End Try
     End Sub
 
-    ''' <summary>J52: F1's handler finds the help file and hands it to the system's opener (xdg-open).</summary>
-    <Fact>
-    Public Sub HelpOpensTheHelpFile()
+    ''' <summary>Puts first on PATH a stand-in xdg-open that writes the path it is given to a log, runs act with a
+    ''' function that waits for that path, then restores PATH.</summary>
+    Private Sub WithOpener(act As Action(Of String, Func(Of String)))
         Dim bin = Path.Combine(Path.GetTempPath(), "opener-" & id), log = Path.Combine(bin, "opened.txt")
         Directory.CreateDirectory(bin)
         File.WriteAllText(Path.Combine(bin, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & log & """" & vbLf)
         Run("chmod", "+x """ & Path.Combine(bin, "xdg-open") & """")
         Dim oldPath = Environment.GetEnvironmentVariable("PATH")
         Environment.SetEnvironmentVariable("PATH", bin & ":" & oldPath)
-        Dim frm = OpenMain()
         Try
-            Using ui As New Ui()
-                ui.Answer(DialogResult.OK)  ' a "could not be found" message would be answered, and fail the test
-                frm.rbHelp.PerformClick()
-                Dim until = Now.AddSeconds(10)
-                While Not File.Exists(log) And Now < until
-                    Application.DoEvents() : Threading.Thread.Sleep(50)
-                End While
-                Assert.Empty(ui.Seen)
-            End Using
-            Dim opened = File.ReadAllText(log).Trim()
-            Assert.EndsWith("HelpFiles/Purchasing and Receiving.pdf", opened)
-            Assert.StartsWith("%PDF", File.ReadAllText(opened))
+            act(bin, Function()
+                         Dim until = Now.AddSeconds(10)
+                         While Not File.Exists(log) And Now < until
+                             Application.DoEvents() : Threading.Thread.Sleep(50)
+                         End While
+                         Return File.ReadAllText(log).Trim()
+                     End Function)
         Finally
-            frm.Close()
             Environment.SetEnvironmentVariable("PATH", oldPath)
             Directory.Delete(bin, True)
         End Try
+    End Sub
+
+    ''' <summary>J52: F1's handler finds the help file and hands it to the system's opener (xdg-open).</summary>
+    <Fact>
+    Public Sub HelpOpensTheHelpFile()
+        WithOpener(Sub(bin, opened)
+                       Dim frm = OpenMain()
+                       Try
+                           Using ui As New Ui()
+                               ui.Answer(DialogResult.OK)  ' a "could not be found" message would be answered, and fail the test
+                               frm.rbHelp.PerformClick()
+                               Dim file = opened()
+                               Assert.Empty(ui.Seen)
+                               Assert.EndsWith("HelpFiles/Purchasing and Receiving.pdf", file)
+                               Assert.StartsWith("%PDF", IO.File.ReadAllText(file))
+                           End Using
+                       Finally
+                           frm.Close()
+                       End Try
+                   End Sub)
     End Sub
 
     ''' <summary>J53: copy puts the focused editor's selection on the clipboard; cut also removes it.</summary>
@@ -439,30 +420,21 @@ Public Class PrintMailTests
     Public Sub ExportOpensTheFileWithXdgOpen()
         Dim num = "XDG" & id
         NewPO(num, 1)
-        Dim bin = Path.Combine(Path.GetTempPath(), "opener-" & id), log = Path.Combine(bin, "opened.txt"), pdf = Path.Combine(bin, num & ".pdf")
-        Directory.CreateDirectory(bin)
-        File.WriteAllText(Path.Combine(bin, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & log & """" & vbLf)
-        Run("chmod", "+x """ & Path.Combine(bin, "xdg-open") & """")
-        Dim oldPath = Environment.GetEnvironmentVariable("PATH")
-        Environment.SetEnvironmentVariable("PATH", bin & ":" & oldPath)
-        Dim frm = OpenMain()
-        Try
-            SelectPO(frm, num)
-            Using ui As New Ui()
-                ui.Expect(Of Form)(Sub(f) SaveAs(f, pdf, "PDF", ""))
-                frm.rbExportCurrent.PerformClick()
-                Dim until = Now.AddSeconds(10)
-                While Not File.Exists(log) And Now < until
-                    Application.DoEvents() : Threading.Thread.Sleep(50)
-                End While
-                Assert.Equal({"DialogForm: Export Purchase Document"}, ui.Seen)
-            End Using
-            Assert.Equal(pdf, File.ReadAllText(log).Trim())
-        Finally
-            frm.Close()
-            Environment.SetEnvironmentVariable("PATH", oldPath)
-            Directory.Delete(bin, True)
-        End Try
+        WithOpener(Sub(bin, opened)
+                       Dim pdf = Path.Combine(bin, num & ".pdf")
+                       Dim frm = OpenMain()
+                       Try
+                           SelectPO(frm, num)
+                           Using ui As New Ui()
+                               ui.Expect(Of Form)(Sub(f) SaveAs(f, pdf, "PDF", ""))
+                               frm.rbExportCurrent.PerformClick()
+                               Assert.Equal(pdf, opened())
+                               Assert.Equal({"DialogForm: Export Purchase Document"}, ui.Seen)
+                           End Using
+                       Finally
+                           frm.Close()
+                       End Try
+                   End Sub)
     End Sub
 
     ''' <summary>Issue 15 (J33, J36): a comment typed on a document whose notice has gone out is saved.</summary>
@@ -504,10 +476,11 @@ Public Class PrintMailTests
         End Sub
     End Class
 
-    ''' <summary>Issue 15 (J30): two mails in a row both carry the document's PDF, with no collection between them.</summary>
+    ''' <summary>J30: mailing the PO opens the composer with the PDF attached; Send delivers it with the attachment,
+    ''' also the second time, with no collection between the two (issue 15).</summary>
     <Fact>
-    Public Sub TwoMailsInARowBothCarryThePdf()
-        Dim num = "MP2" & id
+    Public Sub MailPurchaseOrderTwiceSendsPdfAttachmentBothTimes()
+        Dim num = "MPO" & id
         NewPO(num, 1)
         Dim frm = OpenMain()
         Do
@@ -531,7 +504,10 @@ Public Class PrintMailTests
                 Assert.True(sink.WaitFor(2))
                 Dim file = Path.Combine(Path.GetTempPath(), "mail-" & id & ".pdf")
                 For Each msg In sink.Messages
+                    Assert.Contains("vendor-" & id & "@example.com", msg)
+                    Assert.Contains("Subject: New Purchase Order", msg)
                     Dim m = Regex.Match(msg, "name=""?PODoc\.pdf""?.*?\r?\n\r?\n(?<b>[A-Za-z0-9+/=\r\n]+)", RegexOptions.Singleline)
+                    Assert.True(m.Success, msg)
                     IO.File.WriteAllBytes(file, Convert.FromBase64String(Regex.Replace(m.Groups("b").Value, "\s", "")))
                     Assert.Contains("Widget-" & id, PdfText(file))
                 Next
