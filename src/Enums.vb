@@ -1,5 +1,5 @@
 ''' <summary>
-''' Document types as Purchase.DocType holds them: 0 requisition, 1 purchase order (2 quotation request).
+''' Document types as Purchase.DocType holds them: 0 requisition, 1 purchase order.
 ''' </summary>
 Public Enum PurchaseTypes As Short
     Requisition = 0

@@ -66,7 +66,7 @@ Partial Class frmNewPOWizard
         '
         Me.radioDocType.Location = New System.Drawing.Point(12, 12)
         Me.radioDocType.Name = "radioDocType"
-        Me.radioDocType.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "Purchase Requisition"), New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "Purchase Order"), New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "Request for Quotation")})
+        Me.radioDocType.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "Purchase Requisition"), New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "Purchase Order")})
         Me.radioDocType.Size = New System.Drawing.Size(336, 116)
         Me.radioDocType.TabIndex = 0
         '

@@ -415,7 +415,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             For h As Integer = 0 To l.Count - 1
                 Dim keep As Boolean = True
                 For Each kv As KeyValuePair(Of GridColumn, String) In mFilters
-                    If Not DisplayText(kv.Key, GetRowCellValue(h, kv.Key)).StartsWith(kv.Value, StringComparison.CurrentCultureIgnoreCase) Then keep = False : Exit For
+                    If DisplayText(kv.Key, GetRowCellValue(h, kv.Key)).IndexOf(kv.Value, StringComparison.CurrentCultureIgnoreCase) < 0 Then keep = False : Exit For
                 Next
                 If keep AndAlso find.Length > 0 Then
                     Dim texts As List(Of String) = vis.Select(Function(c) DisplayText(c, GetRowCellValue(h, c))).ToList
@@ -650,7 +650,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim g As DataGridView = Grid
             AddHandler g.CurrentCellChanged, AddressOf Grid_CurrentCellChanged
             AddHandler g.CellValueChanged, AddressOf Grid_CellValueChanged
-            AddHandler g.CurrentCellDirtyStateChanged, AddressOf Grid_DirtyStateChanged
+            AddHandler g.CellContentClick, AddressOf Grid_CellContentClick
             AddHandler g.ColumnHeaderMouseClick, AddressOf Grid_HeaderClick
             AddHandler g.ColumnWidthChanged, AddressOf Grid_ColumnWidthChanged
             AddHandler g.ColumnDisplayIndexChanged, AddressOf Grid_ColumnDisplayIndexChanged
@@ -669,7 +669,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim g As DataGridView = Grid
             RemoveHandler g.CurrentCellChanged, AddressOf Grid_CurrentCellChanged
             RemoveHandler g.CellValueChanged, AddressOf Grid_CellValueChanged
-            RemoveHandler g.CurrentCellDirtyStateChanged, AddressOf Grid_DirtyStateChanged
+            RemoveHandler g.CellContentClick, AddressOf Grid_CellContentClick
             RemoveHandler g.ColumnHeaderMouseClick, AddressOf Grid_HeaderClick
             RemoveHandler g.ColumnWidthChanged, AddressOf Grid_ColumnWidthChanged
             RemoveHandler g.ColumnDisplayIndexChanged, AddressOf Grid_ColumnDisplayIndexChanged
@@ -710,13 +710,16 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
         End Sub
 
-        ' The DataGridView makes its first line current when shown; focus the data source's row instead.
+        ' The DataGridView makes its first line current when shown; focus the data source's row instead. A click in the
+        ' auto-filter row (the grid takes the focus first) keeps its cell.
         Private Sub Grid_Shown(sender As Object, e As System.EventArgs)
-            If Grid.IsHandleCreated Then Grid.BeginInvoke(New MethodInvoker(Sub() If mManager IsNot Nothing AndAlso mManager.Count > 0 Then FocusGridRow(mManager.Position)))
+            If Grid.IsHandleCreated Then Grid.BeginInvoke(New MethodInvoker(Sub() If mManager IsNot Nothing AndAlso mManager.Count > 0 AndAlso Not (Grid.ContainsFocus AndAlso Grid.CurrentCell IsNot Nothing AndAlso Grid.CurrentCell.OwningRow.Tag Is FilterRowTag) Then FocusGridRow(mManager.Position)))
         End Sub
 
-        Private Sub Grid_DirtyStateChanged(sender As Object, e As System.EventArgs)
-            If Grid.IsCurrentCellDirty AndAlso TypeOf Grid.CurrentCell Is DataGridViewCheckBoxCell Then Grid.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        ' Mono's check-box cell keeps a click in its editing value, not marked dirty, until the current cell moves; the
+        ' tick is committed at once, so the selection and the row have it.
+        Private Sub Grid_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+            If Grid.IsCurrentCellInEditMode AndAlso TypeOf Grid.CurrentCell Is DataGridViewCheckBoxCell Then Grid.EndEdit()
         End Sub
 
         Private Sub Grid_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)

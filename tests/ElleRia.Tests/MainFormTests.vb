@@ -103,6 +103,7 @@ Public Class MainFormTests
     Public Sub UnderstockListCreatesRequisitionForSelectedParts()
         Dim vendor = NewRow("Contacts", "ContactID", "Reference, Company", "V-J47", "Vendor J47")
         Dim low = NewRow("Inventory", "UniqueID", "Description, InStockQty, MinLevel, ReorderQty, OnOrder, UnitPrice, VendorID", "Part J47 low", 1, 5, 10, False, 3.0, vendor)
+        Dim low2 = NewRow("Inventory", "UniqueID", "Description, InStockQty, MinLevel, ReorderQty, OnOrder", "Part J47 low2", 0, 2, 4, False)
         Dim full = NewRow("Inventory", "UniqueID", "Description, InStockQty, MinLevel, ReorderQty, OnOrder", "Part J47 full", 9, 5, 10, False)
         Dim fullIdx = 0
         Dim frm = OpenMain()
@@ -110,10 +111,11 @@ Public Class MainFormTests
             Using ui As New Ui()
                 ui.Expect(Of frmUnderStock)(Sub(f) InDialog(f, Sub()
                                                                     fullIdx = f.bsInventory.Find("UniqueID", full)
-                                                                    Dim h = f.bsInventory.Find("UniqueID", low)
-                                                                    f.bsInventory.Position = h
+                                                                    Dim g = Ui.Descendants(f.GridControl1).OfType(Of DataGridView)().First()
                                                                     f.GridView1.ClearSelection()
-                                                                    f.GridView1.SelectRow(h)
+                                                                    For Each part In {"Part J47 low2", "Part J47 low"}  ' the box of each row, by a click
+                                                                        Clicked(g, 0, g.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) Equals(c.Value, part))).Index)
+                                                                    Next
                                                                     f.rbCreateRequistion.PerformClick()
                                                                 End Sub))
                 ui.Answer(DialogResult.Yes).Answer(DialogResult.OK).Answer(DialogResult.No)
@@ -123,6 +125,7 @@ Public Class MainFormTests
             Assert.Equal(-1, fullIdx)
             Dim po = Db.Scalar(Db.Buy, "SELECT PO_ID FROM POItems WHERE PartID = @p0 AND Qty = 10", low)
             Assert.Equal(vendor, CType(Db.Scalar(Db.Buy, "SELECT VendorID FROM Purchase WHERE UniqueID = @p0 AND DocType = 0", po), Guid))
+            Assert.Equal(4.0, Db.Scalar(Db.Buy, "SELECT Qty FROM POItems WHERE PO_ID = @p0 AND PartID = @p1", po, low2))
             Assert.True(CBool(Db.Scalar(Db.Evva, "SELECT OnOrder FROM Inventory WHERE UniqueID = @p0", low)))
         Finally
             frm.Close()
@@ -417,12 +420,22 @@ Public Class MainFormTests
         End Try
     End Sub
 
+    Private Shared ReadOnly wndProc As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+
     ''' <summary>Types text into a control as the keyboard does: one WM_CHAR per character, CR for Enter.</summary>
     Private Shared Sub Typed(c As Control, text As String)
-        Dim wndProc = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
         For Each ch In text
             wndProc.Invoke(c, {Message.Create(c.Handle, &H102, New IntPtr(AscW(ch)), IntPtr.Zero)})
         Next
+    End Sub
+
+    ''' <summary>Clicks the middle of a grid cell as the mouse does (WM_LBUTTONDOWN, WM_LBUTTONUP), then lets posted work run.</summary>
+    Private Shared Sub Clicked(g As DataGridView, col As Integer, row As Integer)
+        Dim r = g.GetCellDisplayRectangle(col, row, False)
+        Dim at = New IntPtr((r.Top + r.Height \ 2) << 16 Or (r.Left + r.Width \ 2))
+        wndProc.Invoke(g, {Message.Create(g.Handle, &H201, New IntPtr(1), at)})
+        wndProc.Invoke(g, {Message.Create(g.Handle, &H202, IntPtr.Zero, at)})
+        Application.DoEvents()
     End Sub
 
     <Fact>
@@ -473,14 +486,14 @@ Public Class MainFormTests
             Dim g = Ui.Descendants(frm.gridLookup).OfType(Of DataGridView)().First()
             Dim col = g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Tag Is frm.colPONum).Index
             Dim typeIn = Sub(value As String)
-                             g.CurrentCell = g.Rows(0).Cells(col)  ' the filter row's cell
+                             Clicked(g, col, 0)  ' the filter row's cell
                              g.BeginEdit(True)
                              g.EditingControl.Text = ""
                              Typed(g.EditingControl, value)
                              g.EndEdit()
                              Application.DoEvents()
                          End Sub
-            typeIn("FR8-1")
+            typeIn("1001")
             Assert.Equal({"FR8-1001"}, g.Rows.Cast(Of DataGridViewRow)().Skip(1).Select(Function(r) r.Cells(col).Value).ToArray())
             typeIn("")
             Assert.Equal(all, frm.GridView2.RowCount)
