@@ -76,16 +76,52 @@ Namespace DevExpress.XtraEditors
         Public Shared Sub PositionChanged(sender As Object, e As System.EventArgs)
             Dim m As BindingManagerBase = TryCast(sender, BindingManagerBase)
             If m IsNot Nothing AndAlso m.Position < 0 AndAlso m.Count > 0 Then m.Position = 0
+            Dim w As ListWatch = Nothing
+            If m IsNot Nothing AndAlso Watches.TryGetValue(m, w) Then w.Position = m.Position
         End Sub
 
+        Private Shared Function HandlerField(name As String) As Reflection.FieldInfo
+            Return GetType(BindingManagerBase).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        End Function
+
         ' Puts CurrentChanged and PositionChanged first among the manager's handlers (ahead of the BindingSource
-        ' that forwards the events).
+        ' that forwards the events), and watches the manager's list.
         Public Shared Sub HookCurrent(m As BindingManagerBase)
             For Each kv In {New KeyValuePair(Of String, EventHandler)("onCurrentChangedHandler", AddressOf CurrentChanged), New KeyValuePair(Of String, EventHandler)("onPositionChangedHandler", AddressOf PositionChanged)}
-                Dim fi As Reflection.FieldInfo = GetType(BindingManagerBase).GetField(kv.Key, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Dim fi As Reflection.FieldInfo = HandlerField(kv.Key)
                 fi.SetValue(m, [Delegate].Combine(kv.Value, [Delegate].Remove(CType(fi.GetValue(m), EventHandler), kv.Value)))
             Next
+            Dim cm As CurrencyManager = TryCast(m, CurrencyManager)
+            Dim w As ListWatch = Nothing
+            If cm IsNot Nothing AndAlso TypeOf cm.List Is IBindingList AndAlso Not Watches.TryGetValue(m, w) Then
+                w = New ListWatch With {.Manager = cm, .Position = cm.Position}
+                Watches.Add(m, w)
+                AddHandler CType(cm.List, IBindingList).ListChanged, AddressOf w.ListChanged
+            End If
         End Sub
+
+        ' Mono's CurrencyManager leaves its bound controls as they were when its list becomes empty, and raises no
+        ' PositionChanged when the current last row is deleted. .NET clears the controls when there is no current row,
+        ' and tells the move to the row that is now current.
+        Private Shared ReadOnly Watches As New Runtime.CompilerServices.ConditionalWeakTable(Of BindingManagerBase, ListWatch)
+
+        Private Class ListWatch
+            Public Manager As CurrencyManager
+            Public Position As Integer
+
+            Public Sub ListChanged(sender As Object, e As ListChangedEventArgs)
+                If e.ListChangedType <> ListChangedType.Reset AndAlso e.ListChangedType <> ListChangedType.ItemDeleted Then Return
+                If Manager.Count = 0 Then
+                    For Each b As Binding In Manager.Bindings
+                        Dim pd As PropertyDescriptor = TypeDescriptor.GetProperties(b.BindableComponent)(b.PropertyName)
+                        If pd IsNot Nothing AndAlso Not pd.IsReadOnly Then pd.SetValue(b.BindableComponent, If(pd.PropertyType Is GetType(String), CObj(""), If(pd.PropertyType.IsValueType, Activator.CreateInstance(pd.PropertyType), Nothing)))
+                    Next
+                ElseIf Manager.Position <> Position Then
+                    Dim h As EventHandler = CType(HandlerField("onPositionChangedHandler").GetValue(Manager), EventHandler)
+                    If h IsNot Nothing Then h.Invoke(Manager, System.EventArgs.Empty)
+                End If
+            End Sub
+        End Class
 
         ' A row added by AddNew becomes current, as .NET's BindingSource does (Mono's leaves Position where it was).
         Public Shared Sub FollowNewRow(m As BindingManagerBase, e As ListChangedEventArgs)

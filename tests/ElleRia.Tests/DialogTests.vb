@@ -241,10 +241,12 @@ Public Class DialogTests
         End Try
     End Sub
 
-    ''' <summary>J38: a field group applied to the PO, its values filled in, and a new group added to the lists.</summary>
+    ''' <summary>J38: a field group applied to the PO, its values filled in, and a new group added to the lists; a PO
+    ''' without fields shows none (issue 19).</summary>
     <Fact>
     Public Sub SpecialFieldGroupAppliedToDocument()
         Dim grp = "Grp-" & id, po = NewPO("SPC-" & id)
+        NewPO("SPC-" & id & "-none")
         Db.Exec(Db.Buy, "INSERT INTO Special (UniqueID, ModuleNo, Type, GroupName, Title1, Title2, PrintList) VALUES (@p0, 0, 0, @p1, 'Serial', 'Warranty', 0)", Guid.NewGuid, grp)
         Dim frm = OpenMain()
         Try
@@ -279,6 +281,9 @@ Public Class DialogTests
             Assert.Equal(1, CInt(Db.Scalar(Db.Buy, "SELECT COUNT(*) FROM Special WHERE ParentUID = @p0 AND GroupName = @p1 AND Title1 = 'Serial' AND Title2 = 'Warranty' AND Field1 = 'SN-42'", po, grp)))
             Assert.Equal("SN-42", CType(frm.bsSpecial.Current, DataRowView)("Field1"))
             Assert.Equal(1, CInt(Db.Scalar(Db.Buy, "SELECT COUNT(*) FROM Special WHERE ParentUID IS NULL AND ModuleNo = 0 AND GroupName = @p0", "Inspection " & id)))
+            Assert.Equal({"Serial", "SN-42"}, {frm.lblField1.Text, frm.txtField1.Text})
+            SelectPO(frm, "SPC-" & id & "-none")
+            Assert.Equal({"", ""}, {frm.lblField1.Text, frm.txtField1.Text})
         Finally
             frm.Close()
         End Try

@@ -345,7 +345,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub BudgetsSavedShowOnReopenRemoveAndCloseLeaveMainUsable()
-        Dim pos = -2, janShown = "", jan = ""
+        Dim pos = -2, janShown = "", jan = "", typeShown = "", emptyYearJan = ""
         Dim frm = OpenMain()
         Try
             Using ui As New Ui()
@@ -359,6 +359,7 @@ Public Class MainFormTests
                 For Each cat In {"BUD-A14", "BUD-B14"}
                     ui.Expect(Of frmNewBudget)(Sub(f)
                                                    f.txtCategory.Text = cat
+                                                   f.cboAccountingTypes.SelectedIndex = If(cat = "BUD-B14", 1, 0)  ' Cost Center, Accounts
                                                    f.btnAccept.PerformClick()
                                                End Sub)
                 Next
@@ -369,7 +370,10 @@ Public Class MainFormTests
                                                                    jan = f.bsBudgets.Current("bud_JAN").ToString
                                                                    janShown = f.txtBud_JAN.Text
                                                                    f.bsBudgets.Position = f.bsBudgets.Find("BudCat", "BUD-B14")
-                                                                   f.rbRemoveCategory.PerformClick()
+                                                                   f.rbRemoveCategory.PerformClick()  ' the last row, so BUD-A14 becomes current
+                                                                   typeShown = f.txtAccountingType.Text
+                                                                   f.cboAccountingYear.SelectedIndex = 0  ' seven years back: no budgets
+                                                                   emptyYearJan = f.txtBud_JAN.Text
                                                                    f.rbClose.PerformClick()
                                                                End Sub))
                 ui.Answer(DialogResult.Yes).Answer(DialogResult.No)
@@ -378,6 +382,7 @@ Public Class MainFormTests
             End Using
             Assert.Equal(0, pos)
             Assert.Equal(Val(jan), Val(janShown))
+            Assert.Equal({"Accounts", ""}, {typeShown, emptyYearJan})
             Assert.True(frm.Enabled)
             Assert.Equal(1, CInt(Db.Scalar(Db.Evva, "SELECT COUNT(*) FROM Budgets WHERE BudCat IN ('BUD-A14', 'BUD-B14') AND bud_JAN = 75")))
             Assert.Equal(0, CInt(Db.Scalar(Db.Evva, "SELECT COUNT(*) FROM Budgets WHERE BudCat = 'BUD-B14'")))
@@ -478,8 +483,8 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub FilterRowTypedValueNarrowsLookupList()
-        NewPO("FR8-1001")
-        NewPO("FR8-2002")
+        NewPO("FR8-1357")
+        NewPO("FR8-2468")
         Dim frm = OpenMain()
         Try
             Dim all = frm.GridView2.RowCount
@@ -493,8 +498,8 @@ Public Class MainFormTests
                              g.EndEdit()
                              Application.DoEvents()
                          End Sub
-            typeIn("1001")
-            Assert.Equal({"FR8-1001"}, g.Rows.Cast(Of DataGridViewRow)().Skip(1).Select(Function(r) r.Cells(col).Value).ToArray())
+            typeIn("R8-13")
+            Assert.Equal({"FR8-1357"}, g.Rows.Cast(Of DataGridViewRow)().Skip(1).Select(Function(r) r.Cells(col).Value).ToArray())
             typeIn("")
             Assert.Equal(all, frm.GridView2.RowCount)
         Finally
