@@ -254,7 +254,8 @@ Namespace DevExpress.XtraEditors
                 Select Case kv.Key.ButtonType
                     Case NavigatorButtonType.First, NavigatorButtonType.PrevPage, NavigatorButtonType.Prev : en = en AndAlso p > 0
                     Case NavigatorButtonType.Next, NavigatorButtonType.NextPage, NavigatorButtonType.Last : en = en AndAlso p < n - 1
-                    Case NavigatorButtonType.Remove, NavigatorButtonType.Edit, NavigatorButtonType.EndEdit, NavigatorButtonType.CancelEdit : en = en AndAlso n > 0
+                    ' End Edit stays enabled on an empty list, so the removal of its last row can be posted.
+                    Case NavigatorButtonType.Remove, NavigatorButtonType.Edit, NavigatorButtonType.CancelEdit : en = en AndAlso n > 0
                 End Select
                 kv.Value.Enabled = en
                 kv.Value.Visible = kv.Key.Visible

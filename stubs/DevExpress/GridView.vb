@@ -569,7 +569,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 mFilling = False
             End Try
             ShowGroupPanel()
-            If mManager IsNot Nothing AndAlso mManager.Count > 0 Then FocusGridRow(mManager.Position)
+            If mManager IsNot Nothing AndAlso mManager.Count > 0 Then
+                ' When a filter hides the current row (not one being added), the first listed row is focused and current.
+                Dim first As RowEntry = Entries.FirstOrDefault(Function(r) r.Handle >= 0)
+                Dim cur As DataRowView = If(mManager.Position >= 0, TryCast(mManager.Current, DataRowView), Nothing)
+                If first IsNot Nothing AndAlso Not mRowOf.ContainsKey(mManager.Position) AndAlso Not (cur IsNot Nothing AndAlso cur.IsNew) Then mManager.Position = first.Handle Else FocusGridRow(mManager.Position)
+            End If
         End Sub
 
         Private Sub FillCells(row As DataGridViewRow, h As Integer)

@@ -94,28 +94,33 @@ Namespace DevExpress.XtraEditors
             Dim cm As CurrencyManager = TryCast(m, CurrencyManager)
             Dim w As ListWatch = Nothing
             If cm IsNot Nothing AndAlso TypeOf cm.List Is IBindingList AndAlso Not Watches.TryGetValue(m, w) Then
-                w = New ListWatch With {.Manager = cm, .Position = cm.Position}
+                w = New ListWatch With {.Manager = cm, .Position = cm.Position, .Count = cm.Count}
                 Watches.Add(m, w)
                 AddHandler CType(cm.List, IBindingList).ListChanged, AddressOf w.ListChanged
             End If
         End Sub
 
-        ' Mono's CurrencyManager leaves its bound controls as they were when its list becomes empty, and raises no
-        ' PositionChanged when the current last row is deleted. .NET clears the controls when there is no current row,
-        ' and tells the move to the row that is now current.
+        ' Mono's CurrencyManager leaves its bound controls as they were when its list becomes empty, raises no
+        ' CurrentChanged when a Reset (a Filter) empties it, and no PositionChanged when the current last row is deleted.
+        ' .NET clears the controls when there is no current row, and tells both changes.
         Private Shared ReadOnly Watches As New Runtime.CompilerServices.ConditionalWeakTable(Of BindingManagerBase, ListWatch)
 
         Private Class ListWatch
             Public Manager As CurrencyManager
             Public Position As Integer
+            Public Count As Integer
 
             Public Sub ListChanged(sender As Object, e As ListChangedEventArgs)
+                Dim had As Integer = Count
+                Count = Manager.Count
                 If e.ListChangedType <> ListChangedType.Reset AndAlso e.ListChangedType <> ListChangedType.ItemDeleted Then Return
                 If Manager.Count = 0 Then
                     For Each b As Binding In Manager.Bindings
                         Dim pd As PropertyDescriptor = TypeDescriptor.GetProperties(b.BindableComponent)(b.PropertyName)
                         If pd IsNot Nothing AndAlso Not pd.IsReadOnly Then pd.SetValue(b.BindableComponent, If(pd.PropertyType Is GetType(String), CObj(""), If(pd.PropertyType.IsValueType, Activator.CreateInstance(pd.PropertyType), Nothing)))
                     Next
+                    Dim h As EventHandler = CType(HandlerField("onCurrentChangedHandler").GetValue(Manager), EventHandler)
+                    If had > 0 AndAlso e.ListChangedType = ListChangedType.Reset AndAlso h IsNot Nothing Then h.Invoke(Manager, System.EventArgs.Empty)
                 ElseIf Manager.Position <> Position Then
                     Dim h As EventHandler = CType(HandlerField("onPositionChangedHandler").GetValue(Manager), EventHandler)
                     If h IsNot Nothing Then h.Invoke(Manager, System.EventArgs.Empty)

@@ -84,13 +84,19 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub BarcodeTextFiltersAndBlankRestoresDefaultList()
-        NewPO("BC8-1001")
+        Dim emp = NewRow("Employees", "EmployID", "Name", "Requester BC8")
+        Db.Exec(Db.Buy, "UPDATE Purchase SET RequesterID = @p0 WHERE UniqueID = @p1", emp, NewPO("BC8-1001"))
         NewPO("BC8-2002")
         Dim frm = OpenMain()
         Try
             Dim all = frm.bsPurchase.Count
+            SelectPO(frm, "BC8-1001")
             frm.txtBarcodeFind.Text = "BC8-1"
             Assert.Equal({"BC8-1001"}, Shown(frm))
+            Assert.Equal("Requester BC8", frm.txtRequester.Text)
+            ' A Find that matches no document leaves no current record (issue 22).
+            frm.txtBarcodeFind.Text = "BC8-19"
+            Assert.Equal({"No Current Record", "Record 0 of 0", "", "False"}, {frm.lblCurrentRecord.Caption, frm.lblRecordxOFx.Caption, frm.txtRequester.Text, frm.rbDBMoveNext.Enabled.ToString})
             frm.txtBarcodeFind.Text = ""
             Assert.Equal(all, frm.bsPurchase.Count)
             Assert.Contains("BC8-2002", Shown(frm))
@@ -338,6 +344,18 @@ Public Class MainFormTests
             Assert.Equal({"Suppliers", "Inventory"}, editable)
             Assert.Equal(1, CInt(Db.Scalar(Db.Evva, "SELECT COUNT(*) FROM Employees WHERE Name = 'Employee J51'")))
             Assert.Equal(1, CInt(Db.Scalar(Db.Buy, "SELECT COUNT(*) FROM ShipTo WHERE Description = 'Address J51' AND DType = 1")))
+            ' Removing the last address is posted by End Edit (issue 22).
+            Db.Exec(Db.Buy, "DELETE FROM ShipTo WHERE Description <> 'Address J51'")
+            Using ui As New Ui()
+                ui.Expect(Of frmShipTo)(Sub(f) InDialog(f, Sub()
+                                                                f.DataNavigator1.Buttons.DoClick(f.DataNavigator1.Buttons.Remove)
+                                                                f.DataNavigator1.Buttons.DoClick(f.DataNavigator1.Buttons.EndEdit)
+                                                            End Sub))
+                ui.Answer(DialogResult.Yes)
+                frm.rbAddresses.PerformClick()
+                Check(ui)
+            End Using
+            Assert.Equal(0, CInt(Db.Scalar(Db.Buy, "SELECT COUNT(*) FROM ShipTo")))
         Finally
             frm.Close()
         End Try
@@ -483,6 +501,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub FilterRowTypedValueNarrowsLookupList()
+        NewPO("FR8-0246")
         NewPO("FR8-1357")
         NewPO("FR8-2468")
         Dim frm = OpenMain()
@@ -495,13 +514,17 @@ Public Class MainFormTests
                              g.BeginEdit(True)
                              g.EditingControl.Text = ""
                              Typed(g.EditingControl, value)
-                             g.EndEdit()
+                             Dim enter = Message.Create(g.EditingControl.Handle, &H100, New IntPtr(13), IntPtr.Zero)
+                             g.EditingControl.PreProcessMessage(enter)  ' Enter, as the message loop hands it on
                              Application.DoEvents()
                          End Sub
             typeIn("R8-13")
             Assert.Equal({"FR8-1357"}, g.Rows.Cast(Of DataGridViewRow)().Skip(1).Select(Function(r) r.Cells(col).Value).ToArray())
+            ' Enter moved onto a row that the filter hides; the listed row becomes current, and stays so (issue 22).
+            Assert.Equal("FR8-1357", frm.lblCurrentRecord.Caption)
             typeIn("")
             Assert.Equal(all, frm.GridView2.RowCount)
+            Assert.Equal("FR8-1357", frm.lblCurrentRecord.Caption)
         Finally
             frm.Close()
         End Try
