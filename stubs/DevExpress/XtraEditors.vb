@@ -119,12 +119,15 @@ Namespace DevExpress.XtraEditors
                         Dim pd As PropertyDescriptor = TypeDescriptor.GetProperties(b.BindableComponent)(b.PropertyName)
                         If pd IsNot Nothing AndAlso Not pd.IsReadOnly Then pd.SetValue(b.BindableComponent, If(pd.PropertyType Is GetType(String), CObj(""), If(pd.PropertyType.IsValueType, Activator.CreateInstance(pd.PropertyType), Nothing)))
                     Next
-                    Dim h As EventHandler = CType(HandlerField("onCurrentChangedHandler").GetValue(Manager), EventHandler)
-                    If had > 0 AndAlso e.ListChangedType = ListChangedType.Reset AndAlso h IsNot Nothing Then h.Invoke(Manager, System.EventArgs.Empty)
+                    If had > 0 AndAlso e.ListChangedType = ListChangedType.Reset Then Raise("onCurrentChangedHandler")
                 ElseIf Manager.Position <> Position Then
-                    Dim h As EventHandler = CType(HandlerField("onPositionChangedHandler").GetValue(Manager), EventHandler)
-                    If h IsNot Nothing Then h.Invoke(Manager, System.EventArgs.Empty)
+                    Raise("onPositionChangedHandler")
                 End If
+            End Sub
+
+            Private Sub Raise(name As String)
+                Dim h As EventHandler = CType(HandlerField(name).GetValue(Manager), EventHandler)
+                If h IsNot Nothing Then h.Invoke(Manager, System.EventArgs.Empty)
             End Sub
         End Class
 
