@@ -92,6 +92,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private mDirty As Boolean
         Private mFindVisible As Boolean
         Private mHooked As New HashSet(Of Control)
+        Private mFilterEnter As Boolean
 
         Public ReadOnly Property Columns As New GridColumnCollection
         Public ReadOnly Property OptionsView As New GridOptionsView With {.View = Me}
@@ -696,6 +697,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private Sub Grid_CurrentCellChanged(sender As Object, e As System.EventArgs)
             If mFilling OrElse Grid.CurrentCell Is Nothing OrElse mManager Is Nothing Then Return
             If Not Grid.ContainsFocus AndAlso Control.MouseButtons = MouseButtons.None Then Return
+            If mFilterEnter Then mFilterEnter = False : Grid.BeginInvoke(New MethodInvoker(Sub() FocusGridRow(mManager.Position))) : Return
             Dim r As RowEntry = EntryAt(Grid.CurrentCell.RowIndex)
             If r Is Nothing OrElse r.Handle < 0 OrElse r.Handle >= mManager.Count Then Return
             If mManager.Position <> r.Handle Then
@@ -763,7 +765,17 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Private Sub Grid_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
-            If mHooked.Add(e.Control) Then AddHandler e.Control.KeyPress, Sub(s, k) mGrid.RaiseEditorKeyPress(k)
+            If mHooked.Add(e.Control) Then
+                AddHandler e.Control.KeyPress, Sub(s, k) mGrid.RaiseEditorKeyPress(k)
+                AddHandler e.Control.PreviewKeyDown, AddressOf Editor_PreviewKeyDown
+            End If
+        End Sub
+
+        ' Enter in the auto-filter row applies its filter (as Tab does); the line the DataGridView then moves down to
+        ' is not picked.
+        Private Sub Editor_PreviewKeyDown(sender As Object, e As PreviewKeyDownEventArgs)
+            mFilterEnter = e.KeyCode = Keys.Enter AndAlso Grid.CurrentCell IsNot Nothing AndAlso Grid.CurrentCell.OwningRow.Tag Is FilterRowTag
+            If mFilterEnter Then Grid.BeginInvoke(New MethodInvoker(Sub() mFilterEnter = False))
         End Sub
 
         Private Shared Function IsListEditor(ri As RepositoryItem) As Boolean

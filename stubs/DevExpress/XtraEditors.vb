@@ -97,12 +97,19 @@ Namespace DevExpress.XtraEditors
                 w = New ListWatch With {.Manager = cm, .Position = cm.Position, .Count = cm.Count}
                 Watches.Add(m, w)
                 AddHandler CType(cm.List, IBindingList).ListChanged, AddressOf w.ListChanged
+                ' Ahead of the manager's own handler, which pushes the current row before it moves the position.
+                If TypeOf cm.List Is BindingSource Then
+                    Dim evs As EventHandlerList = CType(GetType(Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(cm.List), EventHandlerList)
+                    Dim key As Object = GetType(BindingSource).GetField("ListChangedEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+                    evs(key) = [Delegate].Combine(New ListChangedEventHandler(AddressOf w.Clamp), evs(key))
+                End If
             End If
         End Sub
 
         ' Mono's CurrencyManager leaves its bound controls as they were when its list becomes empty, raises no
         ' CurrentChanged when a Reset (a Filter) empties it, and no PositionChanged when the current last row is deleted.
-        ' .NET clears the controls when there is no current row, and tells both changes.
+        ' .NET clears the controls when there is no current row, and tells both changes. When a Reset (a Filter)
+        ' leaves the position past the list's end, Mono's reads the row there and throws; .NET moves to the last row.
         Private Shared ReadOnly Watches As New Runtime.CompilerServices.ConditionalWeakTable(Of BindingManagerBase, ListWatch)
 
         Private Class ListWatch
@@ -122,6 +129,12 @@ Namespace DevExpress.XtraEditors
                     If had > 0 AndAlso e.ListChangedType = ListChangedType.Reset Then Raise("onCurrentChangedHandler")
                 ElseIf Manager.Position <> Position Then
                     Raise("onPositionChangedHandler")
+                End If
+            End Sub
+
+            Public Sub Clamp(sender As Object, e As ListChangedEventArgs)
+                If e.ListChangedType = ListChangedType.Reset AndAlso Manager.Count > 0 AndAlso Manager.Position >= Manager.Count Then
+                    GetType(CurrencyManager).GetField("listposition", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Manager, Manager.Count - 1)
                 End If
             End Sub
 

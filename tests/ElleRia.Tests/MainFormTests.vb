@@ -58,8 +58,15 @@ Public Class MainFormTests
         NewPO("F9-LATE100", 1, 2, Date.Today.AddDays(-100))
         Dim frm = OpenMain()
         Try
-            frm.rbFilterOpenPOs.PerformClick()
+            ' From the last document, a filter that leaves fewer moves to the first it lists (issue 25).
+            frm.TabControl.SelectedTabPage = frm.tabDetails
+            frm.rbDBMoveLast.PerformClick()
+            Using ui As New Ui()
+                frm.rbFilterOpenPOs.PerformClick()
+                Assert.Empty(ui.Seen)
+            End Using
             Dim s = Shown(frm)
+            Assert.Equal({s(0), "Record 1 of " & s.Count}, {frm.lblCurrentRecord.Caption, frm.lblRecordxOFx.Caption})
             Assert.Contains("F9-PO", s) : Assert.DoesNotContain("F9-REQ", s) : Assert.DoesNotContain("F9-LATE40", s)
             frm.rbFilterOpenReqs.PerformClick()
             s = Shown(frm)
@@ -90,10 +97,12 @@ Public Class MainFormTests
         Dim frm = OpenMain()
         Try
             Dim all = frm.bsPurchase.Count
-            SelectPO(frm, "BC8-1001")
+            frm.TabControl.SelectedTabPage = frm.tabDetails
+            frm.rbDBMoveLast.PerformClick()
+            frm.TabControl.SelectedTabPage = frm.tabLookup
             frm.txtBarcodeFind.Text = "BC8-1"
             Assert.Equal({"BC8-1001"}, Shown(frm))
-            Assert.Equal("Requester BC8", frm.txtRequester.Text)
+            Assert.Equal({"Requester BC8", "Record 1 of 1"}, {frm.txtRequester.Text, frm.lblRecordxOFx.Caption})
             ' A Find that matches no document leaves no current record (issue 22).
             frm.txtBarcodeFind.Text = "BC8-19"
             Assert.Equal({"No Current Record", "Record 0 of 0", "", "False"}, {frm.lblCurrentRecord.Caption, frm.lblRecordxOFx.Caption, frm.txtRequester.Text, frm.rbDBMoveNext.Enabled.ToString})
@@ -515,12 +524,15 @@ Public Class MainFormTests
                              g.EditingControl.Text = ""
                              Typed(g.EditingControl, value)
                              Dim enter = Message.Create(g.EditingControl.Handle, &H100, New IntPtr(13), IntPtr.Zero)
-                             g.EditingControl.PreProcessMessage(enter)  ' Enter, as the message loop hands it on
+                             g.EditingControl.PreProcessControlMessage(enter)  ' Enter, as the message loop hands it on
                              Application.DoEvents()
                          End Sub
             typeIn("R8-13")
             Assert.Equal({"FR8-1357"}, g.Rows.Cast(Of DataGridViewRow)().Skip(1).Select(Function(r) r.Cells(col).Value).ToArray())
-            ' Enter moved onto a row that the filter hides; the listed row becomes current, and stays so (issue 22).
+            ' The filter hides the current document; the listed row becomes current, and stays so (issue 22).
+            Assert.Equal("FR8-1357", frm.lblCurrentRecord.Caption)
+            ' Enter with a filter that keeps the current document listed leaves it current (issue 25).
+            typeIn("FR8-")
             Assert.Equal("FR8-1357", frm.lblCurrentRecord.Caption)
             typeIn("")
             Assert.Equal(all, frm.GridView2.RowCount)
