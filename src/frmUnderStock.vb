@@ -122,8 +122,8 @@ Public Class frmUnderStock
 
 #Region "Create Requisition"
     ''' <summary>
-    ''' Returns the new requisition's ID, or Guid.Empty when the database insert fails. The vendor
-    ''' comes from the grid's current row, not from the selected rows.
+    ''' Returns the new requisition's ID, or Guid.Empty when the record cannot be built or
+    ''' inserted. The vendor comes from the grid's current row, not from the selected rows.
     ''' </summary>
     Private Function CreateRequisition() As Guid
         Dim currentItem As DataRowView = CType(bsInventory.Current, DataRowView)
@@ -169,7 +169,7 @@ Public Class frmUnderStock
             _tempDS.Tables("Purchase").Rows.Add(_poRow)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Create Requisition", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            _returnGuid = Guid.Empty
+            Return Guid.Empty
         End Try
 
         'This is the block which actually adds the new Requsition record to the database
@@ -240,6 +240,7 @@ Public Class frmUnderStock
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Add Item", MessageBoxButtons.OK, MessageBoxIcon.Error)
             AddReqItem = False
+            Exit Function
         End Try
 
         'This is the actual addition of the line items
@@ -283,9 +284,21 @@ Public Class frmUnderStock
         End Try
         Dim selController As New SqlCommand(ln1, connectC)
         selController.Parameters.AddWithValue("@UID", UID)
-        Dim iPO As SqlDataReader = selController.ExecuteReader
+        Dim iPO As SqlDataReader
+        Try
+            iPO = selController.ExecuteReader
+        Catch ex As Exception
+            connectC.Close()
+            Throw
+        End Try
 
-        If iPO.HasRows Then iPO.Read() Else Exit Function
+        If iPO.HasRows Then
+            iPO.Read()
+        Else
+            iPO.Close()
+            connectC.Close()
+            Exit Function
+        End If
 
         'PO Record Variables
         Dim currentItem As SqlDataReader = iPO
@@ -322,6 +335,9 @@ Public Class frmUnderStock
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Add Item", MessageBoxButtons.OK, MessageBoxIcon.Error)
             AddReqItemV2 = False
+            iPO.Close()
+            connectC.Close()
+            Exit Function
         End Try
 
         'This is the actual addition of the line items
