@@ -728,6 +728,7 @@ Module modPurchasing
         Try
             If PartReader.HasRows = False Then
                 PartReader.Close()
+                PartConnect.Close()
                 Exit Function
             Else
                 PartReader.Read()
@@ -736,6 +737,7 @@ Module modPurchasing
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Get Unit Price", MessageBoxButtons.OK, MessageBoxIcon.Error)
             PartReader.Close()
+            PartConnect.Close()
             Exit Function
         End Try
 
