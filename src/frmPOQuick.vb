@@ -227,7 +227,7 @@ Public Class frmPOQuick
     ''' DeleteRecord reports it.
     ''' </summary>
     Private Function DelItem(ByVal ItemID As String, ByVal quickType As Short) As Boolean
-        Dim rowDig As DataRow
+        Dim delRow As DataRow
         Dim DelOK As Boolean = False
         Me.Cursor = Cursors.WaitCursor
         Dim ConStr As String = POData.POConnect
@@ -236,16 +236,16 @@ Public Class frmPOQuick
         Dim DA As New SqlDataAdapter(SQL, ConStr)
         Dim SqlDs As New DataTable("POQuick")
         Dim Con As New SqlConnection(ConStr)
-        Dim CNV As New SqlCommand(SQLDelete, Con)
+        Dim DelCommand As New SqlCommand(SQLDelete, Con)
 
         DA.SelectCommand.Parameters.AddWithValue("@ItemID_sel", ItemID)
         DA.Fill(SqlDs)
         Con.Open()
-        CNV.Parameters.AddWithValue("ItemID_del", ItemID)
-        rowDig = SqlDs.Rows(0)
+        DelCommand.Parameters.AddWithValue("ItemID_del", ItemID)
+        delRow = SqlDs.Rows(0)
         Try
-            CNV.ExecuteNonQuery()
-            rowDig.AcceptChanges()
+            DelCommand.ExecuteNonQuery()
+            delRow.AcceptChanges()
         Catch exp As Exception
             MessageBox.Show(exp.Message, "Delete Item Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Con.Close()
