@@ -2,8 +2,8 @@ Imports ElleRia.MCBuyDataSetTableAdapters
 Imports ElleRia.EvvaRixDataSetTableAdapters
 
 ''' <summary>
-''' Issue 4: the typed adapters and the record routines of modPurchasing. Issue 5: the record jobs of the main
-''' form (J2-J7 navigation, add, save, cancel, delete, refresh; J18, J20, J22, J23 line items and totals).
+''' The typed adapters and the record routines of modPurchasing, and the record jobs of the main form
+''' (navigation, add, save, cancel, delete, refresh; line items and totals).
 ''' </summary>
 Public Class DataTests
 
@@ -161,9 +161,9 @@ Public Class DataTests
         Assert.Equal(New Size(96, 32), CompanyLogo().Size)
     End Sub
 
-    '- J7 / RefreshData: the list and the current document's lines, attachments, fields and names
+    '- RefreshData: the list and the current document's lines, attachments, fields and names
     <Fact>
-    Public Sub J7_RefreshLoadsDocumentsWithLinesAttachmentsFieldsAndNames()
+    Public Sub RefreshLoadsDocumentsWithLinesAttachmentsFieldsAndNames()
         Dim frm = OpenMain()
         Try
             Dim po = NewPO("DATA-J7", 1, 9), vendor = Guid.NewGuid(), person = Guid.NewGuid()
@@ -189,9 +189,9 @@ Public Class DataTests
         End Try
     End Sub
 
-    '- J2: moving to the next/previous document saves the one left
+    '- Moving to the next/previous document saves the one left
     <Fact>
-    Public Sub J2_NavigationSavesAndMoves()
+    Public Sub NavigationSavesAndMoves()
         NewPO("DATA-J2-A") : NewPO("DATA-J2-B")
         Dim frm = OpenMain()
         Try
@@ -212,9 +212,9 @@ Public Class DataTests
         End Try
     End Sub
 
-    '- J3 (No to the wizard: AddNewRecord) and J4: the new document gets the next number and is saved
+    '- No to the wizard (AddNewRecord), then Post: the new document gets the next number and is saved
     <Fact>
-    Public Sub J3_NewRecordGetsNextNumberAndSaves()
+    Public Sub NewRecordGetsNextNumberAndSaves()
         Dim frm = OpenMain()
         Try
             Db.Exec(Db.Buy, "UPDATE POSetup SET NextPO = 9301, UsePOPrefix = 1")
@@ -235,9 +235,9 @@ Public Class DataTests
         End Try
     End Sub
 
-    '- J4: Post saves the header and the lines
+    '- Post saves the header and the lines
     <Fact>
-    Public Sub J4_PostSavesHeaderAndLines()
+    Public Sub PostSavesHeaderAndLines()
         NewPO("DATA-J4", 1, 10)
         Dim frm = OpenMain()
         Try
@@ -252,9 +252,9 @@ Public Class DataTests
         End Try
     End Sub
 
-    '- J5: Cancel drops the edit, so a later post writes nothing
+    '- Cancel drops the edit, so a later post writes nothing
     <Fact>
-    Public Sub J5_CancelDropsTheEdit()
+    Public Sub CancelDropsTheEdit()
         Dim po = NewPO("DATA-J5")
         Db.Exec(Db.Buy, "UPDATE Purchase SET InvoiceNo = 'ORIGINAL' WHERE UniqueID = @p0", po)
         Dim frm = OpenMain()
@@ -270,9 +270,9 @@ Public Class DataTests
         End Try
     End Sub
 
-    '- J6: No keeps the document; Yes deletes it and its lines, and the next post saves without an error
+    '- No keeps the document; Yes deletes it and its lines, and the next post saves without an error
     <Fact>
-    Public Sub J6_DeleteRemovesDocumentAndLines()
+    Public Sub DeleteRemovesDocumentAndLines()
         Dim po = NewPO("DATA-J6", 1, 5, 2, 6), kept = NewPO("DATA-J6-KEEP")
         Dim frm = OpenMain()
         Try
@@ -300,9 +300,9 @@ Public Class DataTests
         End Try
     End Sub
 
-    '- J18 + J22: a non-stock line is added with the typed description and saved
+    '- A non-stock line is added with the typed description and saved
     <Fact>
-    Public Sub J18_NonStockLineIsAddedAndSaved()
+    Public Sub NonStockLineIsAddedAndSaved()
         Dim po = NewPO("DATA-J18", 1, 4)
         Dim frm = OpenMain()
         Try
@@ -320,9 +320,9 @@ Public Class DataTests
         End Try
     End Sub
 
-    '- J20: removing a stock line takes it out at the next save and clears the part's on-order flag
+    '- Removing a stock line takes it out at the next save and clears the part's on-order flag
     <Fact>
-    Public Sub J20_RemoveLineDeletesItAndClearsOnOrder()
+    Public Sub RemoveLineDeletesItAndClearsOnOrder()
         Dim po = NewPO("DATA-J20", 1, 4, 1, 8), part = Guid.NewGuid()
         Db.Exec(Db.Evva, "INSERT INTO Inventory (UniqueID, Description, OnOrder) VALUES (@p0, 'J20 part', 1)", part)
         Db.Exec(Db.Buy, "UPDATE POItems SET PartID = @p1 WHERE PO_ID = @p0 AND ItemNo = 2", po, part)
@@ -345,9 +345,9 @@ Public Class DataTests
         End Try
     End Sub
 
-    '- J22: an edited line is saved by Save Items
+    '- An edited line is saved by Save Items
     <Fact>
-    Public Sub J22_SaveItemsWritesEditedLines()
+    Public Sub SaveItemsWritesEditedLines()
         Dim po = NewPO("DATA-J22", 1, 4)
         Dim frm = OpenMain()
         Try
@@ -360,9 +360,9 @@ Public Class DataTests
         End Try
     End Sub
 
-    '- J23: total = saved lines + tax on them + freight + other, saved on Yes
+    '- Total = saved lines + tax on them + freight + other, saved on Yes
     <Fact>
-    Public Sub J23_CalculateTotalAddsTaxFreightAndSaves()
+    Public Sub CalculateTotalAddsTaxFreightAndSaves()
         Dim po = NewPO("DATA-J23", 2, 25, 1, 50)
         Dim frm = OpenMain()
         Try
