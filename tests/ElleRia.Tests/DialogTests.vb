@@ -28,7 +28,7 @@ Public Class DialogTests
         Assert.True(ui.Done, "windows seen: " & String.Join(";", ui.Seen))
     End Sub
 
-    ''' <summary>J3: the wizard saves the new document with the next number, and the list selects it.</summary>
+    ''' <summary>The wizard saves the new document with the next number, and the list selects it.</summary>
     <Fact>
     Public Sub NewDocumentThroughWizardIsListedWithItsNumber()
         Dim v = NewVendor("WIZ-" & id), emp = Guid.NewGuid
@@ -57,7 +57,7 @@ Public Class DialogTests
         End Try
     End Sub
 
-    ''' <summary>J25: receiving the selected line adds to stock, takes the new cost and logs the movement and the cost.</summary>
+    ''' <summary>Receiving the selected line adds to stock, takes the new cost and logs the movement and the cost.</summary>
     <Fact>
     Public Sub ReceivingSelectedLineRaisesStockAndRecordsMoveAndCost()
         Dim v = NewVendor("RCV-" & id), po = NewPO("RCV-" & id, v, 2), part = NewLine(po)
@@ -83,7 +83,7 @@ Public Class DialogTests
         End Try
     End Sub
 
-    ''' <summary>J25: receiving all items offers every line once, each with its outstanding quantity, then closes the order.</summary>
+    ''' <summary>Receiving all items offers every line once, each with its outstanding quantity, then closes the order.</summary>
     <Fact>
     Public Sub ReceivingAllItemsOffersEachLineOnce()
         Dim po = NewPO("RCA-" & id, NewVendor("RCA-" & id), 2)
@@ -107,7 +107,7 @@ Public Class DialogTests
         End Try
     End Sub
 
-    ''' <summary>J26: batch receiving the outstanding quantity completes the line and raises the stock.</summary>
+    ''' <summary>Batch receiving the outstanding quantity completes the line and raises the stock.</summary>
     <Fact>
     Public Sub BatchReceiveCompletesLine()
         Dim v = NewVendor("BAT-" & id), po = NewPO("BAT-" & id, v, 2), part = NewLine(po)
@@ -131,7 +131,7 @@ Public Class DialogTests
         End Try
     End Sub
 
-    ''' <summary>J48: a release against a new blanket order is saved, tied to the blanket, and selected.</summary>
+    ''' <summary>A release against a new blanket order is saved, tied to the blanket, and selected.</summary>
     <Fact>
     Public Sub BlanketReleaseIsSelected()
         Dim v = NewVendor("BLK-" & id)
@@ -158,7 +158,7 @@ Public Class DialogTests
         End Try
     End Sub
 
-    ''' <summary>J36: comments, requisition notes and the RTF document notes are saved with the PO.</summary>
+    ''' <summary>Comments, requisition notes and the RTF document notes are saved with the PO.</summary>
     <Fact>
     Public Sub CommentsAndNotesAreSavedWithDocument()
         Dim po = NewPO("CMT-" & id)
@@ -197,7 +197,7 @@ Public Class DialogTests
         End Try
     End Sub
 
-    ''' <summary>J37: an attachment is added, edited, opened (missing file reported) and removed.</summary>
+    ''' <summary>An attachment is added, edited, opened (missing file reported) and removed.</summary>
     <Fact>
     Public Sub AttachmentAddedEditedAndRemoved()
         Dim po = NewPO("ATT-" & id), link = "C:\Quotes\missing-" & id & ".pdf"
@@ -241,8 +241,8 @@ Public Class DialogTests
         End Try
     End Sub
 
-    ''' <summary>J38: a field group applied to the PO, its values filled in, and a new group added to the lists; a PO
-    ''' without fields shows none (issue 19).</summary>
+    ''' <summary>A field group applied to the PO, its values filled in, and a new group added to the lists; a PO
+    ''' without fields shows none.</summary>
     <Fact>
     Public Sub SpecialFieldGroupAppliedToDocument()
         Dim grp = "Grp-" & id, po = NewPO("SPC-" & id)
@@ -289,7 +289,7 @@ Public Class DialogTests
         End Try
     End Sub
 
-    ''' <summary>J50: the next number set in the purchasing setup is the number of the next new document.</summary>
+    ''' <summary>The next number set in the purchasing setup is the number of the next new document.</summary>
     <Fact>
     Public Sub SetupNextNumberIsUsedByNextDocument()
         Dim n = 700000 + New Random().Next(99999)
@@ -316,7 +316,7 @@ Public Class DialogTests
         End Try
     End Sub
 
-    ''' <summary>J15: the user-field captions renamed in the setup show on the form and are kept.</summary>
+    ''' <summary>The user-field captions renamed in the setup show on the form and are kept.</summary>
     <Fact>
     Public Sub UserFieldCaptionsRenamed()
         Dim frm = OpenMain()
@@ -337,7 +337,7 @@ Public Class DialogTests
         End Try
     End Sub
 
-    ''' <summary>J9: the filter wizard's vendor and status choice replaces the default list.</summary>
+    ''' <summary>The filter wizard's vendor and status choice replaces the default list.</summary>
     <Fact>
     Public Sub FilterWizardNarrowsList()
         Dim v = NewVendor("FLT-" & id)

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports SuiteDialogs
 
-''' <summary>The main form's wiring, the user's rights, the suite lookups and the support forms (J8-J17, J39, J47, J49, J51).</summary>
+''' <summary>The main form's wiring, the user's rights, the suite lookups and the support forms.</summary>
 Public Class MainFormTests
     Private Shared failure As Exception
 
@@ -58,7 +58,7 @@ Public Class MainFormTests
         NewPO("F9-LATE100", 1, 2, Date.Today.AddDays(-100))
         Dim frm = OpenMain()
         Try
-            ' From the last document, a filter that leaves fewer moves to the first it lists (issue 25).
+            ' From the last document, a filter that leaves fewer moves to the first it lists.
             frm.TabControl.SelectedTabPage = frm.tabDetails
             frm.rbDBMoveLast.PerformClick()
             Using ui As New Ui()
@@ -103,7 +103,7 @@ Public Class MainFormTests
             frm.txtBarcodeFind.Text = "BC8-1"
             Assert.Equal({"BC8-1001"}, Shown(frm))
             Assert.Equal({"Requester BC8", "Record 1 of 1"}, {frm.txtRequester.Text, frm.lblRecordxOFx.Caption})
-            ' A Find that matches no document leaves no current record (issue 22).
+            ' A Find that matches no document leaves no current record.
             frm.txtBarcodeFind.Text = "BC8-19"
             Assert.Equal({"No Current Record", "Record 0 of 0", "", "False"}, {frm.lblCurrentRecord.Caption, frm.lblRecordxOFx.Caption, frm.txtRequester.Text, frm.rbDBMoveNext.Enabled.ToString})
             frm.txtBarcodeFind.Text = ""
@@ -353,7 +353,7 @@ Public Class MainFormTests
             Assert.Equal({"Suppliers", "Inventory"}, editable)
             Assert.Equal(1, CInt(Db.Scalar(Db.Evva, "SELECT COUNT(*) FROM Employees WHERE Name = 'Employee J51'")))
             Assert.Equal(1, CInt(Db.Scalar(Db.Buy, "SELECT COUNT(*) FROM ShipTo WHERE Description = 'Address J51' AND DType = 1")))
-            ' Removing the last address is posted by End Edit (issue 22).
+            ' Removing the last address is posted by End Edit.
             Db.Exec(Db.Buy, "DELETE FROM ShipTo WHERE Description <> 'Address J51'")
             Using ui As New Ui()
                 ui.Expect(Of frmShipTo)(Sub(f) InDialog(f, Sub()
@@ -529,9 +529,9 @@ Public Class MainFormTests
                          End Sub
             typeIn("R8-13")
             Assert.Equal({"FR8-1357"}, g.Rows.Cast(Of DataGridViewRow)().Skip(1).Select(Function(r) r.Cells(col).Value).ToArray())
-            ' The filter hides the current document; the listed row becomes current, and stays so (issue 22).
+            ' The filter hides the current document; the listed row becomes current, and stays so.
             Assert.Equal("FR8-1357", frm.lblCurrentRecord.Caption)
-            ' Enter with a filter that keeps the current document listed leaves it current (issue 25).
+            ' Enter with a filter that keeps the current document listed leaves it current.
             typeIn("FR8-")
             Assert.Equal("FR8-1357", frm.lblCurrentRecord.Caption)
             typeIn("")
@@ -542,7 +542,7 @@ Public Class MainFormTests
         End Try
     End Sub
 
-    ''' <summary>Issue 15 (J17, J47): a part made in Go > Inventory, with no on-order flag typed, is listed as understock and added to a PO.</summary>
+    ''' <summary>A part made in Go > Inventory, with no on-order flag typed, is listed as understock and added to a PO.</summary>
     <Fact>
     Public Sub PartMadeInInventoryIsUnderstockAndAddedToPO()
         Dim id = NewPO("PART-J17"), found = -1
@@ -574,7 +574,7 @@ Public Class MainFormTests
         End Try
     End Sub
 
-    ''' <summary>Issue 15 (J14): two Add New in a quick list add both names and change no other item.</summary>
+    ''' <summary>Two Add New in a quick list add both names and change no other item.</summary>
     <Fact>
     Public Sub QuickListAddNewTwiceAddsBothAndChangesNoOther()
         Dim kept = Guid.NewGuid()

@@ -63,7 +63,7 @@ Public Class PrintMailTests
         Ui.Descendants(f).OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
     End Sub
 
-    ''' <summary>J29: a PO exported to pdf holds its number and lines; an RFQ exported to png is a picture of its page.</summary>
+    ''' <summary>A PO exported to pdf holds its number and lines; an RFQ exported to png is a picture of its page.</summary>
     <Fact>
     Public Sub ExportWritesPdfWithLinesAndPngOfThePage()
         Dim num = "EXP" & id
@@ -99,7 +99,7 @@ Public Class PrintMailTests
         End Try
     End Sub
 
-    ''' <summary>J27/J28: preview shows the document; without a printer, print and quick print tell the user and leave it unprinted.</summary>
+    ''' <summary>Preview shows the document; without a printer, print and quick print tell the user and leave it unprinted.</summary>
     <Fact>
     Public Sub PreviewShowsDocumentAndFailedPrintLeavesItUnprinted()
         Dim num = "PRV" & id
@@ -145,7 +145,7 @@ Public Class PrintMailTests
         End Try
     End Sub
 
-    ''' <summary>J31: the mail composer sends what the user typed.</summary>
+    ''' <summary>The mail composer sends what the user typed.</summary>
     <Fact>
     Public Sub MailComposerSendsTypedMessage()
         Dim frm = OpenMain()
@@ -168,7 +168,7 @@ Public Class PrintMailTests
         End Try
     End Sub
 
-    ''' <summary>J32: the approval e-mail goes to the registry's Approval Email with the document number.</summary>
+    ''' <summary>The approval e-mail goes to the registry's Approval Email with the document number.</summary>
     <Fact>
     Public Sub ApprovalEmailGoesToRegistryAddress()
         Dim num = "APR" & id
@@ -189,7 +189,7 @@ Public Class PrintMailTests
         End Try
     End Sub
 
-    ''' <summary>Issue 11 (J33): a new document saved, then a refresh on another document, sends one notice and marks it sent.</summary>
+    ''' <summary>A new document saved, then a refresh on another document, sends one notice and marks it sent.</summary>
     <Fact>
     Public Sub NewDocumentNoticeIsSentOnceOnRefresh()
         Dim other = "NTC" & id
@@ -226,7 +226,7 @@ Public Class PrintMailTests
         End Try
     End Sub
 
-    ''' <summary>J34: the envelope preview carries the picked vendor's address and the company's return address.</summary>
+    ''' <summary>The envelope preview carries the picked vendor's address and the company's return address.</summary>
     <Fact>
     Public Sub EnvelopePreviewShowsVendorAndReturnAddress()
         Dim v = NewVendor("ENV-" & id)
@@ -254,7 +254,7 @@ Public Class PrintMailTests
         End Try
     End Sub
 
-    ''' <summary>J35: the fax cover sheet is addressed to the current document's vendor and names the document.</summary>
+    ''' <summary>The fax cover sheet is addressed to the current document's vendor and names the document.</summary>
     <Fact>
     Public Sub FaxCoverPreviewShowsCurrentVendor()
         Dim num = "FAX" & id
@@ -288,7 +288,7 @@ Public Class PrintMailTests
         End Using
     End Function
 
-    ''' <summary>J40-J44: each report's preview lists the rows put in.</summary>
+    ''' <summary>Each report's preview lists the rows put in.</summary>
     <Fact>
     Public Sub ReportsListTheRowsPutIn()
         Dim v = NewVendor("RPT-" & id)
@@ -302,7 +302,7 @@ Public Class PrintMailTests
                                f.ckAllDates.Checked = True
                                f.btnAccept.PerformClick()
                            End Sub
-            ' J40 wizard, grouped by vendor (index 1)
+            ' Report wizard, grouped by vendor (index 1)
             Dim text = Report(Of frmPOWizard)(frm.rbReporWizard,
                 Sub(f)
                     f.cboSortBy.SelectedIndex = 1
@@ -311,12 +311,12 @@ Public Class PrintMailTests
             Assert.Contains("Wizard " & id, text)
             Assert.Contains(num, text)
             Assert.Contains("RPT-" & id, text)
-            ' J41 back orders 30 days: only the document ordered 40 days ago
+            ' Back orders 30 days: only the document ordered 40 days ago
             text = Report(Of Form)(frm.rbRptAging30, Nothing, Nothing)
             Assert.Contains("Back Orders Report", text)
             Assert.Contains(num, text)
             Assert.DoesNotContain(recent, text)
-            ' J42 purchased items and received items, the dialog's own range (today)
+            ' Purchased items and received items, the dialog's own range (today)
             Dim accept As Action(Of frmPOItemsRpt) = Sub(f) f.btnAccept.PerformClick()
             text = Report(frm.rbPurchaseItemsReport, accept, Nothing)
             Assert.Contains("Purchased Items Report", text)
@@ -326,11 +326,11 @@ Public Class PrintMailTests
             Assert.Contains("Received Items Report", text)
             Assert.Contains("Widget-" & id, text)
             Assert.DoesNotContain("Gasket-" & id, text)
-            ' J43 purchasing-receiving
+            ' Purchasing-receiving
             text = Report(Of frmPOWizard)(frm.rbRptBuyReceive, allDates, "BuyRcv " & id)
             Assert.Contains("BuyRcv " & id, text)
             Assert.Contains("Gasket-" & id, text)
-            ' J44 vendor report: the picked vendor's documents
+            ' Vendor report: the picked vendor's documents
             Using ui As New Ui()
                 ui.Expect(Of frmVendorsRpt)(
                     Sub(f) f.BeginInvoke(Sub()
@@ -374,7 +374,7 @@ Public Class PrintMailTests
         End Try
     End Sub
 
-    ''' <summary>J52: F1's handler finds the help file and hands it to the system's opener (xdg-open).</summary>
+    ''' <summary>F1's handler finds the help file and hands it to the system's opener (xdg-open).</summary>
     <Fact>
     Public Sub HelpOpensTheHelpFile()
         WithOpener(Sub(bin, opened)
@@ -394,7 +394,7 @@ Public Class PrintMailTests
                    End Sub)
     End Sub
 
-    ''' <summary>J53: copy puts the focused editor's selection on the clipboard; cut also removes it.</summary>
+    ''' <summary>Copy puts the focused editor's selection on the clipboard; cut also removes it.</summary>
     <Fact>
     Public Sub ClipboardCopyAndCutTheFocusedSelection()
         Dim frm = OpenMain()
@@ -415,7 +415,7 @@ Public Class PrintMailTests
         End Try
     End Sub
 
-    ''' <summary>J29: the exported file is handed to the system's opener (xdg-open), as F1 hands the help file.</summary>
+    ''' <summary>The exported file is handed to the system's opener (xdg-open), as F1 hands the help file.</summary>
     <Fact>
     Public Sub ExportOpensTheFileWithXdgOpen()
         Dim num = "XDG" & id
@@ -437,7 +437,7 @@ Public Class PrintMailTests
                    End Sub)
     End Sub
 
-    ''' <summary>Issue 15 (J33, J36): a comment typed on a document whose notice has gone out is saved.</summary>
+    ''' <summary>A comment typed on a document whose notice has gone out is saved.</summary>
     <Fact>
     Public Sub CommentOnNotifiedDocumentIsSaved()
         Dim num = "ZCM" & id
@@ -476,8 +476,8 @@ Public Class PrintMailTests
         End Sub
     End Class
 
-    ''' <summary>J30: mailing the PO opens the composer with the PDF attached; Send delivers it with the attachment,
-    ''' also the second time, with no collection between the two (issue 15).</summary>
+    ''' <summary>Mailing the PO opens the composer with the PDF attached; Send delivers it with the attachment,
+    ''' also the second time, with no collection between the two.</summary>
     <Fact>
     Public Sub MailPurchaseOrderTwiceSendsPdfAttachmentBothTimes()
         Dim num = "MPO" & id

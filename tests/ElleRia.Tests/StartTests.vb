@@ -1,6 +1,6 @@
 
 
-''' <summary>J1: the module starts the way the suite starts it and shows the open purchase documents.</summary>
+''' <summary>The module starts the way the suite starts it and shows the open purchase documents.</summary>
 Public Class StartTests
     <Fact>
     Public Sub ModuleStartsOnFreshDatabaseAndListsOpenDocuments()
@@ -22,7 +22,7 @@ Public Class StartTests
         End Try
     End Sub
 
-    ''' <summary>J54: the window closes after the Details tab was shown with empty numeric fields.</summary>
+    ''' <summary>The window closes after the Details tab was shown with empty numeric fields.</summary>
     <Fact>
     Public Sub ModuleClosesAfterDetailsShown()
         Dim frm = OpenMain()
