@@ -107,7 +107,7 @@ Public Class frmBlanketPOs
         If Not IsDBNull(row("VendorID")) Then VendorRef = Trim(VendorReference(row("VendorID")))
         Dim NewUID As Guid = Guid.NewGuid()
         Me.Cursor = Cursors.WaitCursor
-        Dim PONum As String = frmNewPOWizard.CreatePurchase(NewUID, 1, Today, DBNull.Value, row("VendorID"), VendorRef, DBNull.Value, 2, row("BlanketID"))
+        Dim PONum As String = frmNewPOWizard.CreatePurchase(NewUID, PurchaseTypes.PurchaseOrder, Today, DBNull.Value, row("VendorID"), VendorRef, DBNull.Value, POPriority.Normal, row("BlanketID"))
         Me.Cursor = Cursors.Default
         If PONum <> "" Then
             ' The opener refreshes and selects the release by this key.

@@ -91,7 +91,7 @@ Public Class frmNewPOWizard
         If IsDate(dateRequired.EditValue) Then DateReq = CDate(dateRequired.EditValue).Date
         Dim DocType As Integer = Math.Max(radioDocType.SelectedIndex, 0)
         Dim Priority As Integer = cboPriority.SelectedIndex
-        If Priority < 0 Then Priority = 2
+        If Priority < 0 Then Priority = POPriority.Normal
 
         Me.Cursor = Cursors.WaitCursor
         Dim PONum As String = CreatePurchase(NewUID, DocType, DocDate, DateReq, VendorID, VendorRef, Requester, Priority, DBNull.Value)
