@@ -176,8 +176,8 @@ Partial Public Class frmMainPurchase
             DRV.Item("UniqueID") = POGuid
             ' Only the short date is stored; the time of day is dropped.
             DRV.Item("Date") = FormatDateTime(Now, DateFormat.ShortDate)
-            DRV.Item("DocType") = 0
-            DRV.Item("Status") = 0
+            DRV.Item("DocType") = PurchaseTypes.Requisition
+            DRV.Item("Status") = POStatus.Requisition
 
             Dim N As Integer = 1
             ' At most four candidate numbers are checked with UniquePO.
@@ -194,7 +194,7 @@ Partial Public Class frmMainPurchase
             DRV.Item("ReqPrinted") = False
             DRV.Item("IsBlanket") = False
             DRV.Item("IsTaxable") = False
-            DRV.Item("Priority") = 2
+            DRV.Item("Priority") = POPriority.Normal
 
             Me.bsPurchase.MoveLast()
             dateCreated.EditValue = FormatDateTime(Now, DateFormat.ShortDate)
@@ -301,7 +301,7 @@ Partial Public Class frmMainPurchase
                 FilterAssoicated(POGuid)
 
                 ' Filling a missing Priority changes the row, so it counts as edited.
-                If IsDBNull(curDRV.Item("Priority")) Then curDRV.Item("Priority") = 2
+                If IsDBNull(curDRV.Item("Priority")) Then curDRV.Item("Priority") = POPriority.Normal
             Else
                 Me.lblCurrentRecord.Caption = "New Record"
             End If
