@@ -426,8 +426,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Next
             Dim keys As New List(Of KeyValuePair(Of GridColumn, Integer))
             For Each g As GridColumn In GroupedColumns
-                Dim so As DevExpress.Data.ColumnSortOrder = g.SortOrder
-                keys.Add(New KeyValuePair(Of GridColumn, Integer)(g, If(so = DevExpress.Data.ColumnSortOrder.Descending, -1, 1)))
+                keys.Add(New KeyValuePair(Of GridColumn, Integer)(g, If(g.SortOrder = DevExpress.Data.ColumnSortOrder.Descending, -1, 1)))
             Next
             For Each si As GridColumnSortInfo In SortInfo
                 If si.SortOrder <> DevExpress.Data.ColumnSortOrder.None AndAlso Not GroupedColumns.Contains(si.Column) Then
@@ -878,8 +877,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If e.Button = MouseButtons.Right Then
                 ShowHeaderMenu(col, Grid.PointToClient(Control.MousePosition))
             ElseIf e.Button = MouseButtons.Left AndAlso OptionsCustomization.AllowSort Then
-                Dim so As DevExpress.Data.ColumnSortOrder = col.SortOrder
-                Dim nextOrder As DevExpress.Data.ColumnSortOrder = If(so = DevExpress.Data.ColumnSortOrder.Ascending, DevExpress.Data.ColumnSortOrder.Descending, DevExpress.Data.ColumnSortOrder.Ascending)
+                Dim nextOrder As DevExpress.Data.ColumnSortOrder = If(col.SortOrder = DevExpress.Data.ColumnSortOrder.Ascending, DevExpress.Data.ColumnSortOrder.Descending, DevExpress.Data.ColumnSortOrder.Ascending)
                 If (Control.ModifierKeys And Keys.Control) = Keys.Control Then nextOrder = DevExpress.Data.ColumnSortOrder.None
                 If (Control.ModifierKeys And Keys.Shift) <> Keys.Shift Then
                     For Each si As GridColumnSortInfo In SortInfo.ToList

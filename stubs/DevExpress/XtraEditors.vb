@@ -863,8 +863,7 @@ Namespace DevExpress.XtraEditors
             AddHandler tb.KeyDown, Sub(s, e)
                                        If e.KeyCode = Keys.Enter Then
                                            Try
-                                               Dim r As Object = New DataTable().Compute(tb.Text, "")
-                                               EditValue = Convert.ToDecimal(r)
+                                               EditValue = Convert.ToDecimal(New DataTable().Compute(tb.Text, ""))
                                            Catch ex As Exception
                                            End Try
                                            dd.Close() : e.Handled = True

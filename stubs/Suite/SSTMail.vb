@@ -88,8 +88,7 @@ Namespace SSTMail
             AddButton("Remove", 530, 388, Sub() If lstAttach.SelectedIndex >= 0 Then lstAttach.Items.RemoveAt(lstAttach.SelectedIndex))
             AddButton("Send", 450, 445, AddressOf SendClick)
             AcceptButton = Nothing
-            Dim cancel = AddButton("Cancel", 530, 445, Sub() DialogResult = DialogResult.Cancel)
-            CancelButton = cancel
+            CancelButton = AddButton("Cancel", 530, 445, Sub() DialogResult = DialogResult.Cancel)
         End Sub
 
         Private Function AddButton(ByVal caption As String, ByVal x As Integer, ByVal y As Integer, ByVal click As EventHandler) As Button
