@@ -31,8 +31,7 @@ Public Class Ui
         pending.Enqueue(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(
             Function(f) f.GetType().Name.Contains("InputBox") OrElse f.GetType() Is GetType(Form),
             Sub(f)
-                Dim box = Descendants(f).OfType(Of TextBox)().First()
-                box.Text = text
+                Descendants(f).OfType(Of TextBox)().First().Text = text
                 f.DialogResult = DialogResult.OK
             End Sub))
         Return Me
