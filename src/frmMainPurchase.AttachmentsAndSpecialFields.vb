@@ -248,13 +248,11 @@ Partial Public Class frmMainPurchase
 
     End Sub
     Private Sub rbClipCut_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbClipCut.ItemClick
-        Dim oControl As Control = Me.ActiveControl
-        ClipEdit(oControl, 1)      '1 - cut
+        ClipEdit(Me.ActiveControl, 1)      '1 - cut
     End Sub
 
     Private Sub rbClipCopy_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbClipCopy.ItemClick
-        Dim oControl As Control = Me.ActiveControl
-        ClipEdit(oControl, 2)      '2 - copy
+        ClipEdit(Me.ActiveControl, 2)      '2 - copy
     End Sub
     Private Sub rbAddNew_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbAddNew.ItemClick
         dataActions("AddNew")
@@ -605,8 +603,7 @@ Partial Public Class frmMainPurchase
     End Sub
 
     Public Sub ShowAlertWindow(ByVal caption As String, ByVal text As String, Optional ByVal hotText As String = "")
-        Dim ofrm As Form = Me
-        AlertControl1.Show(ofrm, caption, text, hotText)
+        AlertControl1.Show(Me, caption, text, hotText)
         ' The beep accompanies the alert so the notice is heard as well as seen.
         Beep()
         AlertControl1.Dispose()
