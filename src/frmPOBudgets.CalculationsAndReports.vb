@@ -62,8 +62,7 @@ Partial Public Class frmPOBudgets
         'there is a budget for this line so get the purchase items to calculate the actual amounts
         Dim SQL As String = "SELECT * FROM POItems WHERE Account = @Account AND Date >= @BYear AND Date <= @EYear ORDER BY Date"
         MsgBox(SQL)
-        Dim CnString As String = POData.POConnect
-        Dim cnPOList As New SqlConnection(CnString)
+        Dim cnPOList As New SqlConnection(POData.POConnect)
         Try
             cnPOList.Open()
         Catch ex As Exception

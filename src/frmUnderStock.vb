@@ -274,8 +274,7 @@ Public Class frmUnderStock
         'This code block establishes a connection with the database and retrieves the record we wish to add
         '------------------------------------------------------------------------------------------------------
         Dim ln1 As String = "SELECT * FROM Inventory WHERE UniqueID = @UID ORDER BY Description"
-        Dim connectS As String = connMain
-        Dim connectC As New SqlConnection(connectS)
+        Dim connectC As New SqlConnection(connMain)
         Try
             connectC.Open()
         Catch ex As Exception

@@ -941,8 +941,7 @@ Module modPurchasing
      "WHERE PONum = @PONum"
 
         Dim POReader As SqlDataReader
-        Dim POConnStr = POConnect()
-        Dim POConn As New SqlConnection(POConnStr)
+        Dim POConn As New SqlConnection(POConnect())
 
         Try
             POConn.Open()
@@ -1297,8 +1296,7 @@ Module modPurchasing
             "ItemType = '" & QuickType.ToString & "' " & _
             "ORDER BY QItem"
 
-        Dim qConString As String = POConnect()
-        Dim qConnect As New SqlConnection(qConString)
+        Dim qConnect As New SqlConnection(POConnect())
         Dim qReader As SqlDataReader
         Try
             qConnect.Open()
@@ -1333,8 +1331,7 @@ Module modPurchasing
             "UniqueID = '" & PartUID.ToString & "' " & _
             "ORDER BY Description"
 
-        Dim qConString As String = MainConnect()
-        Dim qConnect As New SqlConnection(qConString)
+        Dim qConnect As New SqlConnection(MainConnect())
         Dim qReader As SqlDataReader
         Try
             qConnect.Open()
