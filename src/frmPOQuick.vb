@@ -213,6 +213,7 @@ Public Class frmPOQuick
             If MessageBox.Show(Msg, "Warning", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
                 bsPOQuick.RemoveCurrent()
                 Dim OK As Boolean = DelItem(KillRecord("AssignID").ToString, KillRecord("ItemType"))
+                If OK Then KillRecord.Row.AcceptChanges() ' DelItem has deleted it in the database, so Update must not delete it again
             End If
 
         Catch exp As Exception
@@ -348,8 +349,8 @@ Public Class frmPOQuick
             HasChanges = False
 
         Catch exp As Exception
-            ' Removed rows were already deleted in the database by DelItem, so errors naming
-            ' DeleteCommand are not shown. On any error HasChanges stays True.
+            ' DeleteRecord accepts the rows that DelItem deleted, so Update does not delete them again.
+            ' Errors naming DeleteCommand are not shown. On any error HasChanges stays True.
             If InStr(exp.Message, "DeleteCommand") < 1 Then
                 MessageBox.Show(exp.Message, "Update Record Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If

@@ -600,4 +600,33 @@ Public Class MainFormTests
             frm.Close()
         End Try
     End Sub
+
+    ''' <summary>Removing a quick item and then saving an edit of another stores the edit.</summary>
+    <Fact>
+    Public Sub QuickListRemoveThenSaveStoresOtherEdit()
+        Dim removed = Guid.NewGuid(), edited = Guid.NewGuid()
+        Db.Exec(Db.Buy, "INSERT INTO POQuick (AssignID, QItem, ItemType) VALUES (@p0, 'Project Gone', 5018)", removed)
+        Db.Exec(Db.Buy, "INSERT INTO POQuick (AssignID, QItem, ItemType) VALUES (@p0, 'Project Kept', 5018)", edited)
+        NewPO("QUICK3-J14")
+        Dim frm = OpenMain()
+        Try
+            SelectPO(frm, "QUICK3-J14")
+            Using ui As New Ui()
+                ui.Expect(Of frmPOQuick)(Sub(f) InDialog(f, Sub()
+                                                                 f.bsPOQuick.Position = f.bsPOQuick.Find("QItem", "Project Gone")
+                                                                 f.btnRemove.PerformClick()
+                                                                 f.bsPOQuick.Position = f.bsPOQuick.Find("QItem", "Project Kept")
+                                                                 CType(f.bsPOQuick.Current, DataRowView)("QItem") = "Project Renamed"
+                                                                 f.btnSave.PerformClick()
+                                                             End Sub))
+                ui.Answer(DialogResult.Yes)
+                frm.btnProject.PerformClick()
+                Check(ui)
+            End Using
+            Assert.Equal(0, CInt(Db.Scalar(Db.Buy, "SELECT COUNT(*) FROM POQuick WHERE AssignID = @p0", removed)))
+            Assert.Equal("Project Renamed", Db.Scalar(Db.Buy, "SELECT QItem FROM POQuick WHERE AssignID = @p0", edited))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
 End Class
